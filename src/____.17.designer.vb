@@ -1,0 +1,57 @@
+Partial Class 物件情報
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TextBox6 As TextBox
+    Friend WithEvents TextBox7 As TextBox
+    Friend WithEvents 画像パス９TextBox As TextBox
+    Friend WithEvents 画像パス１０TextBox As TextBox
+    Friend WithEvents 写真 As TabPage
+    Friend WithEvents フォルダを開くLinkLabel As LinkLabel
+    Friend WithEvents 画像パス８PictureBox As PictureBox
+    Friend WithEvents 画像パス７PictureBox As PictureBox
+    Friend WithEvents 画像パス６PictureBox As PictureBox
+    Friend WithEvents 画像パス５PictureBox As PictureBox
+    Friend WithEvents 画像パス４PictureBox As PictureBox
+    Friend WithEvents 画像パス３PictureBox As PictureBox
+    Friend WithEvents 画像パス２PictureBox As PictureBox
+    Friend WithEvents 画像パス１PictureBox As PictureBox
+    Friend WithEvents TextBox4 As TextBox
+    Friend WithEvents TextBox3 As TextBox
+    Friend WithEvents TextBox2 As TextBox
+    Friend WithEvents 画像パス１TextBox As TextBox
+    Friend WithEvents 画像パス２TextBox As TextBox
+    Friend WithEvents 画像パス３TextBox As TextBox
+    Friend WithEvents 画像パス４TextBox As TextBox
+    Friend WithEvents 画像パス５TextBox As TextBox
+    Friend WithEvents 画像パス６TextBox As TextBox
+    Friend WithEvents 画像パス７TextBox As TextBox
+    Friend WithEvents 画像パス８TextBox As TextBox
+    Friend WithEvents 物件 As TabPage
+    Friend WithEvents PDFフォルダを開くLinkLabel6 As LinkLabel
+    Friend WithEvents フォルダを開くLinkLabel4 As LinkLabel
+    Friend WithEvents MonthCalendar7 As MonthCalendar
+    Friend WithEvents MonthCalendar1 As MonthCalendar
+    Friend WithEvents グループ名TextBox As TextBox
+    Friend WithEvents 転記物件名称TextBox As TextBox
+    Friend WithEvents 入力日TextBox As TextBox
+    Friend WithEvents 保証人名TextBox As TextBox
+    Friend WithEvents 入居者名TextBox As TextBox
+    Friend WithEvents 駅名TextBox As TextBox
+    Friend WithEvents 鉄道名TextBox As TextBox
+    Friend WithEvents 築年数TextBox As TextBox
+    Friend WithEvents 市区町村名TextBox As TextBox
+    Friend WithEvents 都道府県名TextBox As TextBox
+    Friend WithEvents 構造名TextBox As TextBox
+    Friend WithEvents 間取り名TextBox As TextBox
+    Friend WithEvents 担当者名TextBox As TextBox
+    Friend WithEvents 借主名TextBox As TextBox
+    Friend WithEvents 貸主名TextBox As TextBox
+    Friend WithEvents 物件名称TextBox As TextBox
+    Friend WithEvents 物件名称フリガナTextBox As TextBox
+    Friend WithEvents 郵便番号TextBox As TextBox
+    Friend WithEvents 丁目TextBox As TextBox
+    Friend WithEvents 番地TextBox As TextBox
+    Friend WithEvents 占有面積TextBox As TextBox
+    Friend WithEvents 建築年TextBox As TextBox
+    Friend WithEvents 摘要TextBox As TextBox
+End Class

@@ -1,0 +1,52 @@
+Partial Class 物件情報
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents 賃料TextBox As TextBox
+    Friend WithEvents 共益費の金額TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents 礼金の金額TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents 敷金の金額TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents 更新料の金額TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents その他の金額TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents その他項目TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents 駐車場の金額TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents 入居可能年月日TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents 画像パス１２TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents 車種TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents 車両ナンバーTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents 指定場所TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents グループ名TextBox2 As System.Windows.Forms.TextBox
+    Friend WithEvents グループコードComboBox As ComboBox
+    Friend WithEvents 物件転記Button As Button
+    Friend WithEvents 物件コードComboBox2 As ComboBox
+    Friend WithEvents 担当者Button As Button
+    Friend WithEvents 設備クリアButton As Button
+    Friend WithEvents 貸主Button As Button
+    Friend WithEvents 借主Button As Button
+    Friend WithEvents 入居者Button As Button
+    Friend WithEvents 保証人Button As Button
+    Friend WithEvents 鉄道一覧LinkLabel As LinkLabel
+    Friend WithEvents 住所検索LinkLabel As Label
+    Friend WithEvents その他項目Label As Label
+    Friend WithEvents 更新料の月数Label As Label
+    Friend WithEvents 敷金の月数Label As Label
+    Friend WithEvents 礼金の月数Label As Label
+    Friend WithEvents 借主コードComboBox As ComboBox
+    Friend WithEvents 種類ComboBox As ComboBox
+    Friend WithEvents 集合種類ComboBox As ComboBox
+    Friend WithEvents 住居種類ComboBox As ComboBox
+    Friend WithEvents 階ComboBox As ComboBox
+    Friend WithEvents 階建てComboBox As ComboBox
+    Friend WithEvents 方角ComboBox As ComboBox
+    Friend WithEvents 駐車場屋根の有無ComboBox As ComboBox
+    Friend WithEvents 駐車場床状態ComboBox As ComboBox
+    Friend WithEvents 法人個人ComboBox As ComboBox
+    Friend WithEvents 更新料の月数ComboBox As ComboBox
+    Friend WithEvents 敷金の月数ComboBox As ComboBox
+    Friend WithEvents 礼金の月数ComboBox As ComboBox
+    Friend WithEvents 徒歩所要時間ComboBox As ComboBox
+    Friend WithEvents バス所要時間ComboBox As ComboBox
+    Friend WithEvents 鉄道コードComboBox As ComboBox
+    Friend WithEvents 駅コードComboBox As ComboBox
+    Friend WithEvents 構造コードComboBox As ComboBox
+    Friend WithEvents 間取りコードComboBox As ComboBox
+End Class

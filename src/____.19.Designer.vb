@@ -1,0 +1,62 @@
+Partial Public Class 物件情報
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents 市区町村コードComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents 都道府県コードComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents 保証人コードComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents 入居者コードComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents 担当者コードComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents 貸主コードComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents 物件コードComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents 未定既定CheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents 共益費の有無CheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents 礼金の有無CheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents 敷金の有無CheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents 更新料の有無CheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents その他の有無CheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents 駐車場の有無CheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents 即時入居CheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents 業者管理の有無CheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+
+    Friend WithEvents 設備３０チェックLabel As System.Windows.Forms.Label
+    Friend WithEvents 設備２９チェックLabel As System.Windows.Forms.Label
+    Friend WithEvents 設備２８チェックLabel As System.Windows.Forms.Label
+    Friend WithEvents 設備２７チェックLabel As System.Windows.Forms.Label
+    Friend WithEvents 設備２６チェックLabel As System.Windows.Forms.Label
+    Friend WithEvents 設備２５チェックLabel As System.Windows.Forms.Label
+    Friend WithEvents 設備２４チェックLabel As System.Windows.Forms.Label
+    Friend WithEvents 設備２３チェックLabel As System.Windows.Forms.Label
+    Friend WithEvents 設備２２チェックLabel As System.Windows.Forms.Label
+    Friend WithEvents 設備２１チェックLabel As System.Windows.Forms.Label
+    Friend WithEvents 設備２０チェックLabel As System.Windows.Forms.Label
+    Friend WithEvents 設備１９チェックLabel As System.Windows.Forms.Label
+    Friend WithEvents 設備１８チェックLabel As System.Windows.Forms.Label
+    Friend WithEvents 設備１７チェックLabel As System.Windows.Forms.Label
+    Friend WithEvents 設備１６チェックLabel As System.Windows.Forms.Label
+    Friend WithEvents 設備１５チェックLabel As System.Windows.Forms.Label
+    Friend WithEvents 設備１４チェックLabel As System.Windows.Forms.Label
+    Friend WithEvents 設備１３チェックLabel As System.Windows.Forms.Label
+    Friend WithEvents 設備１２チェックLabel As System.Windows.Forms.Label
+    Friend WithEvents 設備１１チェックLabel As System.Windows.Forms.Label
+    Friend WithEvents 設備１０チェックLabel As System.Windows.Forms.Label
+    Friend WithEvents 設備９チェックLabel As System.Windows.Forms.Label
+    Friend WithEvents 設備８チェックLabel As System.Windows.Forms.Label
+    Friend WithEvents 設備７チェックLabel As System.Windows.Forms.Label
+    Friend WithEvents 設備６チェックLabel As System.Windows.Forms.Label
+    Friend WithEvents 設備５チェックLabel As System.Windows.Forms.Label
+    Friend WithEvents 設備４チェックLabel As System.Windows.Forms.Label
+    Friend WithEvents 設備３チェックLabel As System.Windows.Forms.Label
+    Friend WithEvents 設備２チェックLabel As System.Windows.Forms.Label
+    Friend WithEvents 設備１チェックLabel As System.Windows.Forms.Label
+    Friend WithEvents Equipment1CheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents Equipment2CheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents Equipment3CheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents Equipment4CheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents Equipment5CheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents Equipment6CheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents Equipment7CheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents Equipment8CheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents Equipment9CheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents Equipment10CheckBox As System.Windows.Forms.CheckBox
+End Class

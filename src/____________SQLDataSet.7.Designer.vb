@@ -1,0 +1,564 @@
+Partial Public Class __街の不動産屋さん_SQLDataSet
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class PropertyRow
+        Inherits Global.System.Data.DataRow
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property 浴室チェック() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.propertyTable.浴室チェックColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'Q物件１の３' にある列 '浴室チェック' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.propertyTable.浴室チェックColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property 洗面チェック() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.propertyTable.洗面チェックColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'Q物件１の３' にある列 '洗面チェック' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.propertyTable.洗面チェックColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property 洗濯チェック() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.propertyTable.洗濯チェックColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'Q物件１の３' にある列 '洗濯チェック' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.propertyTable.洗濯チェックColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property その他給湯テキスト() As String
+            Get
+                Try 
+                    Return CType(Me(Me.propertyTable.その他給湯テキストColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'Q物件１の３' にある列 'その他給湯テキスト' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.propertyTable.その他給湯テキストColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property その他給湯チェック() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.propertyTable.その他給湯チェックColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'Q物件１の３' にある列 'その他給湯チェック' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.propertyTable.その他給湯チェックColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property ElectricCheck2() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.propertyTable.電気チェック２Column),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'Q物件１の３' にある列 '電気チェック２' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.propertyTable.電気チェック２Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property GasCheck2() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.propertyTable.ガスチェック２Column),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'Q物件１の３' にある列 'ガスチェック２' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.propertyTable.ガスチェック２Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property HeatingCooling3() As String
+            Get
+                Try 
+                    Return CType(Me(Me.propertyTable.冷暖房３Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'Q物件１の３' にある列 '冷暖房３' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.propertyTable.冷暖房３Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property 配管スリーブ() As String
+            Get
+                Try 
+                    Return CType(Me(Me.propertyTable.配管スリーブColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'Q物件１の３' にある列 '配管スリーブ' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.propertyTable.配管スリーブColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property エアコン() As String
+            Get
+                Try 
+                    Return CType(Me(Me.propertyTable.エアコンColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'Q物件１の３' にある列 'エアコン' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.propertyTable.エアコンColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property セントラルヒーティング() As String
+            Get
+                Try 
+                    Return CType(Me(Me.propertyTable.セントラルヒーティングColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'Q物件１の３' にある列 'セントラルヒーティング' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.propertyTable.セントラルヒーティングColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Lighting3() As String
+            Get
+                Try 
+                    Return CType(Me(Me.propertyTable.照明３Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'Q物件１の３' にある列 '照明３' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.propertyTable.照明３Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property BuiltInFurniture3() As String
+            Get
+                Try 
+                    Return CType(Me(Me.propertyTable.備付家具３Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'Q物件１の３' にある列 '備付家具３' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.propertyTable.備付家具３Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property 下駄箱チェック() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.propertyTable.下駄箱チェックColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'Q物件１の３' にある列 '下駄箱チェック' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.propertyTable.下駄箱チェックColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property クローゼットチェック() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.propertyTable.クローゼットチェックColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'Q物件１の３' にある列 'クローゼットチェック' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.propertyTable.クローゼットチェックColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property 冷蔵庫チェック() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.propertyTable.冷蔵庫チェックColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'Q物件１の３' にある列 '冷蔵庫チェック' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.propertyTable.冷蔵庫チェックColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property その他備付家具テキスト() As String
+            Get
+                Try 
+                    Return CType(Me(Me.propertyTable.その他備付家具テキストColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'Q物件１の３' にある列 'その他備付家具テキスト' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.propertyTable.その他備付家具テキストColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property その他備付家具チェック() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.propertyTable.その他備付家具チェックColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'Q物件１の３' にある列 'その他備付家具チェック' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.propertyTable.その他備付家具チェックColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Elevator3() As String
+            Get
+                Try 
+                    Return CType(Me(Me.propertyTable.エレベータ３Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'Q物件１の３' にある列 'エレベータ３' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.propertyTable.エレベータ３Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property 人乗り() As String
+            Get
+                Try 
+                    Return CType(Me(Me.propertyTable.人乗りColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'Q物件１の３' にある列 '人乗り' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.propertyTable.人乗りColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property 基() As String
+            Get
+                Try 
+                    Return CType(Me(Me.propertyTable.基Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'Q物件１の３' にある列 '基' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.propertyTable.基Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property TelephoneInstallation3() As String
+            Get
+                Try 
+                    Return CType(Me(Me.propertyTable.電話設置３Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'Q物件１の３' にある列 '電話設置３' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.propertyTable.電話設置３Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property AntennaEquipment3() As String
+            Get
+                Try 
+                    Return CType(Me(Me.propertyTable.共聴設備３Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'Q物件１の３' にある列 '共聴設備３' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.propertyTable.共聴設備３Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property ParkingLot3() As String
+            Get
+                Try 
+                    Return CType(Me(Me.propertyTable.駐車場３Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'Q物件１の３' にある列 '駐車場３' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.propertyTable.駐車場３Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property 駐車場利用() As String
+            Get
+                Try 
+                    Return CType(Me(Me.propertyTable.駐車場利用Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'Q物件１の３' にある列 '駐車場利用' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.propertyTable.駐車場利用Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property 駐車場月額() As String
+            Get
+                Try 
+                    Return CType(Me(Me.propertyTable.駐車場月額Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'Q物件１の３' にある列 '駐車場月額' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.propertyTable.駐車場月額Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property BicycleParking3() As String
+            Get
+                Try 
+                    Return CType(Me(Me.propertyTable.駐輪場３Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'Q物件１の３' にある列 '駐輪場３' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.propertyTable.駐輪場３Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property 駐輪場利用() As String
+            Get
+                Try 
+                    Return CType(Me(Me.propertyTable.駐輪場利用Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'Q物件１の３' にある列 '駐輪場利用' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.propertyTable.駐輪場利用Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property 駐輪場月額() As String
+            Get
+                Try 
+                    Return CType(Me(Me.propertyTable.駐輪場月額Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'Q物件１の３' にある列 '駐輪場月額' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.propertyTable.駐輪場月額Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property OtherEquipment3Text() As String
+            Get
+                Try 
+                    Return CType(Me(Me.propertyTable.設備その他３テキストColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'Q物件１の３' にある列 '設備その他３テキスト' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.propertyTable.設備その他３テキストColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property OtherEquipment4Text() As String
+            Get
+                Try 
+                    Return CType(Me(Me.propertyTable.設備その他４テキストColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'Q物件１の３' にある列 '設備その他４テキスト' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.propertyTable.設備その他４テキストColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property OtherEquipment5Text() As String
+            Get
+                Try 
+                    Return CType(Me(Me.propertyTable.設備その他５テキストColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'Q物件１の３' にある列 '設備その他５テキスト' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.propertyTable.設備その他５テキストColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property 電気備考() As String
+            Get
+                Try 
+                    Return CType(Me(Me.propertyTable.電気備考Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'Q物件１の３' にある列 '電気備考' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.propertyTable.電気備考Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property ガス備考() As String
+            Get
+                Try 
+                    Return CType(Me(Me.propertyTable.ガス備考Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'Q物件１の３' にある列 'ガス備考' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.propertyTable.ガス備考Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property コンロ備考() As String
+            Get
+                Try 
+                    Return CType(Me(Me.propertyTable.コンロ備考Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'Q物件１の３' にある列 'コンロ備考' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.propertyTable.コンロ備考Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property 台所備考() As String
+            Get
+                Try 
+                    Return CType(Me(Me.propertyTable.台所備考Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'Q物件１の３' にある列 '台所備考' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.propertyTable.台所備考Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property トイレ備考() As String
+            Get
+                Try 
+                    Return CType(Me(Me.propertyTable.トイレ備考Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'Q物件１の３' にある列 'トイレ備考' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.propertyTable.トイレ備考Column) = value
+            End Set
+        End Property
+        
+    End Class
+    
+End Class
