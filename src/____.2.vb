@@ -142,7 +142,7 @@ Partial Public Class 借主情報
     ''' </summary>
     Dim _borrowerListForm As 借主一覧表 'データグリッドウインドウ
 
-    Friend WithEvents IME変換 As Imecomp
+    Friend WithEvents IME変換 As 物件情報.Imecomp
 
     ''' <summary>
     ''' This field is not Shared, so each open 借主情報 window keeps its own path.

@@ -19,7 +19,7 @@ Partial Public Class 物件情報
     End Class
 
     Public Class Imecomp
-        Public Event Converted(ByVal txtSrc, ByVal txtDest, ByVal e As ConvertedEventArgs)
+        Public Event Converted(ByVal txtSrc As Object, ByVal txtDest As Object, ByVal e As ConvertedEventArgs)
         ReadOnly Property TxtSrcControl As Windows.Forms.Control
             Get
                 Return m_TxtSrcControl

@@ -156,7 +156,7 @@ Partial Public Class 入居者情報
     ''' Handles clauses on this field bind only while it holds an instance. Until it is assigned,
     ''' none of its event handlers run.
     ''' </summary>
-    Friend WithEvents IME変換 As Imecomp
+    Friend WithEvents IME変換 As 物件情報.Imecomp
 
     '時間数データを取得API関数宣言
     Private パス As String

@@ -173,7 +173,7 @@ Partial Public Class 担当者情報
     Private _staffListForm As 担当者一覧表
     Private _postInfoForm As 役職情報
     Private frm_toky As 等級情報
-    Friend WithEvents IME変換 As 担当者情報.Imecomp
+    Friend WithEvents IME変換 As 物件情報.Imecomp
     ''' <summary>
     ''' Until assigned this is Nothing. Calling a String member on it throws NullReferenceException,
     ''' while VB string operators and functions such as Len accept it.

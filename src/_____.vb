@@ -135,7 +135,7 @@ Partial Public Class 保証人情報
     ''' clauses. It stays Nothing until a form is assigned to it.
     ''' </summary>
     Private _guarantorListForm As 保証人一覧表
-    Friend WithEvents IME変換 As Imecomp
+    Friend WithEvents IME変換 As 物件情報.Imecomp
 
     Private パス As String
 

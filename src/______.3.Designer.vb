@@ -24,6 +24,9 @@ Partial Class 臨時メニュー
     Private Sub InitializeComponent()
         物件情報Button = New System.Windows.Forms.Button()
         物件情報2Button = New System.Windows.Forms.Button()
+        会社情報Button = New System.Windows.Forms.Button()
+        設備登録Button = New System.Windows.Forms.Button()
+        損保更新管理Button = New System.Windows.Forms.Button()
         SuspendLayout()
         ' 
         ' 物件情報Button
@@ -44,11 +47,41 @@ Partial Class 臨時メニュー
         物件情報2Button.Text = "物件情報２"
         物件情報2Button.UseVisualStyleBackColor = True
         ' 
+        ' 会社情報Button
+        ' 
+        会社情報Button.Location = New Drawing.Point(111, 215)
+        会社情報Button.Name = "会社情報Button"
+        会社情報Button.Size = New Drawing.Size(166, 39)
+        会社情報Button.TabIndex = 2
+        会社情報Button.Text = "会社情報"
+        会社情報Button.UseVisualStyleBackColor = True
+        ' 
+        ' 設備登録Button
+        ' 
+        設備登録Button.Location = New Drawing.Point(111, 293)
+        設備登録Button.Name = "設備登録Button"
+        設備登録Button.Size = New Drawing.Size(166, 39)
+        設備登録Button.TabIndex = 3
+        設備登録Button.Text = "設備登録"
+        設備登録Button.UseVisualStyleBackColor = True
+        ' 
+        ' 損保更新管理Button
+        ' 
+        損保更新管理Button.Location = New Drawing.Point(111, 371)
+        損保更新管理Button.Name = "損保更新管理Button"
+        損保更新管理Button.Size = New Drawing.Size(166, 39)
+        損保更新管理Button.TabIndex = 4
+        損保更新管理Button.Text = "損保更新管理"
+        損保更新管理Button.UseVisualStyleBackColor = True
+        ' 
         ' 臨時メニュー
         ' 
         AutoScaleDimensions = New Drawing.SizeF(8F, 15F)
         AutoScaleMode = Windows.Forms.AutoScaleMode.Font
         ClientSize = New Drawing.Size(385, 450)
+        Controls.Add(損保更新管理Button)
+        Controls.Add(設備登録Button)
+        Controls.Add(会社情報Button)
         Controls.Add(物件情報2Button)
         Controls.Add(物件情報Button)
         Name = "臨時メニュー"
@@ -58,4 +91,7 @@ Partial Class 臨時メニュー
 
     Friend WithEvents 物件情報Button As Button
     Friend WithEvents 物件情報2Button As Button
+    Friend WithEvents 会社情報Button As Button
+    Friend WithEvents 設備登録Button As Button
+    Friend WithEvents 損保更新管理Button As Button
 End Class

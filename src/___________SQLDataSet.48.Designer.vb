@@ -6,7 +6,7 @@ Partial Public Class __街の不動産屋さん_SQLDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Function AddQ物件Row( _
+        Public Overloads Function AddQ物件Row( _
                     ByVal 貸主名 As String,  _
                     ByVal 貸主フリガナ As String,  _
                     ByVal 貸主敬称 As String,  _

@@ -7,32 +7,6 @@ Partial Public Class __街の不動産屋さん_SQLDataSet
     Partial Public Class Q貸主2DataTable
         Inherits Global.System.Data.TypedTableBase(Of Q貸主2Row)
         
-        Private landlordPostalDigit1Column As Global.System.Data.DataColumn
-        
-        Private landlordPostalDigit2Column As Global.System.Data.DataColumn
-        
-        Private landlordPostalDigit3Column As Global.System.Data.DataColumn
-        
-        Private landlordPostalDigit4Column As Global.System.Data.DataColumn
-        
-        Private landlordPostalDigit5Column As Global.System.Data.DataColumn
-        
-        Private landlordPostalDigit6Column As Global.System.Data.DataColumn
-        
-        Private landlordPostalDigit7Column As Global.System.Data.DataColumn
-        
-        Private landlordAddress1Column As Global.System.Data.DataColumn
-        
-        Private landlordAddress2Column As Global.System.Data.DataColumn
-        
-        Private landlordPhone1Column As Global.System.Data.DataColumn
-        
-        Private landlordPhone2Column As Global.System.Data.DataColumn
-        
-        Private landlordFaxColumn As Global.System.Data.DataColumn
-        
-        Private landlordEmailColumn As Global.System.Data.DataColumn
-        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Overloads Sub AddQ貸主2Row(ByVal row As Q貸主2Row)
@@ -72,13 +46,13 @@ Partial Public Class __街の不動産屋さん_SQLDataSet
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Friend Sub InitVars()
-            Me.landlordPostalDigit1Column = MyBase.Columns("貸主郵便番号第１桁")
-            Me.landlordPostalDigit2Column = MyBase.Columns("貸主郵便番号第２桁")
-            Me.landlordPostalDigit3Column = MyBase.Columns("貸主郵便番号第３桁")
-            Me.landlordPostalDigit4Column = MyBase.Columns("貸主郵便番号第４桁")
-            Me.landlordPostalDigit5Column = MyBase.Columns("貸主郵便番号第５桁")
-            Me.landlordPostalDigit6Column = MyBase.Columns("貸主郵便番号第６桁")
-            Me.landlordPostalDigit7Column = MyBase.Columns("貸主郵便番号第７桁")
+            Me._landlordPostalDigit1Column = MyBase.Columns("貸主郵便番号第１桁")
+            Me._landlordPostalDigit2Column = MyBase.Columns("貸主郵便番号第２桁")
+            Me._landlordPostalDigit3Column = MyBase.Columns("貸主郵便番号第３桁")
+            Me._landlordPostalDigit4Column = MyBase.Columns("貸主郵便番号第４桁")
+            Me._landlordPostalDigit5Column = MyBase.Columns("貸主郵便番号第５桁")
+            Me._landlordPostalDigit6Column = MyBase.Columns("貸主郵便番号第６桁")
+            Me._landlordPostalDigit7Column = MyBase.Columns("貸主郵便番号第７桁")
             Me.column貸主コード = MyBase.Columns("貸主コード")
             Me.column貸主名 = MyBase.Columns("貸主名")
             Me.column貸主フリガナ = MyBase.Columns("貸主フリガナ")
@@ -87,16 +61,16 @@ Partial Public Class __街の不動産屋さん_SQLDataSet
             Me.column貸主銀行支店コード名代入用 = MyBase.Columns("貸主銀行支店コード名代入用")
             Me.column貸主銀行支店名代入用 = MyBase.Columns("貸主銀行支店名代入用")
             Me.column貸主郵便番号 = MyBase.Columns("貸主郵便番号")
-            Me.landlordAddress1Column = MyBase.Columns("貸主住所１")
-            Me.landlordAddress2Column = MyBase.Columns("貸主住所２")
-            Me.landlordPhone1Column = MyBase.Columns("貸主電話番号１")
+            Me._landlordAddress1Column = MyBase.Columns("貸主住所１")
+            Me._landlordAddress2Column = MyBase.Columns("貸主住所２")
+            Me._landlordPhone1Column = MyBase.Columns("貸主電話番号１")
             Me.column貸主担当者 = MyBase.Columns("貸主担当者")
             Me.column貸主銀行名 = MyBase.Columns("貸主銀行名")
             Me.column貸主銀行支店名 = MyBase.Columns("貸主銀行支店名")
             Me.column貸主敬称 = MyBase.Columns("貸主敬称")
-            Me.landlordPhone2Column = MyBase.Columns("貸主電話番号２")
-            Me.landlordFaxColumn = MyBase.Columns("貸主ＦＡＸ番号")
-            Me.landlordEmailColumn = MyBase.Columns("貸主Ｍａｉｌ")
+            Me._landlordPhone2Column = MyBase.Columns("貸主電話番号２")
+            Me._landlordFaxColumn = MyBase.Columns("貸主ＦＡＸ番号")
+            Me._landlordEmailColumn = MyBase.Columns("貸主Ｍａｉｌ")
             Me.column担当者名 = MyBase.Columns("担当者名")
             Me.column貸主口座種別 = MyBase.Columns("貸主口座種別")
             Me.column貸主口座番号 = MyBase.Columns("貸主口座番号")
@@ -107,20 +81,20 @@ Partial Public Class __街の不動産屋さん_SQLDataSet
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Private Sub InitClass()
-            Me.landlordPostalDigit1Column = New Global.System.Data.DataColumn("貸主郵便番号第１桁", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.landlordPostalDigit1Column)
-            Me.landlordPostalDigit2Column = New Global.System.Data.DataColumn("貸主郵便番号第２桁", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.landlordPostalDigit2Column)
-            Me.landlordPostalDigit3Column = New Global.System.Data.DataColumn("貸主郵便番号第３桁", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.landlordPostalDigit3Column)
-            Me.landlordPostalDigit4Column = New Global.System.Data.DataColumn("貸主郵便番号第４桁", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.landlordPostalDigit4Column)
-            Me.landlordPostalDigit5Column = New Global.System.Data.DataColumn("貸主郵便番号第５桁", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.landlordPostalDigit5Column)
-            Me.landlordPostalDigit6Column = New Global.System.Data.DataColumn("貸主郵便番号第６桁", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.landlordPostalDigit6Column)
-            Me.landlordPostalDigit7Column = New Global.System.Data.DataColumn("貸主郵便番号第７桁", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.landlordPostalDigit7Column)
+            Me._landlordPostalDigit1Column = New Global.System.Data.DataColumn("貸主郵便番号第１桁", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._landlordPostalDigit1Column)
+            Me._landlordPostalDigit2Column = New Global.System.Data.DataColumn("貸主郵便番号第２桁", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._landlordPostalDigit2Column)
+            Me._landlordPostalDigit3Column = New Global.System.Data.DataColumn("貸主郵便番号第３桁", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._landlordPostalDigit3Column)
+            Me._landlordPostalDigit4Column = New Global.System.Data.DataColumn("貸主郵便番号第４桁", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._landlordPostalDigit4Column)
+            Me._landlordPostalDigit5Column = New Global.System.Data.DataColumn("貸主郵便番号第５桁", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._landlordPostalDigit5Column)
+            Me._landlordPostalDigit6Column = New Global.System.Data.DataColumn("貸主郵便番号第６桁", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._landlordPostalDigit6Column)
+            Me._landlordPostalDigit7Column = New Global.System.Data.DataColumn("貸主郵便番号第７桁", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._landlordPostalDigit7Column)
             Me.column貸主コード = New Global.System.Data.DataColumn("貸主コード", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.column貸主コード)
             Me.column貸主名 = New Global.System.Data.DataColumn("貸主名", GetType(String), Nothing, Global.System.Data.MappingType.Element)
@@ -137,12 +111,12 @@ Partial Public Class __街の不動産屋さん_SQLDataSet
             MyBase.Columns.Add(Me.column貸主銀行支店名代入用)
             Me.column貸主郵便番号 = New Global.System.Data.DataColumn("貸主郵便番号", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.column貸主郵便番号)
-            Me.landlordAddress1Column = New Global.System.Data.DataColumn("貸主住所１", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.landlordAddress1Column)
-            Me.landlordAddress2Column = New Global.System.Data.DataColumn("貸主住所２", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.landlordAddress2Column)
-            Me.landlordPhone1Column = New Global.System.Data.DataColumn("貸主電話番号１", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.landlordPhone1Column)
+            Me._landlordAddress1Column = New Global.System.Data.DataColumn("貸主住所１", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._landlordAddress1Column)
+            Me._landlordAddress2Column = New Global.System.Data.DataColumn("貸主住所２", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._landlordAddress2Column)
+            Me._landlordPhone1Column = New Global.System.Data.DataColumn("貸主電話番号１", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._landlordPhone1Column)
             Me.column貸主担当者 = New Global.System.Data.DataColumn("貸主担当者", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.column貸主担当者)
             Me.column貸主銀行名 = New Global.System.Data.DataColumn("貸主銀行名", GetType(String), Nothing, Global.System.Data.MappingType.Element)
@@ -151,12 +125,12 @@ Partial Public Class __街の不動産屋さん_SQLDataSet
             MyBase.Columns.Add(Me.column貸主銀行支店名)
             Me.column貸主敬称 = New Global.System.Data.DataColumn("貸主敬称", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.column貸主敬称)
-            Me.landlordPhone2Column = New Global.System.Data.DataColumn("貸主電話番号２", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.landlordPhone2Column)
-            Me.landlordFaxColumn = New Global.System.Data.DataColumn("貸主ＦＡＸ番号", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.landlordFaxColumn)
-            Me.landlordEmailColumn = New Global.System.Data.DataColumn("貸主Ｍａｉｌ", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.landlordEmailColumn)
+            Me._landlordPhone2Column = New Global.System.Data.DataColumn("貸主電話番号２", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._landlordPhone2Column)
+            Me._landlordFaxColumn = New Global.System.Data.DataColumn("貸主ＦＡＸ番号", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._landlordFaxColumn)
+            Me._landlordEmailColumn = New Global.System.Data.DataColumn("貸主Ｍａｉｌ", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._landlordEmailColumn)
             Me.column担当者名 = New Global.System.Data.DataColumn("担当者名", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.column担当者名)
             Me.column貸主口座種別 = New Global.System.Data.DataColumn("貸主口座種別", GetType(String), Nothing, Global.System.Data.MappingType.Element)
@@ -168,20 +142,20 @@ Partial Public Class __街の不動産屋さん_SQLDataSet
             Me.column貸主摘要 = New Global.System.Data.DataColumn("貸主摘要", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.column貸主摘要)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.column貸主コード}, true))
-            Me.landlordPostalDigit1Column.ReadOnly = true
-            Me.landlordPostalDigit1Column.MaxLength = 1
-            Me.landlordPostalDigit2Column.ReadOnly = true
-            Me.landlordPostalDigit2Column.MaxLength = 2
-            Me.landlordPostalDigit3Column.ReadOnly = true
-            Me.landlordPostalDigit3Column.MaxLength = 3
-            Me.landlordPostalDigit4Column.ReadOnly = true
-            Me.landlordPostalDigit4Column.MaxLength = 5
-            Me.landlordPostalDigit5Column.ReadOnly = true
-            Me.landlordPostalDigit5Column.MaxLength = 6
-            Me.landlordPostalDigit6Column.ReadOnly = true
-            Me.landlordPostalDigit6Column.MaxLength = 7
-            Me.landlordPostalDigit7Column.ReadOnly = true
-            Me.landlordPostalDigit7Column.MaxLength = 8
+            Me._landlordPostalDigit1Column.ReadOnly = true
+            Me._landlordPostalDigit1Column.MaxLength = 1
+            Me._landlordPostalDigit2Column.ReadOnly = true
+            Me._landlordPostalDigit2Column.MaxLength = 2
+            Me._landlordPostalDigit3Column.ReadOnly = true
+            Me._landlordPostalDigit3Column.MaxLength = 3
+            Me._landlordPostalDigit4Column.ReadOnly = true
+            Me._landlordPostalDigit4Column.MaxLength = 5
+            Me._landlordPostalDigit5Column.ReadOnly = true
+            Me._landlordPostalDigit5Column.MaxLength = 6
+            Me._landlordPostalDigit6Column.ReadOnly = true
+            Me._landlordPostalDigit6Column.MaxLength = 7
+            Me._landlordPostalDigit7Column.ReadOnly = true
+            Me._landlordPostalDigit7Column.MaxLength = 8
             Me.column貸主コード.AllowDBNull = false
             Me.column貸主コード.Unique = true
             Me.column貸主コード.MaxLength = 5
@@ -192,16 +166,16 @@ Partial Public Class __街の不動産屋さん_SQLDataSet
             Me.column貸主銀行支店コード名代入用.MaxLength = 7
             Me.column貸主銀行支店名代入用.MaxLength = 50
             Me.column貸主郵便番号.MaxLength = 8
-            Me.landlordAddress1Column.MaxLength = 50
-            Me.landlordAddress2Column.MaxLength = 50
-            Me.landlordPhone1Column.MaxLength = 12
+            Me._landlordAddress1Column.MaxLength = 50
+            Me._landlordAddress2Column.MaxLength = 50
+            Me._landlordPhone1Column.MaxLength = 12
             Me.column貸主担当者.MaxLength = 4
             Me.column貸主銀行名.MaxLength = 255
             Me.column貸主銀行支店名.MaxLength = 255
             Me.column貸主敬称.MaxLength = 50
-            Me.landlordPhone2Column.MaxLength = 13
-            Me.landlordFaxColumn.MaxLength = 12
-            Me.landlordEmailColumn.MaxLength = 50
+            Me._landlordPhone2Column.MaxLength = 13
+            Me._landlordFaxColumn.MaxLength = 12
+            Me._landlordEmailColumn.MaxLength = 50
             Me.column担当者名.MaxLength = 50
             Me.column貸主口座種別.MaxLength = 50
             Me.column貸主口座番号.MaxLength = 7

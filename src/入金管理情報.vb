@@ -1,0 +1,3 @@
+Public Class 入金管理情報
+
+End Class

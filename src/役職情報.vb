@@ -1,0 +1,28 @@
+''' <summary>
+''' Edits the T役職 table in a grid. 保存 writes it through T役職TableAdapter, the navigator's
+''' save through TableAdapterManager.
+''' </summary>
+Public Class 役職情報
+
+    Private Sub T役職BindingNavigatorSaveItem_Click(sender As Object, e As EventArgs) Handles T役職BindingNavigatorSaveItem.Click
+        Me.Validate()
+        Me.T役職BindingSource.EndEdit()
+        Me.TableAdapterManager.UpdateAll(Me.__街の不動産屋さん_SQLDataSet)
+        MsgBox("                     保存しました。    ")
+    End Sub
+
+    Private Sub 役職情報_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Me.T役職TableAdapter.Fill(Me.__街の不動産屋さん_SQLDataSet.T役職)
+    End Sub
+
+    Private Sub 戻るButton_Click(sender As Object, e As EventArgs) Handles 戻るButton.Click
+        Me.Close()
+    End Sub
+
+    Private Sub 保存Button_Click(sender As Object, e As EventArgs) Handles 保存Button.Click
+        Me.Validate()
+        Me.T役職BindingSource.EndEdit()
+        Me.T役職TableAdapter.Update(Me.__街の不動産屋さん_SQLDataSet.T役職)
+        MsgBox("                     保存しました。    ")
+    End Sub
+End Class

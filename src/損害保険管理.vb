@@ -1,0 +1,3 @@
+Public Class 損害保険管理
+
+End Class

@@ -1,0 +1,28 @@
+''' <summary>
+''' Edits the T部署 table in a grid. 保存 writes it through T部署TableAdapter, the navigator's
+''' save through TableAdapterManager.
+''' </summary>
+Public Class 部署情報
+
+    Private Sub T部署BindingNavigatorSaveItem_Click(sender As Object, e As EventArgs) Handles T部署BindingNavigatorSaveItem.Click
+        Me.Validate()
+        Me.T部署BindingSource.EndEdit()
+        Me.TableAdapterManager.UpdateAll(Me.__街の不動産屋さん_SQLDataSet)
+        MsgBox("                     保存しました。    ")
+    End Sub
+
+    Private Sub 部署情報_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Me.T部署TableAdapter.Fill(Me.__街の不動産屋さん_SQLDataSet.T部署)
+    End Sub
+
+    Private Sub 戻るButton_Click(sender As Object, e As EventArgs) Handles 戻るButton.Click
+        Me.Close()
+    End Sub
+
+    Private Sub 保存Button_Click(sender As Object, e As EventArgs) Handles 保存Button.Click
+        Me.Validate()
+        Me.T部署BindingSource.EndEdit()
+        Me.T部署TableAdapter.Update(Me.__街の不動産屋さん_SQLDataSet.T部署)
+        MsgBox("                     保存しました。    ")
+    End Sub
+End Class
