@@ -60,7 +60,7 @@ Partial Public Class 貸主情報
     End Sub
 
 
-    Private Sub Button2_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Button2_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button2.Click
 
         ' For-Nextでループ
         Dim i As Integer

@@ -219,4 +219,51 @@ Partial Public Class 物件情報
         Me.Cursor = Cursors.Default
     End Sub
 
+    ''' <summary>
+    ''' The lessor, tenant, resident and guarantor buttons open their screen on the code chosen here,
+    ''' the way 担当者Button does.
+    ''' </summary>
+    Private Sub 貸主Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 貸主Button.Click
+        貸主情報.Show()
+        貸主情報.貸主コードComboBox.Text = 貸主コードComboBox.Text
+        貸主情報.検索Button2.PerformClick()
+    End Sub
+
+    Private Sub 借主Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 借主Button.Click
+        借主情報.Show()
+        借主情報.借主コードComboBox.Text = 借主コードComboBox.Text
+        借主情報.検索Button2.PerformClick()
+    End Sub
+
+    Private Sub 入居者Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 入居者Button.Click
+        入居者情報.Show()
+        入居者情報.入居者コードComboBox.Text = 入居者コードComboBox.Text
+        入居者情報.検索Button2.PerformClick()
+    End Sub
+
+    Private Sub 保証人Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 保証人Button.Click
+        保証人情報.Show()
+        保証人情報.保証人コードComboBox.Text = 保証人コードComboBox.Text
+        保証人情報.検索Button2.PerformClick()
+    End Sub
+
+    ''' <summary>
+    ''' Copies the current property, column by column, into a new line of T物件台帳.
+    ''' </summary>
+    Private Sub 台帳に追加Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 台帳に追加Button.Click
+        If Me.T物件情報BindingSource.Current Is Nothing Then Exit Sub
+        If MsgBox("　　　　物件台帳に追加しますか？", vbYesNo + vbDefaultButton2) = vbNo Then Exit Sub
+        Me.Validate()
+        Me.T物件情報BindingSource.EndEdit()
+        Dim 物件 As DataRowView = CType(Me.T物件情報BindingSource.Current, DataRowView)
+        Dim 台帳 = Me.__街の不動産屋さん_SQLDataSet2.T物件台帳
+        Dim 行 As DataRow = 台帳.NewRow()
+        For Each 列 As DataColumn In 台帳.Columns
+            If Not 列.AutoIncrement AndAlso 物件.Row.Table.Columns.Contains(列.ColumnName) Then 行(列) = 物件(列.ColumnName)
+        Next
+        台帳.Rows.Add(行)
+        Me.T物件台帳TableAdapter.Update(台帳)
+        MsgBox("　　　　物件台帳に追加しました。")
+    End Sub
+
 End Class

@@ -31,9 +31,9 @@ Partial Public Class 物件情報
         ' search.
         Dim コードText As String = 物件コードComboBox2.Text
 
-        ' The code goes into the other form's own search box. Its search then runs exactly as if
+        ' The code goes into the other form's code box, which its 検索Button2 looks up. Its search then runs exactly as if
         ' the user had typed the code there.
-        My.Forms.物件情報２.物件コードComboBox2.Text = コードText
+        My.Forms.物件情報２.物件コードComboBox.Text = コードText
 
         ' This prompt is written before the search is triggered, so any message the search itself
         ' puts on that label will replace it.
@@ -108,38 +108,37 @@ Partial Public Class 物件情報
 
         画像パス１２TextBox.Text = My.Forms.物件情報２.画像パス１２TextBox.Text
 
-        ' The names differ between the two forms: EquipmentN here takes 設備Nチェック there. Each of the
-        ' 30 pairs must keep the same number, or a checkmark lands on the wrong item.
-        Equipment1CheckBox.CheckState = My.Forms.物件情報２.設備１チェックCheckBox.CheckState
-        Equipment2CheckBox.CheckState = My.Forms.物件情報２.設備２チェックCheckBox.CheckState
-        Equipment3CheckBox.CheckState = My.Forms.物件情報２.設備３チェックCheckBox.CheckState
-        Equipment4CheckBox.CheckState = My.Forms.物件情報２.設備４チェックCheckBox.CheckState
-        Equipment5CheckBox.CheckState = My.Forms.物件情報２.設備５チェックCheckBox.CheckState
-        Equipment6CheckBox.CheckState = My.Forms.物件情報２.設備６チェックCheckBox.CheckState
-        Equipment7CheckBox.CheckState = My.Forms.物件情報２.設備７チェックCheckBox.CheckState
-        Equipment8CheckBox.CheckState = My.Forms.物件情報２.設備８チェックCheckBox.CheckState
-        Equipment9CheckBox.CheckState = My.Forms.物件情報２.設備９チェックCheckBox.CheckState
-        Equipment10CheckBox.CheckState = My.Forms.物件情報２.設備１０チェックCheckBox.CheckState
-        Equipment11CheckBox.CheckState = My.Forms.物件情報２.設備１１チェックCheckBox.CheckState
-        Equipment12CheckBox.CheckState = My.Forms.物件情報２.設備１２チェックCheckBox.CheckState
-        Equipment13CheckBox.CheckState = My.Forms.物件情報２.設備１３チェックCheckBox.CheckState
-        Equipment14CheckBox.CheckState = My.Forms.物件情報２.設備１４チェックCheckBox.CheckState
-        Equipment15CheckBox.CheckState = My.Forms.物件情報２.設備１５チェックCheckBox.CheckState
-        Equipment16CheckBox.CheckState = My.Forms.物件情報２.設備１６チェックCheckBox.CheckState
-        Equipment17CheckBox.CheckState = My.Forms.物件情報２.設備１７チェックCheckBox.CheckState
-        Equipment18CheckBox.CheckState = My.Forms.物件情報２.設備１８チェックCheckBox.CheckState
-        Equipment19CheckBox.CheckState = My.Forms.物件情報２.設備１９チェックCheckBox.CheckState
-        Equipment20CheckBox.CheckState = My.Forms.物件情報２.設備２０チェックCheckBox.CheckState
-        Equipment21CheckBox.CheckState = My.Forms.物件情報２.設備２１チェックCheckBox.CheckState
-        Equipment22CheckBox.CheckState = My.Forms.物件情報２.設備２２チェックCheckBox.CheckState
-        Equipment23CheckBox.CheckState = My.Forms.物件情報２.設備２３チェックCheckBox.CheckState
-        Equipment24CheckBox.CheckState = My.Forms.物件情報２.設備２４チェックCheckBox.CheckState
-        Equipment25CheckBox.CheckState = My.Forms.物件情報２.設備２５チェックCheckBox.CheckState
-        Equipment26CheckBox.CheckState = My.Forms.物件情報２.設備２６チェックCheckBox.CheckState
-        Equipment27CheckBox.CheckState = My.Forms.物件情報２.設備２７チェックCheckBox.CheckState
-        Equipment28CheckBox.CheckState = My.Forms.物件情報２.設備２８チェックCheckBox.CheckState
-        Equipment29CheckBox.CheckState = My.Forms.物件情報２.設備２９チェックCheckBox.CheckState
-        Equipment30CheckBox.CheckState = My.Forms.物件情報２.設備３０チェックCheckBox.CheckState
+        ' Each of the 30 pairs must keep the same number, or a checkmark lands on the wrong item.
+        Equipment1CheckBox.CheckState = My.Forms.物件情報２.Equipment1CheckBox.CheckState
+        Equipment2CheckBox.CheckState = My.Forms.物件情報２.Equipment2CheckBox.CheckState
+        Equipment3CheckBox.CheckState = My.Forms.物件情報２.Equipment3CheckBox.CheckState
+        Equipment4CheckBox.CheckState = My.Forms.物件情報２.Equipment4CheckBox.CheckState
+        Equipment5CheckBox.CheckState = My.Forms.物件情報２.Equipment5CheckBox.CheckState
+        Equipment6CheckBox.CheckState = My.Forms.物件情報２.Equipment6CheckBox.CheckState
+        Equipment7CheckBox.CheckState = My.Forms.物件情報２.Equipment7CheckBox.CheckState
+        Equipment8CheckBox.CheckState = My.Forms.物件情報２.Equipment8CheckBox.CheckState
+        Equipment9CheckBox.CheckState = My.Forms.物件情報２.Equipment9CheckBox.CheckState
+        Equipment10CheckBox.CheckState = My.Forms.物件情報２.Equipment10CheckBox.CheckState
+        Equipment11CheckBox.CheckState = My.Forms.物件情報２.Equipment11CheckBox.CheckState
+        Equipment12CheckBox.CheckState = My.Forms.物件情報２.Equipment12CheckBox.CheckState
+        Equipment13CheckBox.CheckState = My.Forms.物件情報２.Equipment13CheckBox.CheckState
+        Equipment14CheckBox.CheckState = My.Forms.物件情報２.Equipment14CheckBox.CheckState
+        Equipment15CheckBox.CheckState = My.Forms.物件情報２.Equipment15CheckBox.CheckState
+        Equipment16CheckBox.CheckState = My.Forms.物件情報２.Equipment16CheckBox.CheckState
+        Equipment17CheckBox.CheckState = My.Forms.物件情報２.Equipment17CheckBox.CheckState
+        Equipment18CheckBox.CheckState = My.Forms.物件情報２.Equipment18CheckBox.CheckState
+        Equipment19CheckBox.CheckState = My.Forms.物件情報２.Equipment19CheckBox.CheckState
+        Equipment20CheckBox.CheckState = My.Forms.物件情報２.Equipment20CheckBox.CheckState
+        Equipment21CheckBox.CheckState = My.Forms.物件情報２.Equipment21CheckBox.CheckState
+        Equipment22CheckBox.CheckState = My.Forms.物件情報２.Equipment22CheckBox.CheckState
+        Equipment23CheckBox.CheckState = My.Forms.物件情報２.Equipment23CheckBox.CheckState
+        Equipment24CheckBox.CheckState = My.Forms.物件情報２.Equipment24CheckBox.CheckState
+        Equipment25CheckBox.CheckState = My.Forms.物件情報２.Equipment25CheckBox.CheckState
+        Equipment26CheckBox.CheckState = My.Forms.物件情報２.Equipment26CheckBox.CheckState
+        Equipment27CheckBox.CheckState = My.Forms.物件情報２.Equipment27CheckBox.CheckState
+        Equipment28CheckBox.CheckState = My.Forms.物件情報２.Equipment28CheckBox.CheckState
+        Equipment29CheckBox.CheckState = My.Forms.物件情報２.Equipment29CheckBox.CheckState
+        Equipment30CheckBox.CheckState = My.Forms.物件情報２.Equipment30CheckBox.CheckState
 
         ' Both forms are switched to the same tab before that tab's controls are copied. Controls
         ' on a tab page that has never been shown may not be created or bound yet. Reading or

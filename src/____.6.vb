@@ -14,7 +14,7 @@ Partial Public Class 物件情報
     ''' so the layout is only as current as the last code change. Labels are never disabled; they
     ''' are shown as active or inactive by setting ForeColor to Black or Gray directly.
     ''' </summary>
-    Private Sub 物件コードComboBox_TextChanged(sender As Object, e As EventArgs) Handles 物件コードComboBox.TextChanged
+    Private Sub 物件コードComboBox_TextChanged(sender As Object, e As EventArgs) Handles 物件コードComboBox.TextChanged, 備付家具３ComboBox.TextChanged, エレベータ３ComboBox.TextChanged, 電話設置３ComboBox.TextChanged, 共聴設備３ComboBox.TextChanged, 駐車場３ComboBox.TextChanged, 駐輪場３ComboBox.TextChanged, 設備その他１TextBox.TextChanged, 設備その他２TextBox.TextChanged, 設備その他３TextBox.TextChanged
 
         ' This is an exact string match, so any other text, including an empty type, takes the
         ' dwelling branch. The parking detail fields and 駐車場の金額TextBox set in both branches are

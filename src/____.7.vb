@@ -32,7 +32,7 @@ Partial Public Class 物件情報
             入居可能年月日TextBox.Enabled = True
         End If
     End Sub
-    Private Sub 入居有無ComboBox_TextChanged(sender As Object, e As EventArgs)
+    Private Sub 入居有無ComboBox_TextChanged(sender As Object, e As EventArgs) Handles 入居有無ComboBox.TextChanged
         If 入居有無ComboBox.Text = "有" Then
             即時入居CheckBox.Enabled = False
             入居可能年月日TextBox.Enabled = False
@@ -244,7 +244,7 @@ Partial Public Class 物件情報
     Private Sub 物件コードComboBox_MouseDown(sender As Object, e As MouseEventArgs) Handles 物件コードComboBox.MouseDown
     End Sub
 
-    Private Sub グループコードComboBox_MouseDown(sender As Object, e As MouseEventArgs) Handles グループコードComboBox.MouseDown
+    Private Sub グループコードComboBox_MouseDown(sender As Object, e As MouseEventArgs) Handles グループコードComboBox.MouseDown, 貸主コードComboBox.MouseDown, 借主コードComboBox.MouseDown, 入居者コードComboBox.MouseDown, 保証人コードComboBox.MouseDown, 担当者コードComboBox.MouseDown, 構造コードComboBox.MouseDown, 間取りコードComboBox.MouseDown
     End Sub
 
     ''' <summary>

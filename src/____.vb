@@ -125,12 +125,7 @@ Public Class 会社情報
         ' appended.
         Dim enc As System.Text.Encoding = System.Text.Encoding.GetEncoding("Shift_JIS")
         Dim sw As New System.IO.StreamWriter(CsvFilePath, False, enc)
-        'IntegratedSecurityをTrueにすると、
-        'ログオンしているユーザーの資格情報（Windows認証）が使用されます。
-        'Windows認証を使用せず、SQL Server認証を使用したい時は
-        'IntegratedSecurityをFalseにし、Passwordプロパティでパスワードを指定してください。
-        Dim con_str As String = _
-            "Data Source=(local)\SQLEXPRESS;Initial Catalog=「街の不動産屋さん」SQL;Integrated Security=True"
+        Dim con_str As String = My.MySettings.Default._街の不動産屋さん_SQLConnectionString
 
         Dim db_con As New SqlClient.SqlConnection(con_str)
         db_con.Open()

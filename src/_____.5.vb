@@ -78,7 +78,8 @@ Public Class 貸主一覧表
     Private Sub T貸主DataGridView_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles T貸主DataGridView.CellContentClick
         Dim Row As DataGridViewRow = Me.T貸主DataGridView.CurrentRow
 
-        ' Runs for a content click in any column, not only the 送信 button column added in Load.
+        ' A click on the text of a plain column only chooses the row; the 送信 button drafts the mail.
+        If TypeOf Me.T貸主DataGridView.Columns(e.ColumnIndex) Is DataGridViewTextBoxColumn Then Exit Sub
         On Error Resume Next
         Me.貸主名TextBox.Text = Row.Cells("貸主名DataGridViewTextBoxColumn").Value
         Me.貸主メールTextBox.Text = Row.Cells("貸主MailDataGridViewTextBoxColumn").Value

@@ -82,6 +82,7 @@ Public Class 全テーブルデータ一括削除
                     会社情報.更新回数TextBox.Text = ""
                     会社情報.登録年月日DateTimePicker.Text = ""
                     会社情報.有効期限年月日DateTimePicker.Text = ""
+                    会社情報.主たる事務所の所在地TextBox.Text = ""
                     会社情報.宅地建物取引業保証協会の名称及び所在地TextBox.Text = ""
                     会社情報.所属地方本部の名前及び所在地TextBox.Text = ""
                     会社情報.弁済業務保証金の供託所及び所在地TextBox.Text = ""

@@ -80,6 +80,7 @@ Partial Class コンボボックス
         '
         'Tその他コンボDataGridView
         '
+        Me.Tその他コンボDataGridView.AllowUserToAddRows = False
         Me.Tその他コンボDataGridView.AutoGenerateColumns = False
         Me.Tその他コンボDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.Tその他コンボDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.連番DataGridViewTextBoxColumn, Me.持参振込別DataGridViewTextBoxColumn, Me.入金科目DataGridViewTextBoxColumn, Me.顛末DataGridViewTextBoxColumn, Me.銀行名DataGridViewTextBoxColumn, Me.支店名DataGridViewTextBoxColumn, Me.口座名義DataGridViewTextBoxColumn, Me.フリガナDataGridViewTextBoxColumn, Me.口座種別DataGridViewTextBoxColumn, Me.口座番号DataGridViewTextBoxColumn, Me.保険者DataGridViewTextBoxColumn, Me.修理業者名DataGridViewTextBoxColumn, Me.管理の委託先DataGridViewTextBoxColumn, Me.管理の委託先郵便番号DataGridViewTextBoxColumn, Me.管理の委託先住所１DataGridViewTextBoxColumn, Me.管理の委託先住所２DataGridViewTextBoxColumn, Me.管理の委託先電話番号DataGridViewTextBoxColumn, Me.共同仲介者商号DataGridViewTextBoxColumn, Me.共同仲介者代表者氏名DataGridViewTextBoxColumn, Me.共同仲介者電話番号DataGridViewTextBoxColumn, Me.入退去時費用DataGridViewTextBoxColumn, Me.支払費目DataGridViewTextBoxColumn})

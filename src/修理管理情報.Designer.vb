@@ -68,6 +68,7 @@ Partial Class 修理管理情報
         '
         'T修理DataGridView
         '
+        Me.T修理DataGridView.AllowUserToAddRows = False
         Me.T修理DataGridView.AutoGenerateColumns = False
         Me.T修理DataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.T修理DataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.明細コードDataGridViewTextBoxColumn, Me.物件コードDataGridViewTextBoxColumn, Me.修理日DataGridViewTextBoxColumn, Me.修理依頼業者名DataGridViewTextBoxColumn, Me.修理金額DataGridViewTextBoxColumn, Me.修理金額支払日DataGridViewTextBoxColumn, Me.修理箇所DataGridViewTextBoxColumn, Me.修理内容DataGridViewTextBoxColumn})

@@ -1,3 +1,28 @@
+''' <summary>
+''' Lists the payments received (T管理) of the property chosen in 物件情報 and lets them be added, changed,
+''' deleted and saved. 物件情報 passes nothing: the property is read from its 物件コードComboBox.
+''' </summary>
 Public Class 入金管理情報
+
+    Private Sub 入金管理情報_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Dim 物件コード As String = 物件情報.物件コードComboBox.Text
+        ' New rows take the property's code, so they stay in the filter and are saved under it.
+        Me.__街の不動産屋さん_SQLDataSet.T管理.物件コードColumn.DefaultValue = 物件コード
+        Me.T管理BindingSource.Filter = "物件コード = '" & 物件コード.Replace("'", "''") & "'"
+        Me.T管理TableAdapter.Fill(Me.__街の不動産屋さん_SQLDataSet.T管理)
+    End Sub
+
+    Private Sub T管理BindingNavigatorSaveItem_Click(sender As Object, e As EventArgs) Handles T管理BindingNavigatorSaveItem.Click
+        Me.Validate()
+        Me.T管理BindingSource.EndEdit()
+        Me.T管理TableAdapter.Update(Me.__街の不動産屋さん_SQLDataSet.T管理)
+        ' Reloading gives added rows the 明細コード the database assigned.
+        Me.T管理TableAdapter.Fill(Me.__街の不動産屋さん_SQLDataSet.T管理)
+    End Sub
+
+    Private Sub 戻るButton_Click(sender As Object, e As EventArgs) Handles 戻るButton.Click
+        ' Closing writes nothing; unsaved edits are dropped.
+        Me.Close()
+    End Sub
 
 End Class

@@ -67,6 +67,7 @@ Partial Class 支払管理情報
         '
         'T支払DataGridView
         '
+        Me.T支払DataGridView.AllowUserToAddRows = False
         Me.T支払DataGridView.AutoGenerateColumns = False
         Me.T支払DataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.T支払DataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.明細コードDataGridViewTextBoxColumn, Me.物件コードDataGridViewTextBoxColumn, Me.日付DataGridViewTextBoxColumn, Me.費目DataGridViewTextBoxColumn, Me.金額DataGridViewTextBoxColumn, Me.相殺日DataGridViewTextBoxColumn, Me.備考DataGridViewTextBoxColumn})

@@ -47,7 +47,7 @@ Namespace __街の不動産屋さん_SQLDataSetTableAdapters
         
         Private _t担当者履歴TableAdapter As T担当者履歴TableAdapter
         
-        Private _t損害保険TableAdapter As Global.System.ComponentModel.Component
+        Private _t損害保険TableAdapter As T損害保険TableAdapter
         
         Private _t支払TableAdapter As T支払TableAdapter
         
@@ -59,7 +59,7 @@ Namespace __街の不動産屋さん_SQLDataSetTableAdapters
         
         Private _t等級TableAdapter As T等級TableAdapter
         
-        Private _t管理TableAdapter As Global.System.ComponentModel.Component
+        Private _t管理TableAdapter As T管理TableAdapter
         
         Private _t設備項目TableAdapter As T設備項目TableAdapter
         
@@ -337,7 +337,7 @@ Namespace __街の不動産屋さん_SQLDataSetTableAdapters
          Global.System.ComponentModel.EditorAttribute("Microsoft.VSDesigner.DataSource.Design.TableAdapterManagerPropertyEditor, Microso"& _ 
             "ft.VSDesigner, Version=10.0.0.0, Culture=neutral, PublicKeyToken=b03f5f7f11d50a3a"& _ 
             "", "System.Drawing.Design.UITypeEditor")>  _
-        Public Property T損害保険TableAdapter() As Global.System.ComponentModel.Component
+        Public Property T損害保険TableAdapter() As T損害保険TableAdapter
             Get
                 Return Me._t損害保険TableAdapter
             End Get
@@ -421,7 +421,7 @@ Namespace __街の不動産屋さん_SQLDataSetTableAdapters
          Global.System.ComponentModel.EditorAttribute("Microsoft.VSDesigner.DataSource.Design.TableAdapterManagerPropertyEditor, Microso"& _ 
             "ft.VSDesigner, Version=10.0.0.0, Culture=neutral, PublicKeyToken=b03f5f7f11d50a3a"& _ 
             "", "System.Drawing.Design.UITypeEditor")>  _
-        Public Property T管理TableAdapter() As Global.System.ComponentModel.Component
+        Public Property T管理TableAdapter() As T管理TableAdapter
             Get
                 Return Me._t管理TableAdapter
             End Get
@@ -631,6 +631,14 @@ Namespace __街の不動産屋さん_SQLDataSetTableAdapters
                             AndAlso (Not (Me._t修理TableAdapter.Connection) Is Nothing)) Then
                     Return Me._t修理TableAdapter.Connection
                 End If
+                If ((Not (Me._t管理TableAdapter) Is Nothing)  _
+                            AndAlso (Not (Me._t管理TableAdapter.Connection) Is Nothing)) Then
+                    Return Me._t管理TableAdapter.Connection
+                End If
+                If ((Not (Me._t損害保険TableAdapter) Is Nothing)  _
+                            AndAlso (Not (Me._t損害保険TableAdapter.Connection) Is Nothing)) Then
+                    Return Me._t損害保険TableAdapter.Connection
+                End If
                 If ((Not (Me._t予定表TableAdapter) Is Nothing)  _
                             AndAlso (Not (Me._t予定表TableAdapter.Connection) Is Nothing)) Then
                     Return Me._t予定表TableAdapter.Connection
@@ -798,6 +806,22 @@ Namespace __街の不動産屋さん_SQLDataSetTableAdapters
                 If ((Not (updatedRows) Is Nothing)  _
                             AndAlso (0 < updatedRows.Length)) Then
                     result = (result + Me._t修理TableAdapter.Update(updatedRows))
+                    allChangedRows.AddRange(updatedRows)
+                End If
+            End If
+            If (Not (Me._t管理TableAdapter) Is Nothing) Then
+                Dim updatedRows() As Global.System.Data.DataRow = dataSet.T管理.[Select](Nothing, Nothing, Global.System.Data.DataViewRowState.ModifiedCurrent)
+                If ((Not (updatedRows) Is Nothing)  _
+                            AndAlso (0 < updatedRows.Length)) Then
+                    result = (result + Me._t管理TableAdapter.Update(updatedRows))
+                    allChangedRows.AddRange(updatedRows)
+                End If
+            End If
+            If (Not (Me._t損害保険TableAdapter) Is Nothing) Then
+                Dim updatedRows() As Global.System.Data.DataRow = dataSet.T損害保険.[Select](Nothing, Nothing, Global.System.Data.DataViewRowState.ModifiedCurrent)
+                If ((Not (updatedRows) Is Nothing)  _
+                            AndAlso (0 < updatedRows.Length)) Then
+                    result = (result + Me._t損害保険TableAdapter.Update(updatedRows))
                     allChangedRows.AddRange(updatedRows)
                 End If
             End If
@@ -1011,6 +1035,22 @@ Namespace __街の不動産屋さん_SQLDataSetTableAdapters
                     allAddedRows.AddRange(addedRows)
                 End If
             End If
+            If (Not (Me._t管理TableAdapter) Is Nothing) Then
+                Dim addedRows() As Global.System.Data.DataRow = dataSet.T管理.[Select](Nothing, Nothing, Global.System.Data.DataViewRowState.Added)
+                If ((Not (addedRows) Is Nothing)  _
+                            AndAlso (0 < addedRows.Length)) Then
+                    result = (result + Me._t管理TableAdapter.Update(addedRows))
+                    allAddedRows.AddRange(addedRows)
+                End If
+            End If
+            If (Not (Me._t損害保険TableAdapter) Is Nothing) Then
+                Dim addedRows() As Global.System.Data.DataRow = dataSet.T損害保険.[Select](Nothing, Nothing, Global.System.Data.DataViewRowState.Added)
+                If ((Not (addedRows) Is Nothing)  _
+                            AndAlso (0 < addedRows.Length)) Then
+                    result = (result + Me._t損害保険TableAdapter.Update(addedRows))
+                    allAddedRows.AddRange(addedRows)
+                End If
+            End If
             If (Not (Me._t予定表TableAdapter) Is Nothing) Then
                 Dim addedRows() As Global.System.Data.DataRow = dataSet.T予定表.[Select](Nothing, Nothing, Global.System.Data.DataViewRowState.Added)
                 If ((Not (addedRows) Is Nothing)  _
@@ -1202,6 +1242,22 @@ Namespace __街の不動産屋さん_SQLDataSetTableAdapters
                 If ((Not (deletedRows) Is Nothing)  _
                             AndAlso (0 < deletedRows.Length)) Then
                     result = (result + Me._t修理TableAdapter.Update(deletedRows))
+                    allChangedRows.AddRange(deletedRows)
+                End If
+            End If
+            If (Not (Me._t管理TableAdapter) Is Nothing) Then
+                Dim deletedRows() As Global.System.Data.DataRow = dataSet.T管理.[Select](Nothing, Nothing, Global.System.Data.DataViewRowState.Deleted)
+                If ((Not (deletedRows) Is Nothing)  _
+                            AndAlso (0 < deletedRows.Length)) Then
+                    result = (result + Me._t管理TableAdapter.Update(deletedRows))
+                    allChangedRows.AddRange(deletedRows)
+                End If
+            End If
+            If (Not (Me._t損害保険TableAdapter) Is Nothing) Then
+                Dim deletedRows() As Global.System.Data.DataRow = dataSet.T損害保険.[Select](Nothing, Nothing, Global.System.Data.DataViewRowState.Deleted)
+                If ((Not (deletedRows) Is Nothing)  _
+                            AndAlso (0 < deletedRows.Length)) Then
+                    result = (result + Me._t損害保険TableAdapter.Update(deletedRows))
                     allChangedRows.AddRange(deletedRows)
                 End If
             End If
@@ -1478,6 +1534,24 @@ Namespace __街の不動産屋さん_SQLDataSetTableAdapters
                         adaptersWithAcceptChangesDuringUpdate.Add(Me._t修理TableAdapter.Adapter)
                     End If
                 End If
+                If (Not (Me._t管理TableAdapter) Is Nothing) Then
+                    revertConnections.Add(Me._t管理TableAdapter, Me._t管理TableAdapter.Connection)
+                    Me._t管理TableAdapter.Connection = CType(workConnection,Global.System.Data.SqlClient.SqlConnection)
+                    Me._t管理TableAdapter.Transaction = CType(workTransaction,Global.System.Data.SqlClient.SqlTransaction)
+                    If Me._t管理TableAdapter.Adapter.AcceptChangesDuringUpdate Then
+                        Me._t管理TableAdapter.Adapter.AcceptChangesDuringUpdate = false
+                        adaptersWithAcceptChangesDuringUpdate.Add(Me._t管理TableAdapter.Adapter)
+                    End If
+                End If
+                If (Not (Me._t損害保険TableAdapter) Is Nothing) Then
+                    revertConnections.Add(Me._t損害保険TableAdapter, Me._t損害保険TableAdapter.Connection)
+                    Me._t損害保険TableAdapter.Connection = CType(workConnection,Global.System.Data.SqlClient.SqlConnection)
+                    Me._t損害保険TableAdapter.Transaction = CType(workTransaction,Global.System.Data.SqlClient.SqlTransaction)
+                    If Me._t損害保険TableAdapter.Adapter.AcceptChangesDuringUpdate Then
+                        Me._t損害保険TableAdapter.Adapter.AcceptChangesDuringUpdate = false
+                        adaptersWithAcceptChangesDuringUpdate.Add(Me._t損害保険TableAdapter.Adapter)
+                    End If
+                End If
                 If (Not (Me._t予定表TableAdapter) Is Nothing) Then
                     revertConnections.Add(Me._t予定表TableAdapter, Me._t予定表TableAdapter.Connection)
                     Me._t予定表TableAdapter.Connection = CType(workConnection,Global.System.Data.SqlClient.SqlConnection)
@@ -1664,6 +1738,14 @@ Namespace __街の不動産屋さん_SQLDataSetTableAdapters
                 If (Not (Me._t修理TableAdapter) Is Nothing) Then
                     Me._t修理TableAdapter.Connection = CType(revertConnections(Me._t修理TableAdapter),Global.System.Data.SqlClient.SqlConnection)
                     Me._t修理TableAdapter.Transaction = Nothing
+                End If
+                If (Not (Me._t管理TableAdapter) Is Nothing) Then
+                    Me._t管理TableAdapter.Connection = CType(revertConnections(Me._t管理TableAdapter),Global.System.Data.SqlClient.SqlConnection)
+                    Me._t管理TableAdapter.Transaction = Nothing
+                End If
+                If (Not (Me._t損害保険TableAdapter) Is Nothing) Then
+                    Me._t損害保険TableAdapter.Connection = CType(revertConnections(Me._t損害保険TableAdapter),Global.System.Data.SqlClient.SqlConnection)
+                    Me._t損害保険TableAdapter.Transaction = Nothing
                 End If
                 If (Not (Me._t予定表TableAdapter) Is Nothing) Then
                     Me._t予定表TableAdapter.Connection = CType(revertConnections(Me._t予定表TableAdapter),Global.System.Data.SqlClient.SqlConnection)

@@ -41,6 +41,7 @@ Class SqlRunner
         Exec("PRAGMA busy_timeout=30000")
         Exec("CREATE TABLE IF NOT EXISTS __standin_procs (name TEXT PRIMARY KEY COLLATE NOCASE, definition TEXT)")
         SqlFunctions.Register(_conn)
+        _conn.CreateFunction("tsql_trancount", Function() CLng(If(SQLitePCL.raw.sqlite3_get_autocommit(_conn.Handle) = 0, 1, 0)))
     End Sub
 
     Sub Dispose() Implements IDisposable.Dispose
@@ -83,8 +84,9 @@ Class SqlRunner
         Exec("COMMIT")
     End Sub
 
+    ' Runs a batch; params (names with @, case-insensitive) also take the variables it sets.
     Sub Execute(sql As String, params As Dictionary(Of String, Object), results As List(Of StmtResult))
-        RunTokens(TSql.Tokenize(sql), New Dictionary(Of String, Object)(params, StringComparer.OrdinalIgnoreCase), results)
+        RunTokens(TSql.Tokenize(sql), params, results)
     End Sub
 
     Private Sub RunTokens(tokens As List(Of Tok), vars As Dictionary(Of String, Object), results As List(Of StmtResult))

@@ -316,6 +316,9 @@ Module TSql
             If t.Kind = TokKind.Var AndAlso t.Text.Equals("@@IDENTITY", StringComparison.OrdinalIgnoreCase) Then
                 o.Add("last_insert_rowid()") : i += 1 : Continue While
             End If
+            If t.Kind = TokKind.Var AndAlso t.Text.Equals("@@TRANCOUNT", StringComparison.OrdinalIgnoreCase) Then
+                o.Add("tsql_trancount()") : i += 1 : Continue While
+            End If
             If t.Kind = TokKind.Punct Then
                 Select Case t.Text
                     Case "("

@@ -25,11 +25,12 @@ Class TdsSession
     Sub Run()
         Try
             Do
-                Dim type As Byte, status As Byte
+                Dim type As Byte = 0, status As Byte = 0
                 Dim payload = ReadMessage(type, status)
                 If payload Is Nothing Then Exit Do
-                If (status And &H8) <> 0 AndAlso _transaction <> 0 Then
-                    ' The client resets a pooled connection: an open transaction ends here.
+                If (status And &H8) <> 0 AndAlso _transaction <> 0 AndAlso HeaderTransaction(payload) <> _transaction Then
+                    ' The client resets a pooled connection: a transaction that the request is not
+                    ' part of ends here.
                     _db.Rollback()
                     _transaction = 0
                 End If
@@ -179,6 +180,17 @@ Class TdsSession
         Return total
     End Function
 
+    ' The transaction descriptor in the request's ALL_HEADERS, 0 when none.
+    Private Function HeaderTransaction(p As Byte()) As Long
+        Dim total = SkipHeaders(p)
+        Dim pos = 4
+        While pos + 6 <= total
+            If BitConverter.ToUInt16(p, pos + 4) = 2 Then Return BitConverter.ToInt64(p, pos + 6)
+            pos += BitConverter.ToInt32(p, pos)
+        End While
+        Return 0
+    End Function
+
     Private Sub Batch(p As Byte())
         Dim start = SkipHeaders(p)
         Dim sql = Encoding.Unicode.GetString(p, start, p.Length - start)
@@ -208,7 +220,8 @@ Class TdsSession
                 procName = r.Unicode(nameLength)
             End If
             r.U16() ' option flags
-            Dim values As New List(Of KeyValuePair(Of String, Object))()
+            Dim paramValues As New List(Of KeyValuePair(Of String, Object))()
+            Dim outputs As New List(Of Integer)()
             Do While r.Position < p.Length
                 Dim flag = p(r.Position)
                 If flag = &H80 OrElse flag = &HFF OrElse flag = &HFE Then
@@ -216,22 +229,22 @@ Class TdsSession
                     Exit Do
                 End If
                 Dim name = r.Unicode(r.Byte1())
-                r.Byte1() ' status flags
-                values.Add(New KeyValuePair(Of String, Object)(name, r.Value()))
+                If (r.Byte1() And 1) <> 0 Then outputs.Add(paramValues.Count)
+                paramValues.Add(New KeyValuePair(Of String, Object)(name, r.Value()))
             Loop
             Dim more = r.Position < p.Length
             Dim results As New List(Of StmtResult)()
             Dim sql = procName
+            Dim args As New Dictionary(Of String, Object)(StringComparer.OrdinalIgnoreCase)
             Try
-                Dim args As New Dictionary(Of String, Object)(StringComparer.OrdinalIgnoreCase)
                 If procName.Equals("sp_executesql", StringComparison.OrdinalIgnoreCase) Then
-                    sql = CStr(values(0).Value)
-                    For i = 2 To values.Count - 1
-                        args(values(i).Key) = values(i).Value
+                    sql = CStr(paramValues(0).Value)
+                    For i = 2 To paramValues.Count - 1
+                        args(paramValues(i).Key) = paramValues(i).Value
                     Next
                     _db.Execute(sql, args, results)
                 Else
-                    For Each v In values
+                    For Each v In paramValues
                         args(v.Key) = v.Value
                     Next
                     _db.ExecProc(procName, args, results)
@@ -239,6 +252,20 @@ Class TdsSession
                 WriteResults(t, results, &HFF, False)
                 t.Byte1(&H79)
                 t.Int32(0)
+                For Each i In outputs
+                    ' RETURNVALUE: the output parameter's value after the statement.
+                    Dim name = paramValues(i).Key
+                    Dim value = If(args.ContainsKey(name), args(name), DBNull.Value)
+                    Dim c = Values.ColumnFor(Nothing, New List(Of Object()) From {New Object() {value}}, 0)
+                    t.Byte1(&HAC)
+                    t.U16(i)
+                    t.BVarChar(name)
+                    t.Byte1(1)
+                    t.Int32(0)
+                    t.U16(&H9)
+                    WriteTypeInfo(t, c)
+                    WriteValue(t, c, value)
+                Next
                 t.Done(&HFE, If(more, 1, 0), 0, 0)
             Catch ex As Exception
                 WriteResults(t, results, &HFF, False)

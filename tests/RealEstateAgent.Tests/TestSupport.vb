@@ -15,7 +15,7 @@ Public Module TestSupport
     ''' <summary>The repository's root folder (the one holding stubs/ and src/).</summary>
     Public ReadOnly Property RepoRoot As String
         Get
-            Dim dir = New DirectoryInfo(AppDomain.CurrentDomain.BaseDirectory)
+            Dim dir = New DirectoryInfo(Path.GetDirectoryName(GetType(Dialogs).Assembly.Location))
             While dir IsNot Nothing AndAlso Not Directory.Exists(Path.Combine(dir.FullName, "stubs"))
                 dir = dir.Parent
             End While
@@ -24,11 +24,17 @@ Public Module TestSupport
     End Property
 
     ''' <summary>The file where the host stand-ins (Access, Outlook, the shell opener) record what they were asked.</summary>
-    Public ReadOnly Property HostLog As String
-        Get
-            Return Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "host-standins.log")
-        End Get
-    End Property
+    Public ReadOnly HostLog As String = UseHostLog(Path.Combine(Path.GetTempPath(), "realestate-host-standins-" & Guid.NewGuid().ToString("N") & ".log"))
+
+    Private Function UseHostLog(file As String) As String
+        Environment.SetEnvironmentVariable("HOST_STANDINS_LOG", file)
+        Return file
+    End Function
+
+    ''' <summary>The lines the host stand-ins recorded so far.</summary>
+    Public Function HostLogLines() As String()
+        Return If(File.Exists(HostLog), File.ReadAllLines(HostLog), New String() {})
+    End Function
 
     ''' <summary>Starts the SQL Server stand-in (once) and points the program's connection setting at it.</summary>
     Public Sub EnsureDatabase()
@@ -40,7 +46,7 @@ Public Module TestSupport
             listener.Stop()
             Dim dataFolder = Path.Combine(Path.GetTempPath(), "realestate-tests-" & Guid.NewGuid().ToString("N"))
             Directory.CreateDirectory(dataFolder)
-            Dim dll = Directory.GetFiles(Path.Combine(RepoRoot, "stubs", "SqlServer", "bin"), "SqlServer.dll", SearchOption.AllDirectories).First()
+            Dim dll = Directory.GetFiles(Path.Combine(RepoRoot, "stubs", "SqlServer", "bin"), "SqlServer.dll", SearchOption.AllDirectories).OrderBy(Function(f) File.GetLastWriteTime(f)).Last()
             Dim schema = Path.Combine(RepoRoot, "src", "Database", "schema.sql")
             Dim info As New ProcessStartInfo("dotnet", $"""{dll}"" {port} ""{dataFolder}"" ""{schema}""") With {
                 .UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True}
@@ -68,7 +74,7 @@ Public Module TestSupport
     Private Sub SetConnectionString(value As String)
         ConnectionString = value
         Dim settingsType = GetType(臨時メニュー).Assembly.GetType("RealEstateAgent.My.MySettings")
-        Dim settings = CType(settingsType.GetProperty("Default").GetValue(Nothing), Configuration.ApplicationSettingsBase)
+        Dim settings = CType(settingsType.GetProperty("Default").GetValue(Nothing), System.Configuration.ApplicationSettingsBase)
         settings("_街の不動産屋さん_SQLConnectionString") = value
     End Sub
 
@@ -92,6 +98,20 @@ Public Module TestSupport
     Public Sub OnUiThread(body As Action)
         Dim failure As Exception = Nothing
         Dim thread As New Thread(Sub()
+                                     ' A dialog no test answers is closed after a while with No, Cancel or OK, so that it cannot hang the run
+                                     Dim seen As New Dictionary(Of Form, DateTime)
+                                     Dim watchdog As New System.Windows.Forms.Timer With {.Interval = 500}
+                                     AddHandler watchdog.Tick, Sub()
+                                                                   For Each dialog In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal).ToList()
+                                                                       If Not seen.ContainsKey(dialog) Then seen(dialog) = DateTime.Now
+                                                                       If DateTime.Now - seen(dialog) < TimeSpan.FromSeconds(5) Then Continue For
+                                                                       Console.Error.WriteLine("[test] closing an unanswered dialog: " & dialog.Text)
+                                                                       Dim buttons = dialog.Controls.OfType(Of Button)().ToList()
+                                                                       Dim button = If(buttons.FirstOrDefault(Function(b) b.DialogResult = DialogResult.No OrElse b.DialogResult = DialogResult.Cancel), buttons.FirstOrDefault())
+                                                                       If button IsNot Nothing Then button.PerformClick() Else dialog.Close()
+                                                                   Next
+                                                               End Sub
+                                     watchdog.Start()
                                      Try
                                          body()
                                      Catch ex As Exception
@@ -137,7 +157,7 @@ Public Class Dialogs
 
     Public ReadOnly Shown As New List(Of String)
     Private ReadOnly answers As Queue(Of Object)
-    Private WithEvents Timer As New Timer With {.Interval = 50}
+    Private WithEvents Timer As New System.Windows.Forms.Timer With {.Interval = 50}
 
     Public Sub New(ParamArray answers() As Object)
         Me.answers = New Queue(Of Object)(answers)

@@ -1,0 +1,81 @@
+Public Class 物件一覧表
+
+    Private Sub 物件一覧表_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Me.Q物件一覧表TableAdapter.Fill(Me.__街の不動産屋さん_SQLDataSet.Q物件一覧表)
+        Me.Q物件一覧表BindingSource.Sort = "物件コード ASC"
+        件数表示()
+        キャプションLabel.Text = ""
+
+        会社情報.Show()
+        ' 会社情報 is opened only to read its full-screen setting.
+        If 会社情報.全面表示CheckBox.Checked = True Then Me.WindowState = FormWindowState.Maximized
+        会社情報.Close()
+
+        HelpProvider1.SetShowHelp(Me, True)
+        HelpProvider1.HelpNamespace = "http://help.example/manual/index.html"
+    End Sub
+
+    ''' <summary>
+    ''' The count is the text after "/" in the navigator label, so it follows the list's filter.
+    ''' </summary>
+    Private Sub 件数表示()
+        件数TextBox.Text = Mid(BindingNavigatorCountItem1.Text, InStr(BindingNavigatorCountItem1.Text, "/") + 1)
+        件数TextBox.Text = String.Format("{0:##,###,###}", CLng(件数TextBox.Text))
+    End Sub
+
+    ''' <summary>
+    ''' 開く, 物件情報 and a double click open the chosen property in 物件情報 by its code.
+    ''' </summary>
+    Private Sub 開くButton_Click(sender As Object, e As EventArgs) Handles 開くButton.Click, 物件情報Button.Click, Q物件一覧表DataGridView.DoubleClick
+        Dim コード As Integer
+        ' With no current row, コード stays 0 and the box gets "00000"; 42 becomes "00042".
+        On Error Resume Next
+        コード = Me.Q物件一覧表DataGridView.CurrentRow.Cells(0).Value.ToString
+
+        物件情報.Show()
+        物件情報.物件コードComboBox.Text = コード.ToString("D5")
+        物件情報.検索Button2.PerformClick()
+    End Sub
+
+    Private Sub 設備クリアButton_Click(sender As Object, e As EventArgs) Handles 設備クリアButton.Click
+        For Each 設備 As CheckBox In New CheckBox() {EquipmentCheckBox1, EquipmentCheckBox2, EquipmentCheckBox3, EquipmentCheckBox4, EquipmentCheckBox5, EquipmentCheckBox6, EquipmentCheckBox7, EquipmentCheckBox8, EquipmentCheckBox9, EquipmentCheckBox10,
+                                                      EquipmentCheckBox11, EquipmentCheckBox12, EquipmentCheckBox13, EquipmentCheckBox14, EquipmentCheckBox15, EquipmentCheckBox16, EquipmentCheckBox17, EquipmentCheckBox18, EquipmentCheckBox19, EquipmentCheckBox20,
+                                                      EquipmentCheckBox21, EquipmentCheckBox22, 設備２３チェックCheckBox, 設備２４チェックCheckBox, 設備２５チェックCheckBox, 設備２６チェックCheckBox, 設備２７チェックCheckBox, 設備２８チェックCheckBox, 設備２９チェックCheckBox, 設備３０チェックCheckBox}
+            設備.Checked = False
+        Next
+        Me.Q物件一覧表BindingSource.RemoveFilter()
+        件数表示()
+    End Sub
+
+    Private Sub 金額クリアButton_Click(sender As Object, e As EventArgs) Handles 金額クリアButton.Click
+        Me.Q物件一覧表BindingSource.RemoveFilter()
+        件数表示()
+    End Sub
+
+    Private Sub メニューButton_Click(sender As Object, e As EventArgs) Handles メニューButton.Click
+        If MsgBox("　　処理を中止します。よろしいですか？", vbYesNo + vbDefaultButton2) = vbNo Then Exit Sub
+        Me.Cursor = Cursors.WaitCursor
+        ' Closes every open form except index 0, the menu, counting down because each Close
+        ' removes a form from OpenForms.
+        For I As Integer = Application.OpenForms.Count - 1 To 1 Step -1
+            Application.OpenForms(I).Close()
+        Next I
+        Me.Cursor = Cursors.Default
+    End Sub
+
+    Private Sub 戻るButton_Click(sender As Object, e As EventArgs) Handles 戻るButton.Click
+        Me.Close()
+    End Sub
+
+    Private Sub 印刷Button_Click(sender As Object, e As EventArgs) Handles 印刷Button.Click
+        ' The report database must sit beside the executable.
+        Dim FileName As String = My.Application.Info.DirectoryPath & "\「街の不動産屋さん」印刷プロジェクト.accdb"
+        Me.Cursor = Cursors.WaitCursor
+        Dim appAccess As Object = CreateObject("Access.Application")
+        appAccess.opencurrentdatabase(FileName)
+        appAccess.visible = True
+        appAccess.DoCmd.OpenReport("R物件一覧表", Microsoft.Office.Interop.Access.AcView.acViewPreview)
+        appAccess = Nothing
+        Me.Cursor = Cursors.Default
+    End Sub
+End Class

@@ -1,0 +1,286 @@
+' Landlords: 貸主情報 and its list 貸主一覧表, opened and driven as the program does (the list is made
+' with New as 物件情報 makes it; its 開く and double click open the default 貸主情報).
+Imports System.IO
+Imports System.Reflection
+
+Public Class LandlordTests
+
+    ' Two banks share the branch code 002, so a branch shown under the wrong bank shows.
+    Private Sub Banks()
+        Sql("DELETE FROM SITEN WHERE shGinCode IN ('0705', '0709')")
+        Sql("DELETE FROM GINKOU WHERE shGinCode IN ('0705', '0709')")
+        Sql("INSERT INTO GINKOU (shGinCode, sGinName1, sGinName2) VALUES ('0705', 'ミナミ', '南銀行'), ('0709', 'キタ', '北銀行')")
+        Sql("INSERT INTO SITEN (shGinCode, shStnCode, sStnName1, sStnName2) VALUES ('0705', '001', 'ホンテン', '南本店'), ('0705', '002', 'エキマエ', '南駅前'), ('0709', '002', 'ミナト', '北港')")
+    End Sub
+
+    Private Sub Landlord(code As String, name As String, Optional mail As String = Nothing, Optional bank As String = Nothing, Optional branch As String = Nothing)
+        Sql("DELETE FROM T貸主 WHERE 貸主コード = @p0", code)
+        Sql("INSERT INTO T貸主 (貸主コード, 貸主名, 貸主Ｍａｉｌ, 貸主銀行コード, 貸主銀行支店コード) VALUES (@p0, @p1, @p2, @p3, @p4)", code, name, mail, bank, branch)
+    End Sub
+
+    Private Function LandlordName(code As String) As Object
+        Dim rows = Sql("SELECT 貸主名 FROM T貸主 WHERE 貸主コード = @p0", code)
+        Return If(rows.Rows.Count = 0, Nothing, rows.Rows(0)(0))
+    End Function
+
+    ''' <summary>Opens the list as 物件情報 does and opens the landlord of the code with its 開く.</summary>
+    Private Function OpenLandlord(code As String) As 貸主情報
+        Dim list As New 貸主一覧表()
+        list.Show()
+        Pump()
+        ChooseRow(list, code)
+        Find(Of Button)(list, "開くButton").PerformClick()
+        Pump()
+        Dim form = OpenForm(Of 貸主情報)()
+        Assert.NotNull(form)
+        Return form
+    End Function
+
+    Private Sub ChooseRow(list As 貸主一覧表, code As String)
+        Dim grid = Find(Of DataGridView)(list, "T貸主DataGridView")
+        Dim row = grid.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(0).Value) = code)
+        grid.CurrentCell = row.Cells(0)
+    End Sub
+
+    Private Sub Search(form As 貸主情報, code As String)
+        Find(Of ComboBox)(form, "貸主コードComboBox").Text = code
+        Find(Of Button)(form, "検索Button2").PerformClick()
+        Pump()
+    End Sub
+
+    Private Function MenuItem(form As 貸主情報, name As String) As ToolStripMenuItem
+        Dim data = CType(Find(Of BindingNavigator)(form, "T貸主BindingNavigator").Items("データDToolStripMenuItem"), ToolStripMenuItem)
+        Return CType(data.DropDownItems(name), ToolStripMenuItem)
+    End Function
+
+    ''' <summary>Runs an action and returns the lines the host stand-ins logged meanwhile.</summary>
+    Private Function Logged(action As Action) As List(Of String)
+        Dim before = If(File.Exists(HostLog), File.ReadAllLines(HostLog).Length, 0)
+        action()
+        Pump()
+        Return If(File.Exists(HostLog), File.ReadAllLines(HostLog).Skip(before).ToList(), New List(Of String))
+    End Function
+
+    ''' <summary>Raises a control's event as Windows Forms does, through its protected On… method.</summary>
+    Private Sub Raise(control As Object, method As String, args As EventArgs)
+        Dim m = control.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {args.GetType()}, Nothing)
+        m.Invoke(control, {args})
+    End Sub
+
+    <Fact>
+    Public Sub Job1_a_landlord_found_by_code_shows_his_record_properties_and_bank()
+        EnsureDatabase()
+        Banks()
+        Landlord("00711", "山田太郎", "yamada@example.jp", "0705", "002")
+        Landlord("00712", "川村花子")
+        Sql("DELETE FROM T物件情報 WHERE 物件コード = '00711'")
+        Sql("INSERT INTO T物件情報 (物件コード, 物件名称, 指定場所, 貸主コード) VALUES ('00711', 'メゾン山田', '101号室', '00711')")
+        OnUiThread(Sub()
+                       Dim form = OpenLandlord("00712")
+                       Search(form, "00711")
+                       Assert.Equal("山田太郎", Find(Of TextBox)(form, "貸主名TextBox").Text)
+                       Dim properties = Find(Of DataGridView)(form, "貸主抽出DataGridView")
+                       Assert.Equal({"00711"}, properties.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(0).Value)).ToArray())
+                       Assert.Equal("南銀行", Find(Of TextBox)(form, "銀行名TextBox").Text)
+                       Assert.Equal("南駅前", Find(Of TextBox)(form, "支店名TextBox").Text)
+                       Dim branches = Find(Of DataGridView)(form, "支店抽出DataGridView")
+                       Assert.Equal(2, branches.Rows.Count)
+                   End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Job2_change_and_save_delete_after_confirmation_and_back()
+        EnsureDatabase()
+        Landlord("00721", "佐藤一郎")
+        Landlord("00722", "佐藤二郎")
+        OnUiThread(Sub()
+                       Dim form = OpenLandlord("00721")
+                       Find(Of TabControl)(form, "タブインデックス").SelectedIndex = 0
+                       Dim name = Find(Of TextBox)(form, "貸主名TextBox")
+                       name.Select()
+                       name.Text = "佐藤一郎（変更）"
+                       Using dialogs As New Dialogs(DialogResult.OK)
+                           MenuItem(form, "SaveMenuItem").PerformClick()
+                       End Using
+                       Assert.Equal("佐藤一郎（変更）", LandlordName("00721"))
+
+                       Search(form, "00722")
+                       Using dialogs As New Dialogs(DialogResult.No)
+                           MenuItem(form, "DeleteMenuItem").PerformClick()
+                           Assert.Contains(dialogs.Shown, Function(t) t.Contains("00722") AndAlso t.Contains("削除しますか"))
+                       End Using
+                       Assert.Equal("佐藤二郎", LandlordName("00722"))
+                       Using dialogs As New Dialogs(DialogResult.Yes, DialogResult.OK)
+                           MenuItem(form, "DeleteMenuItem").PerformClick()
+                       End Using
+                       Assert.Null(LandlordName("00722"))
+                       Assert.Equal("佐藤一郎（変更）", LandlordName("00721"))
+
+                       MenuItem(form, "BackMenuItem").PerformClick()
+                       Pump()
+                       Assert.True(form.IsDisposed OrElse Not form.Visible)
+                   End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Job3_the_list_sorts_by_code_opens_prints_mails_and_returns_to_the_menu()
+        EnsureDatabase()
+        Landlord("00733", "鈴木三郎", "suzuki@example.jp")
+        Landlord("00731", "鈴木一郎")
+        Landlord("00732", "鈴木二郎")
+        OnUiThread(Sub()
+                       Dim menu As New 臨時メニュー()
+                       menu.Show()
+                       Dim list As New 貸主一覧表()
+                       list.Show()
+                       Pump()
+                       Dim grid = Find(Of DataGridView)(list, "T貸主DataGridView")
+                       Dim codes = grid.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(0).Value)).ToList()
+                       Assert.Equal(codes.OrderBy(Function(c) c, StringComparer.Ordinal), codes)
+                       Assert.Contains("00731", codes)
+
+                       ChooseRow(list, "00732")
+                       Find(Of Button)(list, "開くButton").PerformClick()
+                       Pump()
+                       Assert.Equal("鈴木二郎", Find(Of TextBox)(OpenForm(Of 貸主情報)(), "貸主名TextBox").Text)
+
+                       ChooseRow(list, "00731")
+                       Raise(grid, "OnDoubleClick", EventArgs.Empty)
+                       Pump()
+                       Assert.Equal("鈴木一郎", Find(Of TextBox)(OpenForm(Of 貸主情報)(), "貸主名TextBox").Text)
+
+                       Dim printed = Logged(Sub() Find(Of Button)(list, "印刷Button").PerformClick())
+                       Assert.Contains(printed, Function(l) l.EndsWith("Access" & vbTab & "OpenReport" & vbTab & "R貸主一覧表" & vbTab & "acViewPreview"))
+
+                       ChooseRow(list, "00733")
+                       Dim send = grid.Columns.OfType(Of DataGridViewButtonColumn)().Single()
+                       Dim mailed = Logged(Sub() Raise(grid, "OnCellContentClick", New DataGridViewCellEventArgs(send.Index, grid.CurrentRow.Index)))
+                       Assert.Contains(mailed, Function(l) l.Contains("Outlook" & vbTab & "Display" & vbTab & "suzuki@example.jp" & vbTab) AndAlso l.Contains("鈴木三郎"))
+
+                       Using dialogs As New Dialogs(DialogResult.Yes)
+                           Find(Of Button)(list, "メニューButton").PerformClick()
+                       End Using
+                       Pump()
+                       Assert.Equal({CType(menu, Form)}, Application.OpenForms.Cast(Of Form)().ToArray())
+                   End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Job4_mail_payment_print_and_links()
+        EnsureDatabase()
+        Landlord("00741", "高橋四郎", "takahashi@example.jp")
+        OnUiThread(Sub()
+                       Dim form = OpenLandlord("00741")
+                       Dim mailed = Logged(Sub() Find(Of Button)(form, "送信Button").PerformClick())
+                       Assert.Contains(mailed, Function(l) l.Contains("Outlook" & vbTab & "Display" & vbTab & "takahashi@example.jp" & vbTab) AndAlso l.Contains("高橋四郎"))
+
+                       Dim printed = Logged(Sub() Find(Of Button)(form, "支払明細印刷Button").PerformClick())
+                       Assert.Contains(printed, Function(l) l.EndsWith("Access" & vbTab & "OpenForm" & vbTab & "F支払"))
+
+                       ' Under Debian's Mono, Process.Start of a web address fails before the shell is
+                       ' reached; either way the link must have asked Process.Start for it.
+                       For Each name In {"郵便番号LinkLabel", "市外局番LinkLabel", "銀行一覧LinkLabel"}
+                           Dim link = Find(Of LinkLabel)(form, name)
+                           Dim failure As Exception = Nothing
+                           Dim opened = Logged(Sub()
+                                                   Try
+                                                       Raise(link, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(link.Links(0)))
+                                                   Catch ex As TargetInvocationException
+                                                       failure = ex.InnerException
+                                                   End Try
+                                               End Sub)
+                           If failure Is Nothing Then
+                               Assert.Contains(opened, Function(l) l.Contains("http"))
+                           Else
+                               Assert.IsType(Of ComponentModel.Win32Exception)(failure)
+                               Assert.Contains("Process.Start", failure.StackTrace)
+                           End If
+                       Next
+                   End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Job5_today_and_its_weekday_show()
+        EnsureDatabase()
+        Landlord("00751", "伊藤五郎")
+        OnUiThread(Sub()
+                       Dim form = OpenLandlord("00751")
+                       Pump(500)
+                       Assert.Equal(Format(Today, "yyyy/MM/dd"), Find(Of TextBox)(form, "本日日付TextBox").Text)
+                       Assert.Equal(Today.ToString("dddd", Globalization.CultureInfo.GetCultureInfo("ja-JP")), Find(Of TextBox)(form, "本日曜日TextBox").Text)
+                   End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' A code typed over the shown landlord's code is a search, not a change of his code: saving
+    ''' afterwards keeps both landlords as they were. An unknown code is reported and the shown
+    ''' landlord stays.
+    ''' </summary>
+    <Fact>
+    Public Sub Searching_leaves_the_shown_landlord_as_he_was()
+        EnsureDatabase()
+        Landlord("00761", "渡辺六郎")
+        Landlord("00762", "渡辺七郎")
+        OnUiThread(Sub()
+                       Dim form = OpenLandlord("00761")
+                       Dim code = Find(Of ComboBox)(form, "貸主コードComboBox")
+                       code.Select()
+                       code.Text = "00762"
+                       form.Validate()
+                       Find(Of Button)(form, "検索Button2").PerformClick()
+                       Pump()
+                       Assert.Equal("渡辺七郎", Find(Of TextBox)(form, "貸主名TextBox").Text)
+                       Using dialogs As New Dialogs(DialogResult.OK)
+                           MenuItem(form, "SaveMenuItem").PerformClick()
+                       End Using
+                       Assert.Equal("渡辺六郎", LandlordName("00761"))
+                       Assert.Equal("渡辺七郎", LandlordName("00762"))
+
+                       Using dialogs As New Dialogs(DialogResult.OK)
+                           Search(form, "00769")
+                           Assert.Contains(dialogs.Shown, Function(t) t.Contains("00769") AndAlso t.Contains("登録されていません"))
+                       End Using
+                       Assert.Equal("渡辺七郎", Find(Of TextBox)(form, "貸主名TextBox").Text)
+                   End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' Branch codes repeat from bank to bank: the branch shown is the one of the landlord's own
+    ''' bank, also when the next landlord keeps the branch code and changes the bank.
+    ''' </summary>
+    <Fact>
+    Public Sub The_branch_shown_belongs_to_the_landlords_bank()
+        EnsureDatabase()
+        Banks()
+        Landlord("00771", "小林八郎", Nothing, "0705", "002")
+        Landlord("00772", "小林九郎", Nothing, "0709", "002")
+        OnUiThread(Sub()
+                       Dim form = OpenLandlord("00771")
+                       Assert.Equal("南駅前", Find(Of TextBox)(form, "支店名TextBox").Text)
+                       Search(form, "00772")
+                       Assert.Equal("北銀行", Find(Of TextBox)(form, "銀行名TextBox").Text)
+                       Assert.Equal("北港", Find(Of TextBox)(form, "支店名TextBox").Text)
+                       Assert.Equal(1, Find(Of DataGridView)(form, "支店抽出DataGridView").Rows.Count)
+                       Search(form, "00771")
+                       Assert.Equal("南駅前", Find(Of TextBox)(form, "支店名TextBox").Text)
+                   End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' In the list, a click on a landlord's text only chooses him; only 送信 drafts a mail.
+    ''' </summary>
+    <Fact>
+    Public Sub Choosing_a_landlord_in_the_list_drafts_no_mail()
+        EnsureDatabase()
+        Landlord("00781", "加藤十郎", "kato@example.jp")
+        OnUiThread(Sub()
+                       Dim list As New 貸主一覧表()
+                       list.Show()
+                       Pump()
+                       ChooseRow(list, "00781")
+                       Dim grid = Find(Of DataGridView)(list, "T貸主DataGridView")
+                       Dim mailed = Logged(Sub() Raise(grid, "OnCellContentClick", New DataGridViewCellEventArgs(1, grid.CurrentRow.Index)))
+                       Assert.DoesNotContain(mailed, Function(l) l.Contains("Outlook"))
+                   End Sub)
+    End Sub
+End Class

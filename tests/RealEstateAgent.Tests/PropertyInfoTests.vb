@@ -1,0 +1,333 @@
+' The property screen 物件情報, opened as the program opens it (臨時メニュー → 物件情報Button), driven
+' through its controls; results are read back from the test database.
+Imports System.IO
+Imports System.Reflection
+
+Public Class PropertyInfoTests
+
+    Private Shared Sub AddProperty(code As String, name As String, Optional rent As Integer = 50000)
+        Sql("DELETE FROM T物件情報 WHERE 物件コード = @p0", code)
+        Sql("INSERT INTO T物件情報 (物件コード, 物件名称, 貸主コード, 借主コード, 入居者コード, 保証人コード, 担当者コード, 入居有無, 賃料) VALUES (@p0, @p1, '00001', '00001', '00001', '00001', '0001', N'無', @p2)", code, name, rent)
+    End Sub
+
+    Private Shared Function OpenPropertyForm() As Form
+        Dim menu As New 臨時メニュー()
+        menu.Show()
+        Pump()
+        Find(Of Button)(menu, "物件情報Button").PerformClick()
+        Pump()
+        Dim form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.GetType().Name = "物件情報")
+        Assert.NotNull(form)
+        Return form
+    End Function
+
+    Private Shared Sub Search(form As Form, code As String)
+        P(form, "物件コードComboBox2").Text = code
+        P(form, "検索Button").PerformClick()
+        Pump()
+    End Sub
+
+    ''' <summary>A part of a form (control, component or menu item) by its field name.</summary>
+    Private Shared Function P(form As Object, name As String) As Object
+        Return form.GetType().GetProperty(name, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).GetValue(form)
+    End Function
+
+    Private Shared Function IsOpen(name As String) As Boolean
+        Return Application.OpenForms.Cast(Of Form)().Any(Function(f) f.GetType().Name = name)
+    End Function
+
+    Private Shared Function Name(code As String) As Object
+        Dim rows = Sql("SELECT 物件名称 FROM T物件情報 WHERE 物件コード = @p0", code)
+        Return If(rows.Rows.Count = 0, Nothing, rows.Rows(0)(0))
+    End Function
+
+    ''' <summary>Raises a protected event method (On…) of a control, as a user's click would.</summary>
+    Private Shared Sub Raise(control As Object, method As String, args As EventArgs)
+        control.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {args.GetType()}, Nothing).Invoke(control, {args})
+        Pump(50)
+    End Sub
+
+    Private Shared Function HostLogText() As String
+        Return If(File.Exists(HostLog), File.ReadAllText(HostLog), "")
+    End Function
+
+    <Fact>
+    Public Sub Finds_a_property_by_code_with_either_search_button()
+        AddProperty("90001", "検索物件一")
+        AddProperty("90002", "検索物件二")
+        OnUiThread(Sub()
+                       Dim form As Object = OpenPropertyForm()
+                       Search(form, "90002")
+                       Assert.Equal("90002", P(form, "物件コードComboBox").Text)
+                       Assert.Equal("検索物件二", P(form, "物件名称TextBox").Text)
+                       P(form, "物件コードComboBox").Text = "90001"
+                       P(form, "検索Button2").PerformClick()
+                       Pump()
+                       Assert.Equal("検索物件一", P(form, "物件名称TextBox").Text)
+                   End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Moves_first_next_previous_and_last()
+        AddProperty("90011", "移動物件")
+        Dim codes = Sql("SELECT 物件コード FROM T物件情報").Rows.Cast(Of DataRow)().Select(Function(r) r(0).ToString()).ToList()
+        OnUiThread(Sub()
+                       Dim form As Object = OpenPropertyForm()
+                       Dim answers As New Dialogs()
+                       P(form, "最後へButton").PerformClick()
+                       Assert.Equal(codes.Last(), P(form, "物件コードComboBox").Text)
+                       P(form, "最初へButton").PerformClick()
+                       Assert.Equal(codes(0), P(form, "物件コードComboBox").Text)
+                       P(form, "次へButton").PerformClick()
+                       Assert.Equal(codes(1), P(form, "物件コードComboBox").Text)
+                       P(form, "前へButton").PerformClick()
+                       Assert.Equal(codes(0), P(form, "物件コードComboBox").Text)
+                       P(form, "MoveLastMenuItem").PerformClick()
+                       Assert.Equal(codes.Last(), P(form, "物件コードComboBox").Text)
+                       answers.Dispose()
+                   End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Registers_a_new_property_under_the_next_code()
+        AddProperty("90021", "既存物件")
+        Dim expected = (Sql("SELECT 物件コード FROM T物件情報").Rows.Cast(Of DataRow)().Max(Function(r) CInt(r(0))) + 1).ToString("D5")
+        OnUiThread(Sub()
+                       Dim form As Object = OpenPropertyForm()
+                       Using New Dialogs(DialogResult.Yes)
+                           P(form, "新規登録Button").PerformClick()
+                       End Using
+                       Assert.Equal(expected, P(form, "物件コードComboBox").Text)
+                       P(form, "物件名称TextBox").Text = "新規物件"
+                       P(form, "貸主コードComboBox").Text = "00001"
+                       P(form, "入居有無ComboBox").Text = "無"
+                       Using New Dialogs(DialogResult.Yes, DialogResult.OK)
+                           P(form, "変更Button").PerformClick()
+                       End Using
+                   End Sub)
+        Assert.Equal("新規物件", Name(expected))
+    End Sub
+
+    <Fact>
+    Public Sub Changes_and_saves_a_property_from_the_button_and_the_menu()
+        AddProperty("90031", "変更前")
+        OnUiThread(Sub()
+                       Dim form As Object = OpenPropertyForm()
+                       Search(form, "90031")
+                       P(form, "物件名称TextBox").Text = "変更後"
+                       Using New Dialogs(DialogResult.Yes, DialogResult.OK)
+                           P(form, "変更Button").PerformClick()
+                       End Using
+                       Assert.Equal("変更後", Name("90031"))
+                       P(form, "物件名称TextBox").Text = "メニューで変更"
+                       Using New Dialogs(DialogResult.Yes, DialogResult.OK)
+                           P(form, "SaveMenuItem").PerformClick()
+                       End Using
+                   End Sub)
+        Assert.Equal("メニューで変更", Name("90031"))
+    End Sub
+
+    <Fact>
+    Public Sub Deletes_a_property_only_after_yes()
+        AddProperty("90041", "削除物件")
+        OnUiThread(Sub()
+                       Dim form As Object = OpenPropertyForm()
+                       Search(form, "90041")
+                       Using New Dialogs(DialogResult.No)
+                           P(form, "削除Button").PerformClick()
+                       End Using
+                       Assert.Equal("削除物件", Name("90041"))
+                       Using New Dialogs(DialogResult.Yes, DialogResult.OK)
+                           P(form, "削除Button").PerformClick()
+                       End Using
+                   End Sub)
+        Assert.Null(Name("90041"))
+    End Sub
+
+    <Fact>
+    Public Sub Field_rules_amounts_dates_lists_equipment_and_pictures()
+        AddProperty("90051", "項目物件")
+        Sql("DELETE FROM T都道府県 WHERE 都道府県コード = '98'")
+        Sql("INSERT INTO T都道府県 (都道府県コード, 都道府県名) VALUES ('98', N'試験県')")
+        Sql("DELETE FROM T市区町村 WHERE 市区町村コード = '980001'")
+        Sql("INSERT INTO T市区町村 (市区町村コード, 市区町村名, 都道府県コード) VALUES ('980001', N'試験市', '98')")
+        Sql("DELETE FROM T鉄道 WHERE 鉄道コード = '9801'")
+        Sql("INSERT INTO T鉄道 (鉄道コード, 鉄道名) VALUES ('9801', N'試験線')")
+        Sql("DELETE FROM T駅名 WHERE 駅コード = '980101'")
+        Sql("INSERT INTO T駅名 (駅コード, 駅名, 鉄道コード) VALUES ('980101', N'試験駅', '9801')")
+        Dim picture = Path.Combine(Path.GetTempPath(), "property-test.png")
+        Using bmp As New Drawing.Bitmap(4, 4)
+            bmp.Save(picture, Drawing.Imaging.ImageFormat.Png)
+        End Using
+        OnUiThread(Sub()
+                       Dim form As Object = OpenPropertyForm()
+                       Search(form, "90051")
+                       ' Amounts: rent times months.
+                       P(form, "礼金の有無CheckBox").Checked = True
+                       P(form, "敷金の有無CheckBox").Checked = True
+                       P(form, "賃料TextBox").Text = "85000"
+                       P(form, "礼金の月数ComboBox").Text = "2"
+                       P(form, "敷金の月数ComboBox").Text = "1"
+                       Assert.Equal("170000", P(form, "礼金の金額TextBox").Text)
+                       Assert.Equal("85000", P(form, "敷金の金額TextBox").Text)
+                       ' Dates picked on a calendar go into their box.
+                       Dim day As New Date(2024, 4, 1)
+                       P(form, "MonthCalendar4").SetDate(day)
+                       Raise(P(form, "MonthCalendar4"), "OnDateSelected", New DateRangeEventArgs(day, day))
+                       Assert.Equal(day, CDate(P(form, "入居年月日TextBox").Text))
+                       Raise(P(form, "MonthCalendar1"), "OnDateSelected", New DateRangeEventArgs(day, day))
+                       Assert.Equal(day, CDate(P(form, "入居可能年月日TextBox").Text))
+                       ' Prefecture → city, railway → station.
+                       P(form, "都道府県コードComboBox").Text = "98"
+                       Pump()
+                       Assert.Contains("980001", CType(P(form, "Q市区町村抽出BindingSource"), BindingSource).Cast(Of DataRowView)().Select(Function(r) r("市区町村コード").ToString()))
+                       P(form, "鉄道コードComboBox").Text = "9801"
+                       Pump()
+                       Assert.Contains("試験駅", CType(P(form, "Q駅名抽出BindingSource"), BindingSource).Cast(Of DataRowView)().Select(Function(r) r("駅名").ToString()))
+                       ' The equipment clear.
+                       P(form, "Equipment1CheckBox").Checked = True
+                       P(form, "Equipment30CheckBox").Checked = True
+                       Using New Dialogs(DialogResult.Yes, DialogResult.OK)
+                           P(form, "設備クリアButton").PerformClick()
+                       End Using
+                       Assert.False(P(form, "Equipment1CheckBox").Checked)
+                       Assert.False(P(form, "Equipment30CheckBox").Checked)
+                       ' Pictures.
+                       P(form, "画像パス１TextBox").Text = picture
+                       Assert.Equal(picture, P(form, "画像パス１PictureBox").ImageLocation)
+                   End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Opens_the_related_screens_on_the_current_property()
+        AddProperty("90061", "関連物件")
+        OnUiThread(Sub()
+                       Dim form As Object = OpenPropertyForm()
+                       Search(form, "90061")
+                       P(form, "貸主Button").PerformClick()
+                       Assert.True(IsOpen("貸主情報"))
+                       P(form, "借主Button").PerformClick()
+                       Assert.True(IsOpen("借主情報"))
+                       P(form, "入居者Button").PerformClick()
+                       Assert.True(IsOpen("入居者情報"))
+                       P(form, "保証人Button").PerformClick()
+                       Assert.True(IsOpen("保証人情報"))
+                       P(form, "担当者Button").PerformClick()
+                       Assert.True(IsOpen("担当者情報"))
+                       Raise(P(form, "市区町村情報LinkLabel"), "OnLinkClicked", New LinkLabelLinkClickedEventArgs(P(form, "市区町村情報LinkLabel").Links(0)))
+                       Assert.True(IsOpen("市区町村情報"))
+                       P(form, "コンボ登録Button").PerformClick()
+                       Assert.True(IsOpen("コンボボックス"))
+                       Using d As New Dialogs()
+                           For Each button In {P(form, "物件台帳Button"), P(form, "入金管理Button"), P(form, "支払管理Button"), P(form, "修理管理Button"), P(form, "損保管理Button")}
+                               button.PerformClick()
+                           Next
+                           Assert.Equal(5, d.Shown.Count)
+                       End Using
+                       Using New Dialogs(DialogResult.Yes, DialogResult.OK)
+                           P(form, "台帳に追加Button").PerformClick()
+                       End Using
+                       P(form, "一覧表Button").PerformClick()
+                       Pump()
+                       Assert.True(IsOpen("物件一覧表"))
+                   End Sub)
+        Assert.Equal("関連物件", Sql("SELECT 物件名称 FROM T物件台帳 WHERE 物件コード = '90061'").Rows(0)(0))
+    End Sub
+
+    <Fact>
+    Public Sub Prints_the_property_report_and_the_histories()
+        AddProperty("90071", "印刷物件")
+        OnUiThread(Sub()
+                       Dim form As Object = OpenPropertyForm()
+                       Search(form, "90071")
+                       P(form, "印刷Button").PerformClick()
+                       Pump()
+                       Assert.True(IsOpen("印刷"))
+                       For Each button In {P(form, "入金履歴印刷Button"), P(form, "支払履歴印刷Button"), P(form, "修理履歴印刷Button"), P(form, "損害保険履歴印刷Button"), P(form, "更新履歴印刷Button"), P(form, "物件台帳印刷Button")}
+                           P(form, "タブインデックス").SelectedTab = CType(button.Parent, TabPage)
+                           Pump(50)
+                           button.PerformClick()
+                       Next
+                   End Sub)
+        Dim log = HostLogText()
+        For Each report In {"R入金履歴", "R支払履歴", "R修理履歴", "R損害保険履歴", "R更新履歴", "R物件台帳"}
+            Assert.Contains(report, log)
+        Next
+        Assert.Equal("90071", Sql("SELECT コード抽出 FROM T抽出").Rows(0)(0))
+    End Sub
+
+    <Fact>
+    Public Sub Links_reach_the_shell_and_the_timer_shows_today()
+        AddProperty("90081", "リンク物件")
+        OnUiThread(Sub()
+                       Dim form As Object = OpenPropertyForm()
+                       Search(form, "90081")
+                       Raise(P(form, "郵便番号LinkLabel1"), "OnLinkClicked", New LinkLabelLinkClickedEventArgs(P(form, "郵便番号LinkLabel1").Links(0)))
+                       Raise(P(form, "鉄道一覧LinkLabel"), "OnLinkClicked", New LinkLabelLinkClickedEventArgs(P(form, "鉄道一覧LinkLabel").Links(0)))
+                       Raise(P(form, "住所検索LinkLabel"), "OnClick", EventArgs.Empty)
+                       P(form, "本日日付TextBox").Text = ""
+                       Pump(1500)
+                       Assert.Equal(Format(Today, "yyyy/MM/dd"), P(form, "本日日付TextBox").Text)
+                   End Sub)
+        Pump(1000)
+        Dim log = HostLogText()
+        Assert.Contains("japanpost", log)
+        Assert.Contains("maps/search", log)
+    End Sub
+
+    ' Faults in the rules the jobs rest on.
+
+    <Fact>
+    Public Sub Searching_by_a_typed_code_leaves_the_shown_record_as_it_was()
+        AddProperty("90091", "元の物件")
+        AddProperty("90092", "探す物件")
+        OnUiThread(Sub()
+                       Dim form As Object = OpenPropertyForm()
+                       Search(form, "90091")
+                       P(form, "物件コードComboBox").Text = "90092"
+                       P(form, "検索Button2").PerformClick()
+                       Pump()
+                       Using New Dialogs(DialogResult.Yes, DialogResult.OK)
+                           P(form, "変更Button").PerformClick()
+                       End Using
+                   End Sub)
+        Assert.Equal("元の物件", Name("90091"))
+        Assert.Equal("探す物件", Name("90092"))
+    End Sub
+
+    <Fact>
+    Public Sub A_new_property_without_its_required_fields_is_not_saved()
+        AddProperty("90101", "必須物件")
+        Dim expected = (Sql("SELECT 物件コード FROM T物件情報").Rows.Cast(Of DataRow)().Max(Function(r) CInt(r(0))) + 1).ToString("D5")
+        OnUiThread(Sub()
+                       Dim form As Object = OpenPropertyForm()
+                       Using New Dialogs(DialogResult.Yes)
+                           P(form, "新規登録Button").PerformClick()
+                       End Using
+                       Using d As New Dialogs(DialogResult.Yes, DialogResult.OK)
+                           P(form, "変更Button").PerformClick()
+                           Assert.Contains(d.Shown, Function(s) s.Contains("物件名称を入力して下さい。"))
+                       End Using
+                   End Sub)
+        Assert.Null(Name(expected))
+    End Sub
+
+    <Fact>
+    Public Sub Amounts_follow_a_later_change_of_rent_and_an_empty_month_leaves_its_amount()
+        AddProperty("90111", "金額物件")
+        OnUiThread(Sub()
+                       Dim form As Object = OpenPropertyForm()
+                       Search(form, "90111")
+                       P(form, "更新料の有無CheckBox").Checked = True
+                       P(form, "敷金の有無CheckBox").Checked = True
+                       P(form, "更新料の月数ComboBox").Text = "1"
+                       P(form, "敷金の月数ComboBox").Text = ""
+                       P(form, "敷金の金額TextBox").Text = "12345"
+                       P(form, "賃料TextBox").Text = "60000"
+                       Assert.Equal("60000", P(form, "更新料の金額TextBox").Text)
+                       P(form, "賃料TextBox").Text = "70000"
+                       Assert.Equal("70000", P(form, "更新料の金額TextBox").Text)
+                       Assert.Equal("12345", P(form, "敷金の金額TextBox").Text)
+                   End Sub)
+    End Sub
+End Class
