@@ -2,7 +2,7 @@ Partial Public Class 借主情報
     Inherits System.Windows.Forms.Form
 
     'メニューへ戻る
-    Private Sub メニューButton_Click(sender As Object, e As EventArgs)
+    Private Sub メニューButton_Click(sender As Object, e As EventArgs) Handles メニューButton.Click
         ' Asks before abandoning the work, then closes every open form except the first one,
         ' returning the user to it.
         Dim Ans2 As DialogResult

@@ -906,7 +906,6 @@ Partial Class 会社情報
         '会社ロゴPictureBox
         '
         Me.会社ロゴPictureBox.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.会社ロゴPictureBox.DataBindings.Add(New System.Windows.Forms.Binding("Image", Me.T会社情報BindingSource, "会社ロゴ", True))
         Me.会社ロゴPictureBox.Location = New System.Drawing.Point(795, 72)
         Me.会社ロゴPictureBox.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
         Me.会社ロゴPictureBox.Name = "会社ロゴPictureBox"

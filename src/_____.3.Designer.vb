@@ -2700,8 +2700,8 @@ Partial Class 担当者情報
         Me.TableAdapterManager.T役職TableAdapter = Nothing
         Me.TableAdapterManager.T手紙文TableAdapter = Nothing
         Me.TableAdapterManager.T抽出TableAdapter = Nothing
-        Me.TableAdapterManager.T担当者TableAdapter = Nothing
-        Me.TableAdapterManager.T担当者履歴TableAdapter = Nothing
+        Me.TableAdapterManager.T担当者TableAdapter = Me.T担当者TableAdapter
+        Me.TableAdapterManager.T担当者履歴TableAdapter = Me.T担当者履歴TableAdapter
         Me.TableAdapterManager.T損害保険TableAdapter = Nothing
         Me.TableAdapterManager.T支払TableAdapter = Nothing
         Me.TableAdapterManager.T構造TableAdapter = Nothing

@@ -421,6 +421,7 @@ Partial Class 貸主一覧表
         Me.BindingNavigator.AddNewItem = Nothing
         Me.BindingNavigator.BindingSource = Me.T貸主BindingSource
         Me.BindingNavigator.CountItem = Me.BindingNavigatorCountItem1
+        Me.BindingNavigator.CountItemFormat = "/{0}"
         Me.BindingNavigator.DeleteItem = Nothing
         Me.BindingNavigator.Dock = System.Windows.Forms.DockStyle.Bottom
         Me.BindingNavigator.ImageScalingSize = New System.Drawing.Size(20, 20)

@@ -280,6 +280,7 @@ Partial Class 損保更新管理
         Me.Q損害保険管理BindingNavigator.AddNewItem = Me.BindingNavigatorAddNewItem
         Me.Q損害保険管理BindingNavigator.BindingSource = Me.Q損害保険管理２BindingSource
         Me.Q損害保険管理BindingNavigator.CountItem = Me.BindingNavigatorCountItem
+        Me.Q損害保険管理BindingNavigator.CountItemFormat = "/ {0}"
         Me.Q損害保険管理BindingNavigator.DeleteItem = Me.BindingNavigatorDeleteItem
         Me.Q損害保険管理BindingNavigator.Dock = System.Windows.Forms.DockStyle.Bottom
         Me.Q損害保険管理BindingNavigator.ImageScalingSize = New System.Drawing.Size(20, 20)

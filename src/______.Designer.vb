@@ -294,6 +294,7 @@ Partial Class 担当者一覧表
         Me.BindingNavigator1.AddNewItem = Nothing
         Me.BindingNavigator1.BindingSource = Me.T担当者BindingSource
         Me.BindingNavigator1.CountItem = Me.BindingNavigatorCountItem
+        Me.BindingNavigator1.CountItemFormat = "/ {0}"
         Me.BindingNavigator1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T担当者BindingSource, "担当者コード", True))
         Me.BindingNavigator1.DeleteItem = Nothing
         Me.BindingNavigator1.Dock = System.Windows.Forms.DockStyle.Bottom

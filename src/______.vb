@@ -100,11 +100,11 @@ Public Class 担当者一覧表
         担当者情報.検索Button2.PerformClick()
     End Sub
 
-        ''' <summary>
-        ''' Runs for a content click in any column, because the column index is not checked.
-        ''' </summary>
         Private Sub T担当者DataGridView_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles T担当者DataGridView.CellContentClick
             Dim row As DataGridViewRow = T担当者DataGridView.CurrentRow
+
+            ' A click on the text of a plain column only chooses the row; the 送信 button drafts the mail.
+            If TypeOf T担当者DataGridView.Columns(e.ColumnIndex) Is DataGridViewTextBoxColumn Then Exit Sub
 
             ' From here any failing step, including Outlook creation, is skipped silently.
             On Error Resume Next

@@ -205,6 +205,7 @@ Partial Class 市区町村情報
         '
         'T市区町村DataGridView
         '
+        Me.T市区町村DataGridView.AllowUserToAddRows = False
         Me.T市区町村DataGridView.AutoGenerateColumns = False
         Me.T市区町村DataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.T市区町村DataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.市区町村コードDataGridViewTextBoxColumn, Me.市区町村名DataGridViewTextBoxColumn, Me.フリガナDataGridViewTextBoxColumn, Me.都道府県コードDataGridViewComboBoxColumn})

@@ -191,6 +191,7 @@ Partial Class 役職情報
         '
         'T役職DataGridView
         '
+        Me.T役職DataGridView.AllowUserToAddRows = False
         Me.T役職DataGridView.AutoGenerateColumns = False
         Me.T役職DataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.T役職DataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.役職コードDataGridViewTextBoxColumn, Me.役職名DataGridViewTextBoxColumn})

@@ -16,11 +16,10 @@ Public Class 物件一覧表
     End Sub
 
     ''' <summary>
-    ''' The count is the text after "/" in the navigator label, so it follows the list's filter.
+    ''' The count of the rows the list shows, so it follows the list's filter.
     ''' </summary>
     Private Sub 件数表示()
-        件数TextBox.Text = Mid(BindingNavigatorCountItem1.Text, InStr(BindingNavigatorCountItem1.Text, "/") + 1)
-        件数TextBox.Text = String.Format("{0:##,###,###}", CLng(件数TextBox.Text))
+        件数TextBox.Text = String.Format("{0:##,###,###}", Me.Q物件一覧表BindingSource.Count)
     End Sub
 
     ''' <summary>

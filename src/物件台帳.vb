@@ -297,8 +297,7 @@ Partial Public Class 物件台帳
     Private Sub 物件台帳_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' The grid and the navigator show T物件台帳 through T物件台帳BindingSource.
         Me.T物件台帳TableAdapter.Fill(Me.__街の不動産屋さん_SQLDataSet.T物件台帳)
-        件数TextBox.Text = Mid(BindingNavigatorCountItem.Text, InStr(BindingNavigatorCountItem.Text, "/") + 1)
-        件数TextBox.Text = String.Format("{0:##,###,###}", CLng(件数TextBox.Text))
+        件数TextBox.Text = String.Format("{0:##,###,###}", Me.T物件台帳BindingSource.Count)
     End Sub
 
     Private Sub T物件台帳BindingNavigatorSaveItem_Click(sender As Object, e As EventArgs) Handles T物件台帳BindingNavigatorSaveItem.Click

@@ -127,7 +127,7 @@ Partial Public Class 物件情報
         Next
         Dim 新行 = CType(Me.T物件情報BindingSource.AddNew(), DataRowView)
         新行("物件コード") = (最大 + 1).ToString("D5")
-        物件コードComboBox.Text = (最大 + 1).ToString("D5")
+        Me.T物件情報BindingSource.ResetCurrentItem()
         タブインデックス.SelectedIndex = 0
         キャプションLabel.Text = "新規登録します。入力後、変更ボタンで保存して下さい。"
     End Sub
@@ -182,9 +182,12 @@ Partial Public Class 物件情報
             If 金額.Text = "" Then 金額.Text = "0"
         Next
 
-        ' EndEdit commits the control values to the current row. A code that is already in use
-        ' makes it fail, and the user stays on the record.
+        ' The values shown are written to the current row, then EndEdit commits it. A code that
+        ' is already in use makes it fail, and the user stays on the record.
         Try
+            For Each 結合 As Binding In Me.BindingContext(Me.T物件情報BindingSource).Bindings
+                結合.WriteValue()
+            Next
             Me.T物件情報BindingSource.EndEdit()
         Catch ex As Exception
             MsgBox("　　物件コード" & 物件コードComboBox.Text & "は既に用いられています。")

@@ -191,6 +191,7 @@ Partial Class 等級情報
         '
         'T等級DataGridView
         '
+        Me.T等級DataGridView.AllowUserToAddRows = False
         Me.T等級DataGridView.AutoGenerateColumns = False
         Me.T等級DataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.T等級DataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.等級コードDataGridViewTextBoxColumn, Me.等級名DataGridViewTextBoxColumn})

@@ -194,6 +194,7 @@ Partial Class 部署情報
         '
         'T部署DataGridView
         '
+        Me.T部署DataGridView.AllowUserToAddRows = False
         Me.T部署DataGridView.AutoGenerateColumns = False
         Me.T部署DataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.T部署DataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.部署コードDataGridViewTextBoxColumn, Me.部署名DataGridViewTextBoxColumn, Me.郵便番号DataGridViewTextBoxColumn, Me.部署住所DataGridViewTextBoxColumn, Me.部署電話番号DataGridViewTextBoxColumn})

@@ -695,10 +695,11 @@ Namespace __街の不動産屋さん_SQLDataSetTableAdapters
         '''</summary>
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Private Function UpdateUpdatedRows(ByVal dataSet As __街の不動産屋さん_SQLDataSet, ByVal allChangedRows As Global.System.Collections.Generic.List(Of Global.System.Data.DataRow)) As Integer
+        Private Function UpdateUpdatedRows(ByVal dataSet As __街の不動産屋さん_SQLDataSet, ByVal allChangedRows As Global.System.Collections.Generic.List(Of Global.System.Data.DataRow), ByVal allAddedRows As Global.System.Collections.Generic.List(Of Global.System.Data.DataRow)) As Integer
             Dim result As Integer = 0
             If (Not (Me._t間取りTableAdapter) Is Nothing) Then
                 Dim updatedRows() As Global.System.Data.DataRow = dataSet.T間取り.[Select](Nothing, Nothing, Global.System.Data.DataViewRowState.ModifiedCurrent)
+                updatedRows = Me.GetRealUpdatedRows(updatedRows, allAddedRows)
                 If ((Not (updatedRows) Is Nothing)  _
                             AndAlso (0 < updatedRows.Length)) Then
                     result = (result + Me._t間取りTableAdapter.Update(updatedRows))
@@ -707,6 +708,7 @@ Namespace __街の不動産屋さん_SQLDataSetTableAdapters
             End If
             If (Not (Me._t構造TableAdapter) Is Nothing) Then
                 Dim updatedRows() As Global.System.Data.DataRow = dataSet.T構造.[Select](Nothing, Nothing, Global.System.Data.DataViewRowState.ModifiedCurrent)
+                updatedRows = Me.GetRealUpdatedRows(updatedRows, allAddedRows)
                 If ((Not (updatedRows) Is Nothing)  _
                             AndAlso (0 < updatedRows.Length)) Then
                     result = (result + Me._t構造TableAdapter.Update(updatedRows))
@@ -715,6 +717,7 @@ Namespace __街の不動産屋さん_SQLDataSetTableAdapters
             End If
             If (Not (Me._t物件情報TableAdapter) Is Nothing) Then
                 Dim updatedRows() As Global.System.Data.DataRow = dataSet.T物件情報.[Select](Nothing, Nothing, Global.System.Data.DataViewRowState.ModifiedCurrent)
+                updatedRows = Me.GetRealUpdatedRows(updatedRows, allAddedRows)
                 If ((Not (updatedRows) Is Nothing)  _
                             AndAlso (0 < updatedRows.Length)) Then
                     result = (result + Me._t物件情報TableAdapter.Update(updatedRows))
@@ -723,6 +726,7 @@ Namespace __街の不動産屋さん_SQLDataSetTableAdapters
             End If
             If (Not (Me._t都道府県TableAdapter) Is Nothing) Then
                 Dim updatedRows() As Global.System.Data.DataRow = dataSet.T都道府県.[Select](Nothing, Nothing, Global.System.Data.DataViewRowState.ModifiedCurrent)
+                updatedRows = Me.GetRealUpdatedRows(updatedRows, allAddedRows)
                 If ((Not (updatedRows) Is Nothing)  _
                             AndAlso (0 < updatedRows.Length)) Then
                     result = (result + Me._t都道府県TableAdapter.Update(updatedRows))
@@ -731,6 +735,7 @@ Namespace __街の不動産屋さん_SQLDataSetTableAdapters
             End If
             If (Not (Me._gINKOUTableAdapter) Is Nothing) Then
                 Dim updatedRows() As Global.System.Data.DataRow = dataSet.GINKOU.[Select](Nothing, Nothing, Global.System.Data.DataViewRowState.ModifiedCurrent)
+                updatedRows = Me.GetRealUpdatedRows(updatedRows, allAddedRows)
                 If ((Not (updatedRows) Is Nothing)  _
                             AndAlso (0 < updatedRows.Length)) Then
                     result = (result + Me._gINKOUTableAdapter.Update(updatedRows))
@@ -739,6 +744,7 @@ Namespace __街の不動産屋さん_SQLDataSetTableAdapters
             End If
             If (Not (Me._sITENTableAdapter) Is Nothing) Then
                 Dim updatedRows() As Global.System.Data.DataRow = dataSet.SITEN.[Select](Nothing, Nothing, Global.System.Data.DataViewRowState.ModifiedCurrent)
+                updatedRows = Me.GetRealUpdatedRows(updatedRows, allAddedRows)
                 If ((Not (updatedRows) Is Nothing)  _
                             AndAlso (0 < updatedRows.Length)) Then
                     result = (result + Me._sITENTableAdapter.Update(updatedRows))
@@ -747,6 +753,7 @@ Namespace __街の不動産屋さん_SQLDataSetTableAdapters
             End If
             If (Not (Me._t市区町村TableAdapter) Is Nothing) Then
                 Dim updatedRows() As Global.System.Data.DataRow = dataSet.T市区町村.[Select](Nothing, Nothing, Global.System.Data.DataViewRowState.ModifiedCurrent)
+                updatedRows = Me.GetRealUpdatedRows(updatedRows, allAddedRows)
                 If ((Not (updatedRows) Is Nothing)  _
                             AndAlso (0 < updatedRows.Length)) Then
                     result = (result + Me._t市区町村TableAdapter.Update(updatedRows))
@@ -755,6 +762,7 @@ Namespace __街の不動産屋さん_SQLDataSetTableAdapters
             End If
             If (Not (Me._t貸主TableAdapter) Is Nothing) Then
                 Dim updatedRows() As Global.System.Data.DataRow = dataSet.T貸主.[Select](Nothing, Nothing, Global.System.Data.DataViewRowState.ModifiedCurrent)
+                updatedRows = Me.GetRealUpdatedRows(updatedRows, allAddedRows)
                 If ((Not (updatedRows) Is Nothing)  _
                             AndAlso (0 < updatedRows.Length)) Then
                     result = (result + Me._t貸主TableAdapter.Update(updatedRows))
@@ -763,6 +771,7 @@ Namespace __街の不動産屋さん_SQLDataSetTableAdapters
             End If
             If (Not (Me._t借主TableAdapter) Is Nothing) Then
                 Dim updatedRows() As Global.System.Data.DataRow = dataSet.T借主.[Select](Nothing, Nothing, Global.System.Data.DataViewRowState.ModifiedCurrent)
+                updatedRows = Me.GetRealUpdatedRows(updatedRows, allAddedRows)
                 If ((Not (updatedRows) Is Nothing)  _
                             AndAlso (0 < updatedRows.Length)) Then
                     result = (result + Me._t借主TableAdapter.Update(updatedRows))
@@ -771,6 +780,7 @@ Namespace __街の不動産屋さん_SQLDataSetTableAdapters
             End If
             If (Not (Me._t担当者TableAdapter) Is Nothing) Then
                 Dim updatedRows() As Global.System.Data.DataRow = dataSet.T担当者.[Select](Nothing, Nothing, Global.System.Data.DataViewRowState.ModifiedCurrent)
+                updatedRows = Me.GetRealUpdatedRows(updatedRows, allAddedRows)
                 If ((Not (updatedRows) Is Nothing)  _
                             AndAlso (0 < updatedRows.Length)) Then
                     result = (result + Me._t担当者TableAdapter.Update(updatedRows))
@@ -779,6 +789,7 @@ Namespace __街の不動産屋さん_SQLDataSetTableAdapters
             End If
             If (Not (Me._t入居者TableAdapter) Is Nothing) Then
                 Dim updatedRows() As Global.System.Data.DataRow = dataSet.T入居者.[Select](Nothing, Nothing, Global.System.Data.DataViewRowState.ModifiedCurrent)
+                updatedRows = Me.GetRealUpdatedRows(updatedRows, allAddedRows)
                 If ((Not (updatedRows) Is Nothing)  _
                             AndAlso (0 < updatedRows.Length)) Then
                     result = (result + Me._t入居者TableAdapter.Update(updatedRows))
@@ -787,6 +798,7 @@ Namespace __街の不動産屋さん_SQLDataSetTableAdapters
             End If
             If (Not (Me._t保証人TableAdapter) Is Nothing) Then
                 Dim updatedRows() As Global.System.Data.DataRow = dataSet.T保証人.[Select](Nothing, Nothing, Global.System.Data.DataViewRowState.ModifiedCurrent)
+                updatedRows = Me.GetRealUpdatedRows(updatedRows, allAddedRows)
                 If ((Not (updatedRows) Is Nothing)  _
                             AndAlso (0 < updatedRows.Length)) Then
                     result = (result + Me._t保証人TableAdapter.Update(updatedRows))
@@ -795,6 +807,7 @@ Namespace __街の不動産屋さん_SQLDataSetTableAdapters
             End If
             If (Not (Me._t支払TableAdapter) Is Nothing) Then
                 Dim updatedRows() As Global.System.Data.DataRow = dataSet.T支払.[Select](Nothing, Nothing, Global.System.Data.DataViewRowState.ModifiedCurrent)
+                updatedRows = Me.GetRealUpdatedRows(updatedRows, allAddedRows)
                 If ((Not (updatedRows) Is Nothing)  _
                             AndAlso (0 < updatedRows.Length)) Then
                     result = (result + Me._t支払TableAdapter.Update(updatedRows))
@@ -803,6 +816,7 @@ Namespace __街の不動産屋さん_SQLDataSetTableAdapters
             End If
             If (Not (Me._t修理TableAdapter) Is Nothing) Then
                 Dim updatedRows() As Global.System.Data.DataRow = dataSet.T修理.[Select](Nothing, Nothing, Global.System.Data.DataViewRowState.ModifiedCurrent)
+                updatedRows = Me.GetRealUpdatedRows(updatedRows, allAddedRows)
                 If ((Not (updatedRows) Is Nothing)  _
                             AndAlso (0 < updatedRows.Length)) Then
                     result = (result + Me._t修理TableAdapter.Update(updatedRows))
@@ -811,6 +825,7 @@ Namespace __街の不動産屋さん_SQLDataSetTableAdapters
             End If
             If (Not (Me._t管理TableAdapter) Is Nothing) Then
                 Dim updatedRows() As Global.System.Data.DataRow = dataSet.T管理.[Select](Nothing, Nothing, Global.System.Data.DataViewRowState.ModifiedCurrent)
+                updatedRows = Me.GetRealUpdatedRows(updatedRows, allAddedRows)
                 If ((Not (updatedRows) Is Nothing)  _
                             AndAlso (0 < updatedRows.Length)) Then
                     result = (result + Me._t管理TableAdapter.Update(updatedRows))
@@ -819,6 +834,7 @@ Namespace __街の不動産屋さん_SQLDataSetTableAdapters
             End If
             If (Not (Me._t損害保険TableAdapter) Is Nothing) Then
                 Dim updatedRows() As Global.System.Data.DataRow = dataSet.T損害保険.[Select](Nothing, Nothing, Global.System.Data.DataViewRowState.ModifiedCurrent)
+                updatedRows = Me.GetRealUpdatedRows(updatedRows, allAddedRows)
                 If ((Not (updatedRows) Is Nothing)  _
                             AndAlso (0 < updatedRows.Length)) Then
                     result = (result + Me._t損害保険TableAdapter.Update(updatedRows))
@@ -827,6 +843,7 @@ Namespace __街の不動産屋さん_SQLDataSetTableAdapters
             End If
             If (Not (Me._t予定表TableAdapter) Is Nothing) Then
                 Dim updatedRows() As Global.System.Data.DataRow = dataSet.T予定表.[Select](Nothing, Nothing, Global.System.Data.DataViewRowState.ModifiedCurrent)
+                updatedRows = Me.GetRealUpdatedRows(updatedRows, allAddedRows)
                 If ((Not (updatedRows) Is Nothing)  _
                             AndAlso (0 < updatedRows.Length)) Then
                     result = (result + Me._t予定表TableAdapter.Update(updatedRows))
@@ -835,6 +852,7 @@ Namespace __街の不動産屋さん_SQLDataSetTableAdapters
             End If
             If (Not (Me._t役職TableAdapter) Is Nothing) Then
                 Dim updatedRows() As Global.System.Data.DataRow = dataSet.T役職.[Select](Nothing, Nothing, Global.System.Data.DataViewRowState.ModifiedCurrent)
+                updatedRows = Me.GetRealUpdatedRows(updatedRows, allAddedRows)
                 If ((Not (updatedRows) Is Nothing)  _
                             AndAlso (0 < updatedRows.Length)) Then
                     result = (result + Me._t役職TableAdapter.Update(updatedRows))
@@ -843,6 +861,7 @@ Namespace __街の不動産屋さん_SQLDataSetTableAdapters
             End If
             If (Not (Me._t等級TableAdapter) Is Nothing) Then
                 Dim updatedRows() As Global.System.Data.DataRow = dataSet.T等級.[Select](Nothing, Nothing, Global.System.Data.DataViewRowState.ModifiedCurrent)
+                updatedRows = Me.GetRealUpdatedRows(updatedRows, allAddedRows)
                 If ((Not (updatedRows) Is Nothing)  _
                             AndAlso (0 < updatedRows.Length)) Then
                     result = (result + Me._t等級TableAdapter.Update(updatedRows))
@@ -851,6 +870,7 @@ Namespace __街の不動産屋さん_SQLDataSetTableAdapters
             End If
             If (Not (Me._t部署TableAdapter) Is Nothing) Then
                 Dim updatedRows() As Global.System.Data.DataRow = dataSet.T部署.[Select](Nothing, Nothing, Global.System.Data.DataViewRowState.ModifiedCurrent)
+                updatedRows = Me.GetRealUpdatedRows(updatedRows, allAddedRows)
                 If ((Not (updatedRows) Is Nothing)  _
                             AndAlso (0 < updatedRows.Length)) Then
                     result = (result + Me._t部署TableAdapter.Update(updatedRows))
@@ -859,6 +879,7 @@ Namespace __街の不動産屋さん_SQLDataSetTableAdapters
             End If
             If (Not (Me._t担当者履歴TableAdapter) Is Nothing) Then
                 Dim updatedRows() As Global.System.Data.DataRow = dataSet.T担当者履歴.[Select](Nothing, Nothing, Global.System.Data.DataViewRowState.ModifiedCurrent)
+                updatedRows = Me.GetRealUpdatedRows(updatedRows, allAddedRows)
                 If ((Not (updatedRows) Is Nothing)  _
                             AndAlso (0 < updatedRows.Length)) Then
                     result = (result + Me._t担当者履歴TableAdapter.Update(updatedRows))
@@ -867,6 +888,7 @@ Namespace __街の不動産屋さん_SQLDataSetTableAdapters
             End If
             If (Not (Me._t賃貸履歴TableAdapter) Is Nothing) Then
                 Dim updatedRows() As Global.System.Data.DataRow = dataSet.T賃貸履歴.[Select](Nothing, Nothing, Global.System.Data.DataViewRowState.ModifiedCurrent)
+                updatedRows = Me.GetRealUpdatedRows(updatedRows, allAddedRows)
                 If ((Not (updatedRows) Is Nothing)  _
                             AndAlso (0 < updatedRows.Length)) Then
                     result = (result + Me._t賃貸履歴TableAdapter.Update(updatedRows))
@@ -875,6 +897,7 @@ Namespace __街の不動産屋さん_SQLDataSetTableAdapters
             End If
             If (Not (Me._t物件台帳TableAdapter) Is Nothing) Then
                 Dim updatedRows() As Global.System.Data.DataRow = dataSet.T物件台帳.[Select](Nothing, Nothing, Global.System.Data.DataViewRowState.ModifiedCurrent)
+                updatedRows = Me.GetRealUpdatedRows(updatedRows, allAddedRows)
                 If ((Not (updatedRows) Is Nothing)  _
                             AndAlso (0 < updatedRows.Length)) Then
                     result = (result + Me._t物件台帳TableAdapter.Update(updatedRows))
@@ -883,6 +906,7 @@ Namespace __街の不動産屋さん_SQLDataSetTableAdapters
             End If
             If (Not (Me._t会社情報TableAdapter) Is Nothing) Then
                 Dim updatedRows() As Global.System.Data.DataRow = dataSet.T会社情報.[Select](Nothing, Nothing, Global.System.Data.DataViewRowState.ModifiedCurrent)
+                updatedRows = Me.GetRealUpdatedRows(updatedRows, allAddedRows)
                 If ((Not (updatedRows) Is Nothing)  _
                             AndAlso (0 < updatedRows.Length)) Then
                     result = (result + Me._t会社情報TableAdapter.Update(updatedRows))
@@ -891,6 +915,7 @@ Namespace __街の不動産屋さん_SQLDataSetTableAdapters
             End If
             If (Not (Me._t設備項目TableAdapter) Is Nothing) Then
                 Dim updatedRows() As Global.System.Data.DataRow = dataSet.T設備項目.[Select](Nothing, Nothing, Global.System.Data.DataViewRowState.ModifiedCurrent)
+                updatedRows = Me.GetRealUpdatedRows(updatedRows, allAddedRows)
                 If ((Not (updatedRows) Is Nothing)  _
                             AndAlso (0 < updatedRows.Length)) Then
                     result = (result + Me._t設備項目TableAdapter.Update(updatedRows))
@@ -899,6 +924,7 @@ Namespace __街の不動産屋さん_SQLDataSetTableAdapters
             End If
             If (Not (Me._tその他コンボTableAdapter) Is Nothing) Then
                 Dim updatedRows() As Global.System.Data.DataRow = dataSet.Tその他コンボ.[Select](Nothing, Nothing, Global.System.Data.DataViewRowState.ModifiedCurrent)
+                updatedRows = Me.GetRealUpdatedRows(updatedRows, allAddedRows)
                 If ((Not (updatedRows) Is Nothing)  _
                             AndAlso (0 < updatedRows.Length)) Then
                     result = (result + Me._tその他コンボTableAdapter.Update(updatedRows))
@@ -907,6 +933,7 @@ Namespace __街の不動産屋さん_SQLDataSetTableAdapters
             End If
             If (Not (Me._t抽出TableAdapter) Is Nothing) Then
                 Dim updatedRows() As Global.System.Data.DataRow = dataSet.T抽出.[Select](Nothing, Nothing, Global.System.Data.DataViewRowState.ModifiedCurrent)
+                updatedRows = Me.GetRealUpdatedRows(updatedRows, allAddedRows)
                 If ((Not (updatedRows) Is Nothing)  _
                             AndAlso (0 < updatedRows.Length)) Then
                     result = (result + Me._t抽出TableAdapter.Update(updatedRows))
@@ -914,6 +941,32 @@ Namespace __街の不動産屋さん_SQLDataSetTableAdapters
                 End If
             End If
             Return result
+        End Function
+        
+        '''<summary>
+        '''Remove inserted rows that become updated rows after a row is inserted.
+        '''</summary>
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Private Function GetRealUpdatedRows(ByVal updatedRows() As Global.System.Data.DataRow, ByVal allAddedRows As Global.System.Collections.Generic.List(Of Global.System.Data.DataRow)) As Global.System.Data.DataRow()
+            If ((updatedRows Is Nothing)  _
+                        OrElse (updatedRows.Length < 1)) Then
+                Return updatedRows
+            End If
+            If ((allAddedRows Is Nothing)  _
+                        OrElse (allAddedRows.Count < 1)) Then
+                Return updatedRows
+            End If
+            Dim realUpdatedRows As Global.System.Collections.Generic.List(Of Global.System.Data.DataRow) = New Global.System.Collections.Generic.List(Of Global.System.Data.DataRow)()
+            Dim i As Integer = 0
+            Do While (i < updatedRows.Length)
+                Dim row As Global.System.Data.DataRow = updatedRows(i)
+                If (allAddedRows.Contains(row) = false) Then
+                    realUpdatedRows.Add(row)
+                End If
+                i = (i + 1)
+            Loop
+            Return realUpdatedRows.ToArray
         End Function
         
         '''<summary>
@@ -1652,11 +1705,11 @@ Namespace __街の不動産屋さん_SQLDataSetTableAdapters
                     End If
                 End If
                 If (Me.UpdateOrder = UpdateOrderOption.UpdateInsertDelete) Then
-                    result = (result + Me.UpdateUpdatedRows(dataSet, allChangedRows))
+                    result = (result + Me.UpdateUpdatedRows(dataSet, allChangedRows, allAddedRows))
                     result = (result + Me.UpdateInsertedRows(dataSet, allAddedRows))
                 Else
                     result = (result + Me.UpdateInsertedRows(dataSet, allAddedRows))
-                    result = (result + Me.UpdateUpdatedRows(dataSet, allChangedRows))
+                    result = (result + Me.UpdateUpdatedRows(dataSet, allChangedRows, allAddedRows))
                 End If
                 result = (result + Me.UpdateDeletedRows(dataSet, allChangedRows))
                 workTransaction.Commit

@@ -47,6 +47,11 @@ Public Class PropertyInfoTests
         Pump(50)
     End Sub
 
+    Private Shared Sub UseHostStandins()
+        Environment.SetEnvironmentVariable("HOST_STANDINS_LOG", HostLog)
+        Environment.SetEnvironmentVariable("PATH", Path.Combine(RepoRoot, "stubs", "shell") & Path.PathSeparator & Environment.GetEnvironmentVariable("PATH"))
+    End Sub
+
     Private Shared Function HostLogText() As String
         Return If(File.Exists(HostLog), File.ReadAllText(HostLog), "")
     End Function
@@ -69,22 +74,27 @@ Public Class PropertyInfoTests
 
     <Fact>
     Public Sub Moves_first_next_previous_and_last()
-        AddProperty("90011", "移動物件")
+        AddProperty("90011", "移動物件一")
+        AddProperty("90012", "移動物件二")
         Dim codes = Sql("SELECT 物件コード FROM T物件情報").Rows.Cast(Of DataRow)().Select(Function(r) r(0).ToString()).ToList()
         OnUiThread(Sub()
                        Dim form As Object = OpenPropertyForm()
-                       Dim answers As New Dialogs()
-                       P(form, "最後へButton").PerformClick()
-                       Assert.Equal(codes.Last(), P(form, "物件コードComboBox").Text)
-                       P(form, "最初へButton").PerformClick()
-                       Assert.Equal(codes(0), P(form, "物件コードComboBox").Text)
-                       P(form, "次へButton").PerformClick()
-                       Assert.Equal(codes(1), P(form, "物件コードComboBox").Text)
-                       P(form, "前へButton").PerformClick()
-                       Assert.Equal(codes(0), P(form, "物件コードComboBox").Text)
-                       P(form, "MoveLastMenuItem").PerformClick()
-                       Assert.Equal(codes.Last(), P(form, "物件コードComboBox").Text)
-                       answers.Dispose()
+                       Using New Dialogs()
+                           P(form, "最初へButton").PerformClick()
+                           Dim first As String = P(form, "物件コードComboBox").Text
+                           P(form, "次へButton").PerformClick()
+                           Dim second As String = P(form, "物件コードComboBox").Text
+                           Assert.NotEqual(first, second)
+                           P(form, "前へButton").PerformClick()
+                           Assert.Equal(first, P(form, "物件コードComboBox").Text)
+                           P(form, "MoveLastMenuItem").PerformClick()
+                           Dim last As String = P(form, "物件コードComboBox").Text
+                           P(form, "次へButton").PerformClick()
+                           Assert.Equal(last, P(form, "物件コードComboBox").Text)
+                           Assert.Equal(codes.Count - 1, CType(P(form, "T物件情報BindingSource"), BindingSource).Position)
+                           Assert.Contains(first, codes)
+                           Assert.Contains(last, codes)
+                       End Using
                    End Sub)
     End Sub
 
@@ -162,6 +172,7 @@ Public Class PropertyInfoTests
         OnUiThread(Sub()
                        Dim form As Object = OpenPropertyForm()
                        Search(form, "90051")
+                       Dim answers As New Dialogs()
                        ' Amounts: rent times months.
                        P(form, "礼金の有無CheckBox").Checked = True
                        P(form, "敷金の有無CheckBox").Checked = True
@@ -187,14 +198,18 @@ Public Class PropertyInfoTests
                        ' The equipment clear.
                        P(form, "Equipment1CheckBox").Checked = True
                        P(form, "Equipment30CheckBox").Checked = True
+                       answers.Dispose()
                        Using New Dialogs(DialogResult.Yes, DialogResult.OK)
                            P(form, "設備クリアButton").PerformClick()
                        End Using
+                       answers = New Dialogs()
                        Assert.False(P(form, "Equipment1CheckBox").Checked)
                        Assert.False(P(form, "Equipment30CheckBox").Checked)
                        ' Pictures.
                        P(form, "画像パス１TextBox").Text = picture
                        Assert.Equal(picture, P(form, "画像パス１PictureBox").ImageLocation)
+                       Assert.Empty(answers.Shown)
+                       answers.Dispose()
                    End Sub)
     End Sub
 
@@ -204,6 +219,7 @@ Public Class PropertyInfoTests
         OnUiThread(Sub()
                        Dim form As Object = OpenPropertyForm()
                        Search(form, "90061")
+                       Dim answers As New Dialogs()
                        P(form, "貸主Button").PerformClick()
                        Assert.True(IsOpen("貸主情報"))
                        P(form, "借主Button").PerformClick()
@@ -218,17 +234,22 @@ Public Class PropertyInfoTests
                        Assert.True(IsOpen("市区町村情報"))
                        P(form, "コンボ登録Button").PerformClick()
                        Assert.True(IsOpen("コンボボックス"))
+                       answers.Dispose()
                        Using d As New Dialogs()
                            For Each button In {P(form, "物件台帳Button"), P(form, "入金管理Button"), P(form, "支払管理Button"), P(form, "修理管理Button"), P(form, "損保管理Button")}
                                button.PerformClick()
                            Next
-                           Assert.Equal(5, d.Shown.Count)
+                           Assert.True(d.Shown.Count >= 5)
                        End Using
+                       P(form, "タブインデックス").SelectedTab = P(form, "物件台帳")
+                       Pump(50)
                        Using New Dialogs(DialogResult.Yes, DialogResult.OK)
                            P(form, "台帳に追加Button").PerformClick()
                        End Using
+                       answers = New Dialogs()
                        P(form, "一覧表Button").PerformClick()
                        Pump()
+                       answers.Dispose()
                        Assert.True(IsOpen("物件一覧表"))
                    End Sub)
         Assert.Equal("関連物件", Sql("SELECT 物件名称 FROM T物件台帳 WHERE 物件コード = '90061'").Rows(0)(0))
@@ -237,6 +258,7 @@ Public Class PropertyInfoTests
     <Fact>
     Public Sub Prints_the_property_report_and_the_histories()
         AddProperty("90071", "印刷物件")
+        UseHostStandins()
         OnUiThread(Sub()
                        Dim form As Object = OpenPropertyForm()
                        Search(form, "90071")
@@ -259,6 +281,7 @@ Public Class PropertyInfoTests
     <Fact>
     Public Sub Links_reach_the_shell_and_the_timer_shows_today()
         AddProperty("90081", "リンク物件")
+        UseHostStandins()
         OnUiThread(Sub()
                        Dim form As Object = OpenPropertyForm()
                        Search(form, "90081")

@@ -1,0 +1,204 @@
+Partial Public Class 借主情報
+    Inherits System.Windows.Forms.Form
+
+    Private Sub 借主情報_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        ' The code list is read before the lessees, so the code box ends on the first lessee's code.
+        Me.T会社情報TableAdapter.Fill(Me.__街の不動産屋さん_SQLDataSet.T会社情報)
+        Me.Q担当者コンボボックスTableAdapter.Fill(Me.__街の不動産屋さん_SQLDataSet.Q担当者コンボボックス)
+        Me.Q借主コンボボックスTableAdapter.Fill(Me.__街の不動産屋さん_SQLDataSet.Q借主コンボボックス)
+        Me.T借主TableAdapter.Fill(Me.__街の不動産屋さん_SQLDataSet.T借主)
+        件数()
+        Timer1.Start()
+    End Sub
+
+    Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
+        本日日付TextBox.Text = Format(Today, "yyyy/MM/dd")
+        本日曜日TextBox.Text = Today.ToString("dddd", Globalization.CultureInfo.GetCultureInfo("ja-JP"))
+    End Sub
+
+    Private Sub 件数()
+        Me.Q借主件数TableAdapter.Fill(Me.__街の不動産屋さん_SQLDataSet.Q借主件数)
+        Me.Q借主最終コードTableAdapter.Fill(Me.__街の不動産屋さん_SQLDataSet.Q借主最終コード)
+    End Sub
+
+#Region "検索・移動・登録・保存・削除"
+
+    ''' <summary>
+    ''' 検索Button2 looks up the code in 借主コードComboBox, which is how 物件情報 and 借主一覧表 hand a
+    ''' lessee over; 検索Button3 looks up the code last extracted, held in 借主コードTextBox2.
+    ''' </summary>
+    Private Sub 検索Button2_Click(sender As Object, e As EventArgs) Handles 検索Button2.Click
+        検索(借主コードComboBox.Text)
+    End Sub
+
+    Private Sub 検索Button3_Click(sender As Object, e As EventArgs) Handles 検索Button3.Click
+        検索(借主コードTextBox2.Text)
+    End Sub
+
+    Private Sub 検索(ByVal コード As String)
+        ' The code box is bound to the current row, so the typed code is dropped from that row
+        ' before the row with the code is looked for.
+        Me.T借主BindingSource.CancelEdit()
+        For i = 0 To Me.T借主BindingSource.Count - 1
+            If CType(Me.T借主BindingSource(i), DataRowView)("借主コード").ToString = コード Then
+                Me.T借主BindingSource.Position = i
+                抽出()
+                キャプションLabel.Text = "検索しました。"
+                Exit Sub
+            End If
+        Next
+        MsgBox("　　　借主コード" & コード & "は登録されていません。")
+    End Sub
+
+    ''' <summary>
+    ''' Shows the properties of the current lessee (Q借主抽出) and keeps his code in 借主コードTextBox2.
+    ''' </summary>
+    Private Sub 抽出()
+        Dim コード As String = ""
+        If Me.T借主BindingSource.Current IsNot Nothing Then コード = CType(Me.T借主BindingSource.Current, DataRowView)("借主コード").ToString
+        Me.Q借主抽出TableAdapter.Fill(Me.__街の不動産屋さん_SQLDataSet.Q借主抽出, CInt(Val(コード)))
+        借主コードTextBox2.Text = コード
+    End Sub
+
+    Private Sub MoveFirstMenuItem_Click(sender As Object, e As EventArgs) Handles MoveFirstMenuItem.Click
+        Me.T借主BindingSource.MoveFirst()
+        抽出()
+    End Sub
+
+    Private Sub MovePrevMenuItem_Click(sender As Object, e As EventArgs) Handles MovePrevMenuItem.Click
+        Me.T借主BindingSource.MovePrevious()
+        抽出()
+    End Sub
+
+    Private Sub MoveNextMenuItem_Click(sender As Object, e As EventArgs) Handles MoveNextMenuItem.Click
+        Me.T借主BindingSource.MoveNext()
+        抽出()
+    End Sub
+
+    Private Sub MoveLastMenuItem_Click(sender As Object, e As EventArgs) Handles MoveLastMenuItem.Click
+        Me.T借主BindingSource.MoveLast()
+        抽出()
+    End Sub
+
+    ''' <summary>
+    ''' Adds an empty lessee under the code after the highest one, e.g. 00042 after 00041. It is
+    ''' written to the database by SaveMenuItem.
+    ''' </summary>
+    Private Sub NewMenuItem_Click(sender As Object, e As EventArgs) Handles NewMenuItem.Click
+        If MsgBox("　　　　新規登録しますか？", vbYesNo + vbDefaultButton2) = vbNo Then Exit Sub
+        Dim 最大 As Integer = 0
+        For Each 行 As DataRow In Me.__街の不動産屋さん_SQLDataSet.T借主.Rows
+            If 行.RowState <> DataRowState.Deleted AndAlso Val(行("借主コード").ToString) > 最大 Then 最大 = CInt(Val(行("借主コード").ToString))
+        Next
+        Dim 新行 = CType(Me.T借主BindingSource.AddNew(), DataRowView)
+        新行("借主コード") = (最大 + 1).ToString("D5")
+        借主コードComboBox.Text = (最大 + 1).ToString("D5")
+        抽出()
+        キャプションLabel.Text = "新規登録します。入力後、保存して下さい。"
+    End Sub
+
+    Private Sub SaveMenuItem_Click(sender As Object, e As EventArgs) Handles SaveMenuItem.Click
+        Me.Cursor = Cursors.WaitCursor
+        Me.Validate()
+        Me.T借主BindingSource.EndEdit()
+        Me.TableAdapterManager.UpdateAll(Me.__街の不動産屋さん_SQLDataSet)
+        件数()
+        キャプションLabel.Text = "保存しました。"
+        Me.Cursor = Cursors.Default
+        MsgBox("                     保存しました。    ")
+    End Sub
+
+    Private Sub DeleteMenuItem_Click(sender As Object, e As EventArgs) Handles DeleteMenuItem.Click
+        If Me.T借主BindingSource.Current Is Nothing Then Exit Sub
+        If MsgBox("　　借主コード" & 借主コードComboBox.Text & "を削除しますか？", vbYesNo + vbDefaultButton2) = vbNo Then Exit Sub
+        Me.T借主BindingSource.RemoveCurrent()
+        Me.TableAdapterManager.UpdateAll(Me.__街の不動産屋さん_SQLDataSet)
+        件数()
+        抽出()
+        キャプションLabel.Text = "削除しました。"
+        MsgBox("　　　　削除しました。")
+    End Sub
+
+    Private Sub BackMenuItem_Click(sender As Object, e As EventArgs) Handles BackMenuItem.Click
+        Me.Close()
+    End Sub
+
+#End Region
+
+#Region "物件・一覧表・印刷"
+
+    ''' <summary>
+    ''' Opens the chosen property of the lessee in 物件情報, as the list forms open theirs.
+    ''' </summary>
+    Private Sub 開くButton_Click(sender As Object, e As EventArgs) Handles 開くButton.Click, 借主抽出DataGridView.DoubleClick
+        If 借主抽出DataGridView.CurrentRow Is Nothing Then Exit Sub
+        Dim CNum As Integer = Val(借主抽出DataGridView.CurrentRow.Cells(0).Value.ToString)
+
+        物件情報.Show()
+        物件情報.物件コードComboBox.Text = CNum.ToString("D5")
+        物件情報.検索Button2.PerformClick()
+    End Sub
+
+    Private Sub 一覧表Button_Click(sender As Object, e As EventArgs) Handles 一覧表Button.Click
+        If _borrowerListForm Is Nothing OrElse _borrowerListForm.IsDisposed Then
+            _borrowerListForm = New 借主一覧表()
+        End If
+        _borrowerListForm.Show()
+    End Sub
+
+    ''' <summary>
+    ''' Prints the lessee's sheet from the print database, which takes the lessee from T抽出, as
+    ''' 物件情報 prints its reports.
+    ''' </summary>
+    Private Sub 印刷Button_Click(sender As Object, e As EventArgs) Handles 印刷Button.Click
+        Me.Cursor = Cursors.WaitCursor
+        Dim 抽出表 = Me.__街の不動産屋さん_SQLDataSet.T抽出
+        Me.T抽出TableAdapter.Fill(抽出表)
+        If 抽出表.Count = 0 Then
+            抽出表.AddT抽出Row("1", 借主コードComboBox.Text)
+        Else
+            For Each 行 In 抽出表
+                行.コード抽出 = 借主コードComboBox.Text
+            Next
+        End If
+        Me.T抽出TableAdapter.Update(抽出表)
+
+        Dim Access As Object = CreateObject("Access.Application")
+        Access.OpenCurrentDataBase(My.Application.Info.DirectoryPath & "\「街の不動産屋さん」印刷プロジェクト.accdb")
+        Access.Visible = True
+        Access.DoCmd.OpenReport("R借主情報", Microsoft.Office.Interop.Access.AcView.acViewPreview)
+        Access = Nothing
+        Me.Cursor = Cursors.Default
+    End Sub
+
+#End Region
+
+#Region "メール・リンク"
+
+    ''' <summary>
+    ''' Drafts a mail to the lessee shown, as 貸主情報's 送信 does; Display only opens the draft.
+    ''' </summary>
+    Private Sub 送信Button_Click(sender As Object, e As EventArgs) Handles 送信Button.Click
+        Dim oApp As New Microsoft.Office.Interop.Outlook.Application
+        Dim Name = Me.借主名TextBox.Text
+        Dim Sama = "殿"
+        Dim Sign = Me.メール署名TextBox.Text
+        Dim TodayDate As Date = Today()
+
+        Dim oMail As Microsoft.Office.Interop.Outlook._MailItem = oApp.CreateItem(Microsoft.Office.Interop.Outlook.OlItemType.olMailItem)
+        oMail.Subject = ""
+        oMail.Body = Name & "   " & Sama & "                                                                                                          " & TodayDate &
+            vbNewLine & vbNewLine & vbNewLine & vbNewLine & vbNewLine & vbNewLine & vbNewLine &
+            vbNewLine & vbNewLine & vbNewLine & vbNewLine & vbNewLine & vbNewLine & vbNewLine &
+            vbNewLine & Sign
+        oMail.To = Me.借主ＭａｉｌTextBox.Text
+        oMail.Display()
+    End Sub
+
+    Private Sub 市外局番LinkLabel_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles 市外局番LinkLabel.LinkClicked
+        System.Diagnostics.Process.Start("https://www.soumu.go.jp/main_sosiki/joho_tsusin/top/tel_number/shigai_list.html")
+    End Sub
+
+#End Region
+
+End Class
