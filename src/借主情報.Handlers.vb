@@ -91,6 +91,8 @@ Partial Public Class 借主情報
             If 行.RowState <> DataRowState.Deleted AndAlso Val(行("借主コード").ToString) > 最大 Then 最大 = CInt(Val(行("借主コード").ToString))
         Next
         Dim 新行 = CType(Me.T借主BindingSource.AddNew(), DataRowView)
+        ' Mono's AddNew leaves the position where it was, so the new row is made current here.
+        Me.T借主BindingSource.Position = Me.T借主BindingSource.IndexOf(新行)
         新行("借主コード") = (最大 + 1).ToString("D5")
         借主コードComboBox.Text = (最大 + 1).ToString("D5")
         抽出()

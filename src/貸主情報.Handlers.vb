@@ -41,6 +41,7 @@ Partial Public Class 貸主情報
                 Me.Q貸主抽出TableAdapter.Fill(Me.__街の不動産屋さん_SQLDataSet.Q貸主抽出, CInt(Val(コード)))
                 Me.Q支払抽出TableAdapter.Fill(Me.__街の不動産屋さん_SQLDataSet.Q支払抽出, CInt(Val(コード)))
                 貸主コードTextBox2.Text = コード
+                銀行コードComboBox_TextChanged(sender, e)
                 キャプションLabel.Text = "検索しました。"
                 Exit Sub
             End If
@@ -96,19 +97,17 @@ Partial Public Class 貸主情報
     End Sub
 
     ''' <summary>
-    ''' The branch list of 支店コードComboBox and the branch grid follow the bank. The chosen branch
-    ''' stays as it is while its list is narrowed.
+    ''' Branch codes repeat from bank to bank, so the branch shown (支店名TextBox) is looked up by bank
+    ''' and branch code together, and the branch grid lists the bank's branches.
     ''' </summary>
     Private Sub 銀行コードComboBox_TextChanged(sender As Object, e As EventArgs) Handles 銀行コードComboBox.TextChanged, 支店コードComboBox.Enter
-        Dim 支店 As String = 支店コードComboBox.Text
+        Dim 位置 As Integer = Me.QSITENコンボボックスBindingSource.Find("shGin+shStn", 銀行コードComboBox.Text & 支店コードComboBox.Text)
+        If 位置 >= 0 Then Me.QSITENコンボボックスBindingSource.Position = 位置
         If IsNumeric(銀行コードComboBox.Text) Then
-            Me.QSITENコンボボックスBindingSource.Filter = "shGinCode = '" & 銀行コードComboBox.Text & "'"
             Me.Q支店抽出TableAdapter.Fill(Me.__街の不動産屋さん_SQLDataSet.Q支店抽出, CInt(銀行コードComboBox.Text))
         Else
-            Me.QSITENコンボボックスBindingSource.RemoveFilter()
             Me.__街の不動産屋さん_SQLDataSet.Q支店抽出.Clear()
         End If
-        支店コードComboBox.Text = 支店
     End Sub
 
     ''' <summary>

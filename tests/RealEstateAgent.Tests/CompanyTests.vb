@@ -293,11 +293,15 @@ Public Class CompanyTests
                        Dim cities = Application.OpenForms.Cast(Of Form)().First(Function(f) f.GetType().Name = "市区町村情報")
                        Dim grid = Find(Of DataGridView)(cities, "T市区町村DataGridView")
                        Dim existing = grid.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CStr(r.Cells(0).Value) = "970001")
-                       Assert.Equal("試験県", existing.Cells(3).FormattedValue)
+                       Assert.Equal("試験市", existing.Cells(1).Value)
+                       Assert.Equal("97", existing.Cells(3).Value)
                        existing.Cells(1).Value = "変更市"
                        existing.Cells(3).Value = "98"
                        CType(P(cities, "BindingNavigatorAddNewItem"), ToolStripButton).PerformClick()
-                       Dim added = grid.CurrentRow
+                       Dim cityRows = CType(P(cities, "T市区町村BindingSource"), BindingSource)
+                       Dim added = grid.Rows(cityRows.Count - 1)
+                       Assert.Equal("", If(added.Cells(0).Value, "").ToString())
+                       grid.CurrentCell = added.Cells(0)
                        added.Cells(0).Value = "970002"
                        added.Cells(1).Value = "追加町"
                        added.Cells(3).Value = "97"

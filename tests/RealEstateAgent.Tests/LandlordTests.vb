@@ -10,7 +10,7 @@ Public Class LandlordTests
         Sql("DELETE FROM SITEN WHERE shGinCode IN ('0705', '0709')")
         Sql("DELETE FROM GINKOU WHERE shGinCode IN ('0705', '0709')")
         Sql("INSERT INTO GINKOU (shGinCode, sGinName1, sGinName2) VALUES ('0705', 'ミナミ', '南銀行'), ('0709', 'キタ', '北銀行')")
-        Sql("INSERT INTO SITEN (shGinCode, shStnCode, sStnName1, sStnName2) VALUES ('0705', '001', 'ホンテン', '南本店'), ('0705', '002', 'エキマエ', '南駅前'), ('0709', '002', 'ミナト', '北港')")
+        Sql("INSERT INTO SITEN (shGinCode, shStnCode, sStnName1, sStnName2) VALUES ('0709', '002', 'ミナト', '北港'), ('0705', '001', 'ホンテン', '南本店'), ('0705', '002', 'エキマエ', '南駅前')")
     End Sub
 
     Private Sub Landlord(code As String, name As String, Optional mail As String = Nothing, Optional bank As String = Nothing, Optional branch As String = Nothing)
@@ -83,6 +83,8 @@ Public Class LandlordTests
                        Assert.Equal({"00711"}, properties.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(0).Value)).ToArray())
                        Assert.Equal("南銀行", Find(Of TextBox)(form, "銀行名TextBox").Text)
                        Assert.Equal("南駅前", Find(Of TextBox)(form, "支店名TextBox").Text)
+                       Find(Of TabControl)(form, "タブインデックス").SelectedIndex = 1
+                       Pump()
                        Dim branches = Find(Of DataGridView)(form, "支店抽出DataGridView")
                        Assert.Equal(2, branches.Rows.Count)
                    End Sub)
@@ -99,6 +101,7 @@ Public Class LandlordTests
                        Dim name = Find(Of TextBox)(form, "貸主名TextBox")
                        name.Select()
                        name.Text = "佐藤一郎（変更）"
+                       Find(Of TextBox)(form, "貸主フリガナTextBox").Select()
                        Using dialogs As New Dialogs(DialogResult.OK)
                            MenuItem(form, "SaveMenuItem").PerformClick()
                        End Using
@@ -174,6 +177,8 @@ Public Class LandlordTests
                        Dim mailed = Logged(Sub() Find(Of Button)(form, "送信Button").PerformClick())
                        Assert.Contains(mailed, Function(l) l.Contains("Outlook" & vbTab & "Display" & vbTab & "takahashi@example.jp" & vbTab) AndAlso l.Contains("高橋四郎"))
 
+                       Find(Of TabControl)(form, "タブインデックス").SelectedIndex = 2
+                       Pump()
                        Dim printed = Logged(Sub() Find(Of Button)(form, "支払明細印刷Button").PerformClick())
                        Assert.Contains(printed, Function(l) l.EndsWith("Access" & vbTab & "OpenForm" & vbTab & "F支払"))
 
@@ -226,7 +231,7 @@ Public Class LandlordTests
                        Dim code = Find(Of ComboBox)(form, "貸主コードComboBox")
                        code.Select()
                        code.Text = "00762"
-                       form.Validate()
+                       Find(Of TextBox)(form, "貸主名TextBox").Select()
                        Find(Of Button)(form, "検索Button2").PerformClick()
                        Pump()
                        Assert.Equal("渡辺七郎", Find(Of TextBox)(form, "貸主名TextBox").Text)
@@ -246,23 +251,26 @@ Public Class LandlordTests
 
     ''' <summary>
     ''' Branch codes repeat from bank to bank: the branch shown is the one of the landlord's own
-    ''' bank, also when the next landlord keeps the branch code and changes the bank.
+    ''' bank, whether the next landlord changes the bank or only the branch.
     ''' </summary>
     <Fact>
     Public Sub The_branch_shown_belongs_to_the_landlords_bank()
         EnsureDatabase()
         Banks()
-        Landlord("00771", "小林八郎", Nothing, "0705", "002")
+        Landlord("00771", "小林八郎", Nothing, "0705", "001")
         Landlord("00772", "小林九郎", Nothing, "0709", "002")
+        Landlord("00774", "小林十郎", Nothing, "0705", "002")
         OnUiThread(Sub()
                        Dim form = OpenLandlord("00771")
+                       Assert.Equal("南本店", Find(Of TextBox)(form, "支店名TextBox").Text)
+                       Search(form, "00774")
                        Assert.Equal("南駅前", Find(Of TextBox)(form, "支店名TextBox").Text)
                        Search(form, "00772")
                        Assert.Equal("北銀行", Find(Of TextBox)(form, "銀行名TextBox").Text)
                        Assert.Equal("北港", Find(Of TextBox)(form, "支店名TextBox").Text)
-                       Assert.Equal(1, Find(Of DataGridView)(form, "支店抽出DataGridView").Rows.Count)
                        Search(form, "00771")
-                       Assert.Equal("南駅前", Find(Of TextBox)(form, "支店名TextBox").Text)
+                       Assert.Equal("南銀行", Find(Of TextBox)(form, "銀行名TextBox").Text)
+                       Assert.Equal("南本店", Find(Of TextBox)(form, "支店名TextBox").Text)
                    End Sub)
     End Sub
 

@@ -141,6 +141,8 @@ Public Class StaffTests
                        Find(Of TabControl)(form, "タブインデックス").SelectedIndex = 0
                        name.Select()
                        name.Text = "中村一郎（再変更）"
+                       ' Mono's Validate does nothing, so the box is left as a user leaves it.
+                       Find(Of TextBox)(form, "担当者フリガナTextBox").Select()
                        Using dialogs As New Dialogs(DialogResult.OK)
                            NavigatorItem(form, "BindingNavigatorSaveItem").PerformClick()
                        End Using
