@@ -16,6 +16,13 @@ Public Class コンボボックス
         Me.Tその他コンボTableAdapter.Fill(Me.__街の不動産屋さん_SQLDataSet.Tその他コンボ)
     End Sub
 
+    Private Sub Tその他コンボBindingSource_ListChanged(sender As Object, e As System.ComponentModel.ListChangedEventArgs) Handles Tその他コンボBindingSource.ListChanged
+        ' The row the navigator adds becomes the current one (Mono's AddNew leaves the position where it was).
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso CType(Me.Tその他コンボBindingSource(e.NewIndex), DataRowView).IsNew Then
+            Me.Tその他コンボBindingSource.Position = e.NewIndex
+        End If
+    End Sub
+
     Private Sub 戻るButton_Click(sender As Object, e As EventArgs) Handles 戻るButton.Click
         ' Closing writes nothing; unsaved edits are dropped.
         Me.Close()

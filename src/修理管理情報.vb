@@ -20,6 +20,13 @@ Public Class 修理管理情報
         Me.T修理TableAdapter.Fill(Me.__街の不動産屋さん_SQLDataSet.T修理)
     End Sub
 
+    Private Sub T修理BindingSource_ListChanged(sender As Object, e As System.ComponentModel.ListChangedEventArgs) Handles T修理BindingSource.ListChanged
+        ' The row the navigator adds becomes the current one (Mono's AddNew leaves the position where it was).
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso CType(Me.T修理BindingSource(e.NewIndex), DataRowView).IsNew Then
+            Me.T修理BindingSource.Position = e.NewIndex
+        End If
+    End Sub
+
     Private Sub 戻るButton_Click(sender As Object, e As EventArgs) Handles 戻るButton.Click
         ' Closing writes nothing; unsaved edits are dropped.
         Me.Close()

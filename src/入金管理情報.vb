@@ -20,6 +20,13 @@ Public Class 入金管理情報
         Me.T管理TableAdapter.Fill(Me.__街の不動産屋さん_SQLDataSet.T管理)
     End Sub
 
+    Private Sub T管理BindingSource_ListChanged(sender As Object, e As System.ComponentModel.ListChangedEventArgs) Handles T管理BindingSource.ListChanged
+        ' The row the navigator adds becomes the current one (Mono's AddNew leaves the position where it was).
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso CType(Me.T管理BindingSource(e.NewIndex), DataRowView).IsNew Then
+            Me.T管理BindingSource.Position = e.NewIndex
+        End If
+    End Sub
+
     Private Sub 戻るButton_Click(sender As Object, e As EventArgs) Handles 戻るButton.Click
         ' Closing writes nothing; unsaved edits are dropped.
         Me.Close()

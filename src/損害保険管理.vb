@@ -20,6 +20,13 @@ Public Class 損害保険管理
         Me.T損害保険TableAdapter.Fill(Me.__街の不動産屋さん_SQLDataSet.T損害保険)
     End Sub
 
+    Private Sub T損害保険BindingSource_ListChanged(sender As Object, e As System.ComponentModel.ListChangedEventArgs) Handles T損害保険BindingSource.ListChanged
+        ' The row the navigator adds becomes the current one (Mono's AddNew leaves the position where it was).
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso CType(Me.T損害保険BindingSource(e.NewIndex), DataRowView).IsNew Then
+            Me.T損害保険BindingSource.Position = e.NewIndex
+        End If
+    End Sub
+
     Private Sub 戻るButton_Click(sender As Object, e As EventArgs) Handles 戻るButton.Click
         ' Closing writes nothing; unsaved edits are dropped.
         Me.Close()

@@ -231,7 +231,12 @@ Public Class LandlordTests
                        Dim code = Find(Of ComboBox)(form, "貸主コードComboBox")
                        code.Select()
                        code.Text = "00762"
-                       Find(Of TextBox)(form, "貸主名TextBox").Select()
+                       ' Leaving the box writes the code into the shown row; Mono's DataRowView may
+                       ' refuse a code in use there and then, which leaves the row as it was.
+                       Try
+                           code.DataBindings("Text").WriteValue()
+                       Catch ex As ConstraintException
+                       End Try
                        Find(Of Button)(form, "検索Button2").PerformClick()
                        Pump()
                        Assert.Equal("渡辺七郎", Find(Of TextBox)(form, "貸主名TextBox").Text)

@@ -107,7 +107,7 @@ Public Module TestSupport
                                                                        If DateTime.Now - seen(dialog) < TimeSpan.FromSeconds(5) Then Continue For
                                                                        Console.Error.WriteLine("[test] closing an unanswered dialog: " & dialog.Text)
                                                                        Dim buttons = dialog.Controls.OfType(Of Button)().ToList()
-                                                                       Dim button = If(buttons.FirstOrDefault(Function(b) b.DialogResult = DialogResult.No OrElse b.DialogResult = DialogResult.Cancel), buttons.FirstOrDefault())
+                                                                       Dim button = If(buttons.FirstOrDefault(Function(b) b.DialogResult = DialogResult.No OrElse b.DialogResult = DialogResult.Cancel OrElse b.Text.Replace("&", "") = "No" OrElse b.Text.Replace("&", "") = "Cancel"), buttons.FirstOrDefault())
                                                                        If button IsNot Nothing Then button.PerformClick() Else dialog.Close()
                                                                    Next
                                                                End Sub
@@ -172,7 +172,7 @@ Public Class Dialogs
                 Shown.Add(CStr(textField.GetValue(dialog)))
                 Dim wanted = If(answer Is Nothing, DialogResult.OK, CType(answer, DialogResult))
                 Dim buttons = dialog.Controls.OfType(Of Button)().ToList()
-                Dim button = If(buttons.FirstOrDefault(Function(b) b.DialogResult = wanted), buttons.First())
+                Dim button = If(If(buttons.FirstOrDefault(Function(b) b.DialogResult = wanted), buttons.FirstOrDefault(Function(b) b.Text.Replace("&", "") = wanted.ToString())), buttons.First())
                 button.PerformClick()
             Else
                 Shown.Add(dialog.Text)
