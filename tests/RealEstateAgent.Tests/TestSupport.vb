@@ -172,7 +172,7 @@ Public Class Dialogs
                 Shown.Add(CStr(textField.GetValue(dialog)))
                 Dim wanted = If(answer Is Nothing, DialogResult.OK, CType(answer, DialogResult))
                 Dim buttons = dialog.Controls.OfType(Of Button)().ToList()
-                Dim button = If(If(buttons.FirstOrDefault(Function(b) b.DialogResult = wanted), buttons.FirstOrDefault(Function(b) b.Text.Replace("&", "") = wanted.ToString())), buttons.First())
+                Dim button = If(If(buttons.FirstOrDefault(Function(b) b.Text.Replace("&", "") = wanted.ToString()), buttons.FirstOrDefault(Function(b) b.DialogResult = wanted)), buttons.First())
                 button.PerformClick()
             Else
                 Shown.Add(dialog.Text)
