@@ -127,6 +127,8 @@ Partial Public Class 物件情報
         Next
         Dim 新行 = CType(Me.T物件情報BindingSource.AddNew(), DataRowView)
         新行("物件コード") = (最大 + 1).ToString("D5")
+        ' The new row becomes the shown one, also where AddNew leaves the position on the old row.
+        Me.T物件情報BindingSource.Position = Me.T物件情報BindingSource.IndexOf(新行)
         Me.T物件情報BindingSource.ResetCurrentItem()
         タブインデックス.SelectedIndex = 0
         キャプションLabel.Text = "新規登録します。入力後、変更ボタンで保存して下さい。"
@@ -186,7 +188,13 @@ Partial Public Class 物件情報
         ' is already in use makes it fail, and the user stays on the record.
         Try
             For Each 結合 As Binding In Me.BindingContext(Me.T物件情報BindingSource).Bindings
-                結合.WriteValue()
+                ' An empty box over an empty column is left alone; text that is no value of its column
+                ' (an empty number box) leaves the row's value, as a formatting binding does.
+                If 結合.Control.Text = "" AndAlso IsDBNull(CType(Me.T物件情報BindingSource.Current, DataRowView)(結合.BindingMemberInfo.BindingField)) Then Continue For
+                Try
+                    結合.WriteValue()
+                Catch ex As ArgumentException
+                End Try
             Next
             Me.T物件情報BindingSource.EndEdit()
         Catch ex As Exception
@@ -240,7 +248,7 @@ Partial Public Class 物件情報
     End Sub
 
     Private Sub MonthCalendar1_DateSelected(sender As Object, e As DateRangeEventArgs) Handles MonthCalendar1.DateSelected
-        入居可能年月日TextBox.Text = MonthCalendar1.SelectionStart
+        入居可能年月日TextBox.Text = e.Start
     End Sub
 
     Private Sub 自TextBox_Enter(sender As Object, e As EventArgs) Handles 自TextBox.Enter
@@ -252,7 +260,7 @@ Partial Public Class 物件情報
     End Sub
 
     Private Sub MonthCalendar2_DateSelected(sender As Object, e As DateRangeEventArgs) Handles MonthCalendar2.DateSelected
-        自TextBox.Text = MonthCalendar2.SelectionStart
+        自TextBox.Text = e.Start
     End Sub
 
     Private Sub 至TextBox_Enter(sender As Object, e As EventArgs) Handles 至TextBox.Enter
@@ -264,7 +272,7 @@ Partial Public Class 物件情報
     End Sub
 
     Private Sub MonthCalendar3_DateSelected(sender As Object, e As DateRangeEventArgs) Handles MonthCalendar3.DateSelected
-        至TextBox.Text = MonthCalendar3.SelectionStart
+        至TextBox.Text = e.Start
     End Sub
 
     Private Sub 入居年月日TextBox_Enter(sender As Object, e As EventArgs) Handles 入居年月日TextBox.Enter
@@ -272,7 +280,7 @@ Partial Public Class 物件情報
     End Sub
 
     Private Sub MonthCalendar4_DateSelected(sender As Object, e As DateRangeEventArgs) Handles MonthCalendar4.DateSelected
-        入居年月日TextBox.Text = MonthCalendar4.SelectionStart
+        入居年月日TextBox.Text = e.Start
     End Sub
 
     Private Sub 年月日TextBox_DoubleClick(sender As Object, e As EventArgs) Handles 入居可能年月日TextBox.DoubleClick, 入居年月日TextBox.DoubleClick, 建築年TextBox.DoubleClick, 更新年月日TextBox.DoubleClick, 退去年月日TextBox.DoubleClick, 自TextBox.DoubleClick, 至TextBox.DoubleClick

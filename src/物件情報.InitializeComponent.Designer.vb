@@ -4075,6 +4075,7 @@ Partial Class 物件情報
         '
         'Q鉄道コンボボックスDataGridView
         '
+        Me.Q鉄道コンボボックスDataGridView.AllowUserToAddRows = False
         Me.Q鉄道コンボボックスDataGridView.AutoGenerateColumns = False
         Me.Q鉄道コンボボックスDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.Q鉄道コンボボックスDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn13, Me.DataGridViewTextBoxColumn14, Me.DataGridViewTextBoxColumn15})
@@ -4104,6 +4105,7 @@ Partial Class 物件情報
         '
         '駅名抽出DataGridView
         '
+        Me.駅名抽出DataGridView.AllowUserToAddRows = False
         Me.駅名抽出DataGridView.AutoGenerateColumns = False
         Me.駅名抽出DataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.駅名抽出DataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn8, Me.DataGridViewTextBoxColumn9, Me.DataGridViewTextBoxColumn10, Me.DataGridViewTextBoxColumn11, Me.DataGridViewTextBoxColumn12})
@@ -4197,6 +4199,7 @@ Partial Class 物件情報
         '
         '市区町村抽出DataGridView
         '
+        Me.市区町村抽出DataGridView.AllowUserToAddRows = False
         Me.市区町村抽出DataGridView.AutoGenerateColumns = False
         Me.市区町村抽出DataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.市区町村抽出DataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3, Me.DataGridViewTextBoxColumn4, Me.DataGridViewTextBoxColumn5})
@@ -4300,6 +4303,7 @@ Partial Class 物件情報
         '
         'Q都道府県コンボボックスその２DataGridView
         '
+        Me.Q都道府県コンボボックスその２DataGridView.AllowUserToAddRows = False
         Me.Q都道府県コンボボックスその２DataGridView.AutoGenerateColumns = False
         Me.Q都道府県コンボボックスその２DataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.Q都道府県コンボボックスその２DataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn6, Me.DataGridViewTextBoxColumn7})
@@ -4416,6 +4420,7 @@ Partial Class 物件情報
         '
         'Q更新管理抽出DataGridView
         '
+        Me.Q更新管理抽出DataGridView.AllowUserToAddRows = False
         Me.Q更新管理抽出DataGridView.AutoGenerateColumns = False
         Me.Q更新管理抽出DataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.Q更新管理抽出DataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.連番DataGridViewTextBoxColumn, Me.物件コードDataGridViewTextBoxColumn3, Me.物件名称DataGridViewTextBoxColumn1, Me.物件名称フリガナDataGridViewTextBoxColumn, Me.指定場所DataGridViewTextBoxColumn1, Me.自DataGridViewTextBoxColumn, Me.至DataGridViewTextBoxColumn, Me.入居年月日DataGridViewTextBoxColumn, Me.更新年月日DataGridViewTextBoxColumn, Me.退去年月日DataGridViewTextBoxColumn, Me.入力日DataGridViewTextBoxColumn})
@@ -4549,6 +4554,7 @@ Partial Class 物件情報
         '
         'Q物件台帳抽出DataGridView
         '
+        Me.Q物件台帳抽出DataGridView.AllowUserToAddRows = False
         Me.Q物件台帳抽出DataGridView.AutoGenerateColumns = False
         Me.Q物件台帳抽出DataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.Q物件台帳抽出DataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.連番2DataGridViewTextBoxColumn, Me.物件コード2DataGridViewTextBoxColumn, Me.DataGridViewTextBoxColumn18, Me.DataGridViewTextBoxColumn19, Me.指定場所, Me.グループコード, Me.DataGridViewTextBoxColumn20, Me.DataGridViewTextBoxColumn21, Me.DataGridViewTextBoxColumn22, Me.DataGridViewTextBoxColumn23, Me.DataGridViewTextBoxColumn24, Me.DataGridViewTextBoxColumn25, Me.DataGridViewTextBoxColumn26, Me.DataGridViewTextBoxColumn27, Me.DataGridViewTextBoxColumn28, Me.DataGridViewTextBoxColumn29, Me.賃料2DataGridViewTextBoxColumn, Me.DataGridViewCheckBoxColumn1, Me.共益費の金額2DataGridViewTextBoxColumn, Me.DataGridViewCheckBoxColumn2, Me.礼金の金額2DataGridViewTextBoxColumn, Me.DataGridViewCheckBoxColumn3, Me.敷金の金額2DataGridViewTextBoxColumn, Me.DataGridViewCheckBoxColumn4, Me.更新料の金額2DataGridViewTextBoxColumn, Me.DataGridViewCheckBoxColumn5, Me.その他の金額2DataGridViewTextBoxColumn, Me.DataGridViewTextBoxColumn43, Me.DataGridViewCheckBoxColumn39, Me.駐車場の金額2DataGridViewTextBoxColumn, Me.DataGridViewCheckBoxColumn7, Me.DataGridViewCheckBoxColumn8, Me.DataGridViewTextBoxColumn44, Me.DataGridViewTextBoxColumn45, Me.DataGridViewTextBoxColumn36, Me.DataGridViewCheckBoxColumn6, Me.DataGridViewCheckBoxColumn40, Me.DataGridViewCheckBoxColumn41, Me.DataGridViewCheckBoxColumn42, Me.DataGridViewCheckBoxColumn43, Me.DataGridViewCheckBoxColumn44, Me.DataGridViewCheckBoxColumn45, Me.DataGridViewCheckBoxColumn46, Me.DataGridViewCheckBoxColumn47, Me.DataGridViewTextBoxColumn38, Me.DataGridViewTextBoxColumn39, Me.DataGridViewTextBoxColumn40, Me.DataGridViewTextBoxColumn78, Me.DataGridViewTextBoxColumn79, Me.DataGridViewTextBoxColumn80, Me.火災保険の金額2DataGridViewTextBoxColumn, Me.DataGridViewTextBoxColumn69, Me.DataGridViewTextBoxColumn70, Me.DataGridViewTextBoxColumn71, Me.DataGridViewTextBoxColumn72, Me.DataGridViewTextBoxColumn73, Me.DataGridViewTextBoxColumn74, Me.DataGridViewTextBoxColumn75, Me.DataGridViewTextBoxColumn76, Me.DataGridViewTextBoxColumn77, Me.DataGridViewCheckBoxColumn9, Me.DataGridViewCheckBoxColumn10, Me.DataGridViewCheckBoxColumn11, Me.DataGridViewCheckBoxColumn12, Me.DataGridViewCheckBoxColumn13, Me.DataGridViewCheckBoxColumn14, Me.DataGridViewCheckBoxColumn15, Me.DataGridViewCheckBoxColumn16, Me.DataGridViewCheckBoxColumn17, Me.DataGridViewCheckBoxColumn18, Me.DataGridViewCheckBoxColumn19, Me.DataGridViewCheckBoxColumn20, Me.DataGridViewCheckBoxColumn21, Me.DataGridViewCheckBoxColumn22, Me.DataGridViewCheckBoxColumn23, Me.DataGridViewCheckBoxColumn24, Me.DataGridViewCheckBoxColumn25, Me.DataGridViewCheckBoxColumn26, Me.DataGridViewCheckBoxColumn27, Me.DataGridViewCheckBoxColumn28, Me.DataGridViewCheckBoxColumn29, Me.DataGridViewCheckBoxColumn30, Me.DataGridViewCheckBoxColumn31, Me.DataGridViewCheckBoxColumn32, Me.DataGridViewCheckBoxColumn33, Me.DataGridViewCheckBoxColumn34, Me.DataGridViewCheckBoxColumn35, Me.DataGridViewCheckBoxColumn36, Me.DataGridViewCheckBoxColumn37, Me.DataGridViewCheckBoxColumn38, Me.DataGridViewTextBoxColumn41, Me.DataGridViewTextBoxColumn42, Me.DataGridViewTextBoxColumn46, Me.DataGridViewTextBoxColumn47, Me.DataGridViewTextBoxColumn48, Me.DataGridViewTextBoxColumn49, Me.DataGridViewTextBoxColumn50, Me.DataGridViewTextBoxColumn51, Me.DataGridViewTextBoxColumn52, Me.DataGridViewTextBoxColumn53, Me.DataGridViewTextBoxColumn54, Me.DataGridViewTextBoxColumn55, Me.DataGridViewTextBoxColumn56, Me.DataGridViewTextBoxColumn57, Me.DataGridViewTextBoxColumn58, Me.DataGridViewTextBoxColumn59, Me.DataGridViewTextBoxColumn60, Me.DataGridViewTextBoxColumn61, Me.DataGridViewTextBoxColumn62, Me.DataGridViewTextBoxColumn63, Me.DataGridViewTextBoxColumn64, Me.DataGridViewTextBoxColumn65, Me.DataGridViewTextBoxColumn66, Me.DataGridViewTextBoxColumn67})
@@ -5325,6 +5331,7 @@ Partial Class 物件情報
         '
         'Q修理抽出DataGridView
         '
+        Me.Q修理抽出DataGridView.AllowUserToAddRows = False
         Me.Q修理抽出DataGridView.AutoGenerateColumns = False
         Me.Q修理抽出DataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.Q修理抽出DataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.明細コードDataGridViewTextBoxColumn0, Me.物件コードDataGridViewTextBoxColumn0, Me.修理日DataGridViewTextBoxColumn, Me.修理依頼業者名DataGridViewTextBoxColumn, Me.修理金額DataGridViewTextBoxColumn, Me.修理金額支払日DataGridViewTextBoxColumn, Me.修理箇所DataGridViewTextBoxColumn, Me.修理内容DataGridViewTextBoxColumn})
@@ -5475,6 +5482,7 @@ Partial Class 物件情報
         '
         'Q損害保険抽出DataGridView
         '
+        Me.Q損害保険抽出DataGridView.AllowUserToAddRows = False
         Me.Q損害保険抽出DataGridView.AutoGenerateColumns = False
         Me.Q損害保険抽出DataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.Q損害保険抽出DataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.明細コードDataGridViewTextBoxColumn, Me.物件コードDataGridViewTextBoxColumn2, Me.保険会社名DataGridViewTextBoxColumn, Me.保険契約日DataGridViewTextBoxColumn, Me.保険開始日DataGridViewTextBoxColumn, Me.保険終了日DataGridViewTextBoxColumn2, Me.備考})
@@ -5698,6 +5706,7 @@ Partial Class 物件情報
         '
         'Q支払抽出物件DataGridView
         '
+        Me.Q支払抽出物件DataGridView.AllowUserToAddRows = False
         Me.Q支払抽出物件DataGridView.AutoGenerateColumns = False
         Me.Q支払抽出物件DataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.Q支払抽出物件DataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.物件コードDataGridViewTextBoxColumn4, Me.貸主名DataGridViewTextBoxColumn4, Me.借主名DataGridViewTextBoxColumn4, Me.日付DataGridViewTextBoxColumn, Me.費目DataGridViewTextBoxColumn, Me.金額DataGridViewTextBoxColumn, Me.相殺日DataGridViewTextBoxColumn, Me.備考DataGridViewTextBoxColumn4, Me.明細コードDataGridViewTextBoxColumn4})
@@ -5820,6 +5829,7 @@ Partial Class 物件情報
         '
         'Q物件賃料共益費駐車場代金合計抽出DataGridView
         '
+        Me.Q物件賃料共益費駐車場代金合計抽出DataGridView.AllowUserToAddRows = False
         Me.Q物件賃料共益費駐車場代金合計抽出DataGridView.AutoGenerateColumns = False
         Me.Q物件賃料共益費駐車場代金合計抽出DataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.Q物件賃料共益費駐車場代金合計抽出DataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.物件コードDataGridViewTextBoxColumn, Me.種類DataGridViewTextBoxColumn, Me.物件名称DataGridViewTextBoxColumn, Me.指定場所DataGridViewTextBoxColumn, Me.賃料DataGridViewTextBoxColumn, Me.共益費の金額DataGridViewTextBoxColumn, Me.駐車場の金額DataGridViewTextBoxColumn, Me.賃料共益費駐車場代金合計DataGridViewTextBoxColumn})
@@ -5914,6 +5924,7 @@ Partial Class 物件情報
         '
         'Q管理抽出DataGridView
         '
+        Me.Q管理抽出DataGridView.AllowUserToAddRows = False
         Me.Q管理抽出DataGridView.AutoGenerateColumns = False
         Me.Q管理抽出DataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.Q管理抽出DataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.物件コードDataGridViewTextBoxColumn1, Me.借主名DataGridViewTextBoxColumn, Me.入金日DataGridViewTextBoxColumn, Me.入金者DataGridViewTextBoxColumn, Me.入金額DataGridViewTextBoxColumn, Me.入金方法DataGridViewTextBoxColumn, Me.入金科目DataGridViewTextBoxColumn, Me.年月DataGridViewTextBoxColumn, Me.顛末DataGridViewTextBoxColumn, Me.摘要DataGridViewTextBoxColumn, Me.明細コードDataGridViewTextBoxColumn1})
