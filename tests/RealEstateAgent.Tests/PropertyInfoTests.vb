@@ -74,6 +74,8 @@ Public Class PropertyInfoTests
 
     <Fact>
     Public Sub Moves_first_next_previous_and_last()
+        ' Only this test's properties: a sparse one left by another test would hold the move under Mono
+        Sql("DELETE FROM T物件情報")
         AddProperty("90011", "移動物件一")
         AddProperty("90012", "移動物件二")
         Dim codes = Sql("SELECT 物件コード FROM T物件情報").Rows.Cast(Of DataRow)().Select(Function(r) r(0).ToString()).ToList()
@@ -271,6 +273,9 @@ Public Class PropertyInfoTests
                        P(form, "印刷Button").PerformClick()
                        Pump()
                        Assert.True(IsOpen("印刷"), "印刷 is not open")
+                       Dim report = Application.OpenForms.Cast(Of Form)().First(Function(f) f.GetType().Name = "印刷")
+                       Dim shown = CType(report.Controls.Find("ReportViewer1", True).First().Controls.OfType(Of DataGridView)().First().DataSource, DataTable)
+                       Assert.Equal({"印刷物件"}, shown.Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("物件名称"))).ToArray())
                        For Each button In {P(form, "入金履歴印刷Button"), P(form, "支払履歴印刷Button"), P(form, "修理履歴印刷Button"), P(form, "損害保険履歴印刷Button"), P(form, "更新履歴印刷Button"), P(form, "物件台帳印刷Button")}
                            P(form, "タブインデックス").SelectedTab = CType(button.Parent, TabPage)
                            Pump(50)
