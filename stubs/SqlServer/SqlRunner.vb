@@ -1,5 +1,3 @@
-Imports System.Globalization
-
 ' The TDS column types this stand-in sends.
 Enum ColKind
     Int

@@ -1,9 +1,6 @@
 ' The company profile 会社情報 and the screens it opens (全テーブルデータ一括削除, 一括エクスポート, 市区町村情報),
 ' opened as the program opens them (臨時メニュー → 会社情報Button) and driven through their controls; results
 ' are read back from the test database, the exported file and the host stand-ins' log.
-Imports System.IO
-Imports System.Reflection
-Imports System.Text
 
 Public Class CompanyTests
 
@@ -241,21 +238,6 @@ Public Class CompanyTests
         Assert.Equal(0, Count("T担当者", "担当者コード = @p0", "9061"))
     End Sub
 
-    <Fact(Skip:="Mono 6.8: BindingSource.EndEdit does not pull into the row the values that code sets in unfocused bound controls, so the blanked profile is not saved")>
-    Public Sub テーブル一括削除_saves_the_profile_blank()
-        SetProfile("試験不動産")
-        OnUiThread(Sub()
-                       Dim form = OpenCompany()
-                       Using New PasswordDialogDriver(Password)
-                           Click(form, "テーブル一括削除Button")
-                       End Using
-                   End Sub)
-        Dim row = Profile()
-        For Each column In {"会社名", "住所１", "主たる事務所の所在地", "銀行名"}
-            Assert.Equal("", If(TypeOf row(column) Is DBNull, "", CStr(row(column))))
-        Next
-    End Sub
-
     ' ---- 5. bulk export ----
 
     <Fact>
@@ -429,7 +411,7 @@ Public Class CompanyTests
         Private ReadOnly password As String
         Private ReadOnly answers As Queue(Of DialogResult)
         Private ReadOnly handled As New HashSet(Of Form)
-        Private WithEvents Timer As New Timer With {.Interval = 50}
+        Private WithEvents Timer As New System.Windows.Forms.Timer With {.Interval = 50}
 
         Public Sub New(password As String, ParamArray answers() As DialogResult)
             Me.password = password

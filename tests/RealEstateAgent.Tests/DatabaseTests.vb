@@ -1,5 +1,3 @@
-Imports RealEstateAgent.__街の不動産屋さん_SQLDataSetTableAdapters
-
 ''' <summary>The program's typed DataSet and TableAdapters against the database (the SQL Server stand-in).</summary>
 Public Class DatabaseTests
 

@@ -1,7 +1,5 @@
 ' The property screen 物件情報, opened as the program opens it (臨時メニュー → 物件情報Button), driven
 ' through its controls; results are read back from the test database.
-Imports System.IO
-Imports System.Reflection
 
 Public Class PropertyInfoTests
 

@@ -1,7 +1,5 @@
 ' Staff: 担当者情報 and its list 担当者一覧表, opened and driven as the program does (the list is made
 ' with New as 担当者情報's 一覧表 makes it; its 開く and double click open the default 担当者情報).
-Imports System.IO
-Imports System.Reflection
 
 Public Class StaffTests
 

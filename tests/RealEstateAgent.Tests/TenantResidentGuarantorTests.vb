@@ -1,8 +1,6 @@
 ' Lessees, residents and guarantors: 借主情報, 入居者情報 and 保証人情報, opened as the program opens
 ' them (臨時メニュー → 物件情報 → 借主Button, 入居者Button, 保証人Button), and their list forms,
 ' opened by each form's 一覧表Button. Results are read back from the test database.
-Imports System.IO
-Imports System.Reflection
 
 Public Class TenantResidentGuarantorTests
 

@@ -1,9 +1,5 @@
 ' Support for the tests: the SQL Server stand-in started once per run on a free port with a fresh data folder,
 ' a UI thread for each test, and the answering of the message boxes and input boxes the program shows.
-Imports System.IO
-Imports System.Net
-Imports System.Net.Sockets
-Imports System.Threading
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
