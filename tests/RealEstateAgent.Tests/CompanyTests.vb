@@ -34,11 +34,6 @@ Public Class CompanyTests
         Return form
     End Function
 
-    ''' <summary>A part of a form (control or component) by its field name.</summary>
-    Private Shared Function P(form As Object, name As String) As Object
-        Return form.GetType().GetProperty(name, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).GetValue(form)
-    End Function
-
     ''' <summary>Clicks a button as the mouse does: the focus moves to it first, which validates the field left.</summary>
     Private Shared Sub Click(form As Control, button As String)
         Find(Of Button)(form, button).Select()

@@ -51,20 +51,6 @@ Public Class LandlordTests
         Return CType(data.DropDownItems(name), ToolStripMenuItem)
     End Function
 
-    ''' <summary>Runs an action and returns the lines the host stand-ins logged meanwhile.</summary>
-    Private Function Logged(action As Action) As List(Of String)
-        Dim before = If(File.Exists(HostLog), File.ReadAllLines(HostLog).Length, 0)
-        action()
-        Pump()
-        Return If(File.Exists(HostLog), File.ReadAllLines(HostLog).Skip(before).ToList(), New List(Of String))
-    End Function
-
-    ''' <summary>Raises a control's event as Windows Forms does, through its protected On… method.</summary>
-    Private Sub Raise(control As Object, method As String, args As EventArgs)
-        Dim m = control.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {args.GetType()}, Nothing)
-        m.Invoke(control, {args})
-    End Sub
-
     <Fact>
     Public Sub Job1_a_landlord_found_by_code_shows_his_record_properties_and_bank()
         EnsureDatabase()

@@ -25,11 +25,6 @@ Public Class PropertyInfoTests
         Pump()
     End Sub
 
-    ''' <summary>A part of a form (control, component or menu item) by its field name.</summary>
-    Private Shared Function P(form As Object, name As String) As Object
-        Return form.GetType().GetProperty(name, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).GetValue(form)
-    End Function
-
     Private Shared Function IsOpen(name As String) As Boolean
         Return Application.OpenForms.Cast(Of Form)().Any(Function(f) f.GetType().Name = name)
     End Function
@@ -39,20 +34,10 @@ Public Class PropertyInfoTests
         Return If(rows.Rows.Count = 0, Nothing, rows.Rows(0)(0))
     End Function
 
-    ''' <summary>Raises a protected event method (On…) of a control, as a user's click would.</summary>
-    Private Shared Sub Raise(control As Object, method As String, args As EventArgs)
-        control.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {args.GetType()}, Nothing).Invoke(control, {args})
-        Pump(50)
-    End Sub
-
     Private Shared Sub UseHostStandins()
         Environment.SetEnvironmentVariable("HOST_STANDINS_LOG", HostLog)
         Environment.SetEnvironmentVariable("PATH", Path.Combine(RepoRoot, "stubs", "shell") & Path.PathSeparator & Environment.GetEnvironmentVariable("PATH"))
     End Sub
-
-    Private Shared Function HostLogText() As String
-        Return If(File.Exists(HostLog), File.ReadAllText(HostLog), "")
-    End Function
 
     <Fact>
     Public Sub Finds_a_property_by_code_with_either_search_button()

@@ -92,18 +92,6 @@ Public Class TenantResidentGuarantorTests
         Return Find(Of DataGridView)(form, grid).Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(0).Value)).ToArray()
     End Function
 
-    ''' <summary>Runs an action and returns the lines the host stand-ins logged meanwhile.</summary>
-    Private Function Logged(action As Action) As List(Of String)
-        Dim before = HostLogLines().Length
-        action()
-        Pump()
-        Return HostLogLines().Skip(before).ToList()
-    End Function
-
-    Private Sub Raise(control As Object, method As String, args As EventArgs)
-        control.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {args.GetType()}, Nothing).Invoke(control, {args})
-    End Sub
-
     ' ---- the jobs ----
 
     <Fact>

@@ -133,6 +133,30 @@ Public Module TestSupport
         Loop While DateTime.Now < until
     End Sub
 
+    ''' <summary>A part of a form (control, component, tool strip or menu item) by its field name.</summary>
+    Public Function P(form As Object, name As String) As Object
+        Return form.GetType().GetProperty(name, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).GetValue(form)
+    End Function
+
+    ''' <summary>Raises a control's event as Windows Forms does, through its protected On… method.</summary>
+    Public Sub Raise(control As Object, method As String, args As EventArgs)
+        control.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {args.GetType()}, Nothing).Invoke(control, {args})
+        Pump(50)
+    End Sub
+
+    ''' <summary>All that the host stand-ins recorded so far.</summary>
+    Public Function HostLogText() As String
+        Return If(File.Exists(HostLog), File.ReadAllText(HostLog), "")
+    End Function
+
+    ''' <summary>Runs an action and returns the lines the host stand-ins logged meanwhile.</summary>
+    Public Function Logged(action As Action) As List(Of String)
+        Dim before = HostLogLines().Length
+        action()
+        Pump()
+        Return HostLogLines().Skip(before).ToList()
+    End Function
+
     ''' <summary>Finds a control of a form by name, wherever it sits.</summary>
     Public Function Find(Of T As Control)(form As Control, name As String) As T
         Return CType(form.Controls.Find(name, True).First(), T)
