@@ -300,9 +300,34 @@ Partial Public Class 物件台帳
         件数TextBox.Text = String.Format("{0:##,###,###}", Me.T物件台帳BindingSource.Count)
     End Sub
 
-    Private Sub T物件台帳BindingNavigatorSaveItem_Click(sender As Object, e As EventArgs) Handles T物件台帳BindingNavigatorSaveItem.Click
+    Private Sub T物件台帳BindingNavigatorSaveItem_Click(sender As Object, e As EventArgs) Handles T物件台帳BindingNavigatorSaveItem.Click, 保存Button.Click, 変更Button.Click
         Me.Validate()
         Me.T物件台帳BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.__街の不動産屋さん_SQLDataSet)
+    End Sub
+
+    Private Sub 削除Button_Click(sender As Object, e As EventArgs) Handles 削除Button.Click
+        If Me.T物件台帳BindingSource.Current Is Nothing Then Exit Sub
+        If MsgBox("　　物件コード" & CType(Me.T物件台帳BindingSource.Current, DataRowView)("物件コード").ToString & "を削除しますか？", vbYesNo + vbDefaultButton2) = vbNo Then Exit Sub
+        Me.T物件台帳BindingSource.RemoveCurrent()
+        Me.TableAdapterManager.UpdateAll(Me.__街の不動産屋さん_SQLDataSet)
+    End Sub
+
+    Private Sub 戻るButton_Click(sender As Object, e As EventArgs) Handles 戻るButton.Click
+        Me.Close()
+    End Sub
+
+    ''' <summary>
+    ''' Prints R物件台帳 of the print database, as 物件情報's 物件台帳印刷Button does: the report takes
+    ''' the property 物件情報 shows from T抽出.
+    ''' </summary>
+    Private Sub 印刷Button_Click(sender As Object, e As EventArgs) Handles 印刷Button.Click
+        Me.Cursor = Cursors.WaitCursor
+        Dim Access As Object = CreateObject("Access.Application")
+        Access.OpenCurrentDataBase(My.Application.Info.DirectoryPath & "\「街の不動産屋さん」印刷プロジェクト.accdb")
+        Access.Visible = True
+        Access.DoCmd.OpenReport("R物件台帳", Microsoft.Office.Interop.Access.AcView.acViewPreview)
+        Access = Nothing
+        Me.Cursor = Cursors.Default
     End Sub
 End Class

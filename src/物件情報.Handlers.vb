@@ -336,6 +336,7 @@ Partial Public Class 物件情報
 
     Private Sub 印刷Button_Click(sender As Object, e As EventArgs) Handles 印刷Button.Click
         Me.Cursor = Cursors.WaitCursor
+        印刷.Close()
         印刷.Show()
         Me.Cursor = Cursors.Default
     End Sub
