@@ -604,6 +604,7 @@ Partial Class 担当者情報
         '
         '検索Button
         '
+        Me.検索Button.CausesValidation = False
         Me.検索Button.Location = New System.Drawing.Point(492, 23)
         Me.検索Button.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
         Me.検索Button.Name = "検索Button"
