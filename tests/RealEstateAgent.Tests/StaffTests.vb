@@ -313,8 +313,9 @@ Public Class StaffTests
     End Sub
 
     ''' <summary>
-    ''' A code typed over the shown staff member's code is a search, not a change of his code: saving
-    ''' afterwards keeps both as they were. An unknown code is reported and the shown one stays.
+    ''' A code typed over the shown staff member's code and looked up with the visible 検索 is a search,
+    ''' not a change of his code, also when the focus moves on: saving afterwards keeps both as they
+    ''' were. An unknown code is reported and the shown one stays.
     ''' </summary>
     <Fact>
     Public Sub Searching_leaves_the_shown_staff_member_as_he_was()
@@ -324,25 +325,81 @@ Public Class StaffTests
         OnUiThread(Sub()
                        Dim form = OpenStaff("0981")
                        Dim code = Find(Of ComboBox)(form, "担当者コードComboBox")
-                       code.Select()
-                       code.Text = "0982"
-                       form.Validate()
-                       Find(Of Button)(form, "検索Button2").PerformClick()
-                       Pump()
-                       Assert.Equal("斎藤二郎", Text(form, "担当者名TextBox"))
-                       Find(Of TabControl)(form, "タブインデックス").SelectedIndex = 2
+                       Dim search = Find(Of Button)(form, "検索Button")
+                       For Each typed In {"0982", "0989"}
+                           code.Select()
+                           code.Text = typed
+                           ' A click moves the focus to the button before it clicks; then the user goes on.
+                           search.Select()
+                           Using dialogs As New Dialogs(DialogResult.OK)
+                               search.PerformClick()
+                               Pump()
+                               If typed = "0989" Then Assert.Contains(dialogs.Shown, Function(t) t.Contains("0989") AndAlso t.Contains("登録されていません"))
+                           End Using
+                           Find(Of TextBox)(form, "担当者名TextBox").Select()
+                       Next
+                       Assert.Equal({"0982", "斎藤二郎"}, {code.Text, Text(form, "担当者名TextBox")})
                        Using dialogs As New Dialogs(DialogResult.OK)
-                           Find(Of Button)(form, "保存Button").PerformClick()
-                           Assert.Contains(dialogs.Shown, Function(t) t.Contains("保存しました"))
+                           Find(Of Button)(form, "変更Button").PerformClick()
                        End Using
                        Assert.Equal("斎藤一郎", StaffName("0981"))
                        Assert.Equal("斎藤二郎", StaffName("0982"))
+                   End Sub)
+    End Sub
 
-                       Using dialogs As New Dialogs(DialogResult.OK)
-                           Search(form, "0989")
-                           Assert.Contains(dialogs.Shown, Function(t) t.Contains("0989") AndAlso t.Contains("登録されていません"))
+    ''' <summary>
+    ''' The screen's visible buttons: 新規登録 under the code after the last one, 変更 saves, the four
+    ''' moves, 削除 after confirmation, the links open the masters, the date box shows its calendar,
+    ''' 戻る closes.
+    ''' </summary>
+    <Fact>
+    Public Sub Job7_the_visible_buttons_add_move_delete_open_the_masters_and_close()
+        EnsureDatabase()
+        Staff("0994", "清水一郎")
+        OnUiThread(Sub()
+                       Dim form = OpenStaff("0994")
+                       Dim code = Find(Of ComboBox)(form, "担当者コードComboBox")
+                       Dim [next] = (CInt(Sql("SELECT MAX(担当者コード) FROM T担当者").Rows(0)(0)) + 1).ToString("D4")
+                       Using dialogs As New Dialogs(DialogResult.Yes)
+                           Find(Of Button)(form, "新規登録Button").PerformClick()
                        End Using
-                       Assert.Equal("斎藤二郎", Text(form, "担当者名TextBox"))
+                       Assert.Equal([next], code.Text)
+                       Dim name = Find(Of TextBox)(form, "担当者名TextBox")
+                       name.Select()
+                       name.Text = "清水二郎"
+                       Find(Of TextBox)(form, "担当者フリガナTextBox").Select()
+                       Using dialogs As New Dialogs(DialogResult.OK)
+                           Find(Of Button)(form, "変更Button").PerformClick()
+                       End Using
+                       Assert.Equal("清水二郎", StaffName([next]))
+
+                       Dim codes = CType(P(form, "T担当者BindingSource"), BindingSource).Cast(Of DataRowView)().Select(Function(r) CStr(r("担当者コード"))).ToList()
+                       Dim moves = {"最初へ", "次へ", "最後へ", "前へ"}
+                       Dim expected = {codes(0), codes(1), codes.Last(), codes(codes.Count - 2)}
+                       For i = 0 To 3
+                           Find(Of Button)(form, moves(i) & "Button").PerformClick()
+                           Assert.Equal(expected(i), code.Text)
+                       Next
+
+                       Search(form, [next])
+                       Using dialogs As New Dialogs(DialogResult.Yes, DialogResult.OK)
+                           Find(Of Button)(form, "削除Button").PerformClick()
+                           Assert.Contains(dialogs.Shown, Function(t) t.Contains("削除しました"))
+                       End Using
+                       Assert.Null(StaffName([next]))
+
+                       For Each link In {"部署情報", "役職情報", "等級情報"}
+                           Dim label = Find(Of LinkLabel)(form, link & "LinkLabel")
+                           Raise(label, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(label.Links(0)))
+                       Next
+                       Assert.Equal(3, Application.OpenForms.Cast(Of Form)().Count(Function(f) TypeOf f Is 部署情報 OrElse TypeOf f Is 役職情報 OrElse TypeOf f Is 等級情報))
+
+                       Find(Of TabControl)(form, "タブインデックス").SelectedIndex = 2
+                       Find(Of TextBox)(form, "年月日TextBox").Select()
+                       Assert.True(Find(Of MonthCalendar)(form, "MonthCalendar1").Visible)
+                       Find(Of Button)(form, "戻るButton").PerformClick()
+                       Pump()
+                       Assert.True(form.IsDisposed)
                    End Sub)
     End Sub
 
