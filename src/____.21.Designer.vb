@@ -701,6 +701,7 @@ Partial Class 貸主情報
         '
         '検索Button
         '
+        Me.検索Button.CausesValidation = False
         Me.検索Button.Location = New System.Drawing.Point(492, 23)
         Me.検索Button.Name = "検索Button"
         Me.検索Button.Size = New System.Drawing.Size(90, 30)

@@ -24,13 +24,14 @@ Partial Public Class 貸主情報
         Me.Q貸主最終コードTableAdapter.Fill(Me.__街の不動産屋さん_SQLDataSet.Q貸主最終コード)
     End Sub
 
-#Region "検索・保存・削除"
+#Region "検索・移動・登録・保存・削除"
 
     ''' <summary>
-    ''' Looks up the code in 貸主コードComboBox, which is how 貸主一覧表 and 物件情報 hand a landlord
-    ''' over, and shows his properties and his payments.
+    ''' Looks up the code typed in 貸主コードComboBox (検索Button, the 検索 on top of 検索Button2, does not
+    ''' take the focus from the box, so the typed code never reaches the shown landlord), and the code
+    ''' that 貸主一覧表 and 物件情報 set there to hand a landlord over; shows his properties and payments.
     ''' </summary>
-    Private Sub 検索Button2_Click(sender As Object, e As EventArgs) Handles 検索Button2.Click
+    Private Sub 検索Button2_Click(sender As Object, e As EventArgs) Handles 検索Button2.Click, 検索Button.Click
         Dim コード As String = 貸主コードComboBox.Text
         ' The code box is bound to the current row, so the typed code is dropped from that row
         ' before the row with the code is looked for.
@@ -38,10 +39,7 @@ Partial Public Class 貸主情報
         For i = 0 To Me.T貸主BindingSource.Count - 1
             If CType(Me.T貸主BindingSource(i), DataRowView)("貸主コード").ToString = コード Then
                 Me.T貸主BindingSource.Position = i
-                Me.Q貸主抽出TableAdapter.Fill(Me.__街の不動産屋さん_SQLDataSet.Q貸主抽出, CInt(Val(コード)))
-                Me.Q支払抽出TableAdapter.Fill(Me.__街の不動産屋さん_SQLDataSet.Q支払抽出, CInt(Val(コード)))
-                貸主コードTextBox2.Text = コード
-                銀行コードComboBox_TextChanged(sender, e)
+                抽出()
                 キャプションLabel.Text = "検索しました。"
                 Exit Sub
             End If
@@ -49,7 +47,58 @@ Partial Public Class 貸主情報
         MsgBox("　　　貸主コード" & コード & "は登録されていません。")
     End Sub
 
-    Private Sub SaveMenuItem_Click(sender As Object, e As EventArgs) Handles SaveMenuItem.Click
+    ''' <summary>
+    ''' Shows the properties (Q貸主抽出), payments (Q支払抽出) and bank of the current landlord.
+    ''' </summary>
+    Private Sub 抽出()
+        Dim コード As String = ""
+        If Me.T貸主BindingSource.Current IsNot Nothing Then コード = CType(Me.T貸主BindingSource.Current, DataRowView)("貸主コード").ToString
+        Me.Q貸主抽出TableAdapter.Fill(Me.__街の不動産屋さん_SQLDataSet.Q貸主抽出, CInt(Val(コード)))
+        Me.Q支払抽出TableAdapter.Fill(Me.__街の不動産屋さん_SQLDataSet.Q支払抽出, CInt(Val(コード)))
+        貸主コードTextBox2.Text = コード
+        銀行コードComboBox_TextChanged(Nothing, Nothing)
+    End Sub
+
+    Private Sub 最初へButton_Click(sender As Object, e As EventArgs) Handles 最初へButton.Click, MoveFirstMenuItem.Click
+        Me.T貸主BindingSource.MoveFirst()
+        抽出()
+    End Sub
+
+    Private Sub 前へButton_Click(sender As Object, e As EventArgs) Handles 前へButton.Click, MovePrevMenuItem.Click
+        Me.T貸主BindingSource.MovePrevious()
+        抽出()
+    End Sub
+
+    Private Sub 次へButton_Click(sender As Object, e As EventArgs) Handles 次へButton.Click, MoveNextMenuItem.Click
+        Me.T貸主BindingSource.MoveNext()
+        抽出()
+    End Sub
+
+    Private Sub 最後へButton_Click(sender As Object, e As EventArgs) Handles 最後へButton.Click, MoveLastMenuItem.Click
+        Me.T貸主BindingSource.MoveLast()
+        抽出()
+    End Sub
+
+    ''' <summary>
+    ''' Adds an empty landlord under the code after the highest one, e.g. 00042 after 00041. It is
+    ''' written to the database by 変更Button.
+    ''' </summary>
+    Private Sub 新規登録Button_Click(sender As Object, e As EventArgs) Handles 新規登録Button.Click, NewMenuItem.Click
+        If MsgBox("　　　　新規登録しますか？", vbYesNo + vbDefaultButton2) = vbNo Then Exit Sub
+        Dim 最大 As Integer = 0
+        For Each 行 As DataRow In Me.__街の不動産屋さん_SQLDataSet.T貸主.Rows
+            If 行.RowState <> DataRowState.Deleted AndAlso Val(行("貸主コード").ToString) > 最大 Then 最大 = CInt(Val(行("貸主コード").ToString))
+        Next
+        Dim 新行 = CType(Me.T貸主BindingSource.AddNew(), DataRowView)
+        ' Mono's AddNew leaves the position where it was, so the new row is made current here.
+        Me.T貸主BindingSource.Position = Me.T貸主BindingSource.IndexOf(新行)
+        新行("貸主コード") = (最大 + 1).ToString("D5")
+        貸主コードComboBox.Text = (最大 + 1).ToString("D5")
+        抽出()
+        キャプションLabel.Text = "新規登録します。入力後、変更ボタンで保存して下さい。"
+    End Sub
+
+    Private Sub SaveMenuItem_Click(sender As Object, e As EventArgs) Handles SaveMenuItem.Click, 変更Button.Click
         Me.Cursor = Cursors.WaitCursor
         Me.Validate()
         Me.T貸主BindingSource.EndEdit()
@@ -60,22 +109,69 @@ Partial Public Class 貸主情報
         MsgBox("                     保存しました。    ")
     End Sub
 
-    Private Sub DeleteMenuItem_Click(sender As Object, e As EventArgs) Handles DeleteMenuItem.Click
+    Private Sub DeleteMenuItem_Click(sender As Object, e As EventArgs) Handles DeleteMenuItem.Click, 削除Button.Click
         If Me.T貸主BindingSource.Current Is Nothing Then Exit Sub
         If MsgBox("　　貸主コード" & 貸主コードComboBox.Text & "を削除しますか？", vbYesNo + vbDefaultButton2) = vbNo Then Exit Sub
         Me.T貸主BindingSource.RemoveCurrent()
         Me.TableAdapterManager.UpdateAll(Me.__街の不動産屋さん_SQLDataSet)
         件数()
+        抽出()
         キャプションLabel.Text = "削除しました。"
         MsgBox("　　　　削除しました。")
     End Sub
 
-    Private Sub BackMenuItem_Click(sender As Object, e As EventArgs) Handles BackMenuItem.Click
+    Private Sub BackMenuItem_Click(sender As Object, e As EventArgs) Handles BackMenuItem.Click, 戻るButton.Click
         Me.Close()
+    End Sub
+
+    ''' <summary>
+    ''' Closes every open form but the first (the menu), after a confirmation.
+    ''' </summary>
+    Private Sub メニューButton_Click(sender As Object, e As EventArgs) Handles メニューButton.Click
+        If MsgBox("　　処理を中止します。よろしいですか？", vbYesNo + vbDefaultButton2) = vbNo Then Exit Sub
+        For i = Application.OpenForms.Count - 1 To 1 Step -1
+            Application.OpenForms(i).Close()
+        Next
     End Sub
 
     Private Sub 戻るButton2_Click(sender As Object, e As EventArgs) Handles 戻るButton2.Click
         タブインデックス.SelectedIndex = 0
+    End Sub
+
+#End Region
+
+#Region "一覧表・印刷"
+
+    Private Sub 一覧表Button_Click(sender As Object, e As EventArgs) Handles 一覧表Button.Click
+        If LandlordListForm Is Nothing OrElse LandlordListForm.IsDisposed Then
+            LandlordListForm = New 貸主一覧表()
+        End If
+        LandlordListForm.Show()
+    End Sub
+
+    ''' <summary>
+    ''' Prints the landlord's sheet from the print database, which takes the landlord from T抽出, as
+    ''' 借主情報 prints its lessee.
+    ''' </summary>
+    Private Sub 印刷Button_Click(sender As Object, e As EventArgs) Handles 印刷Button.Click
+        Me.Cursor = Cursors.WaitCursor
+        Dim 抽出表 = Me.__街の不動産屋さん_SQLDataSet.T抽出
+        Me.T抽出TableAdapter.Fill(抽出表)
+        If 抽出表.Count = 0 Then
+            抽出表.AddT抽出Row("1", 貸主コードComboBox.Text)
+        Else
+            For Each 行 In 抽出表
+                行.コード抽出 = 貸主コードComboBox.Text
+            Next
+        End If
+        Me.T抽出TableAdapter.Update(抽出表)
+
+        Dim Access As Object = CreateObject("Access.Application")
+        Access.OpenCurrentDataBase(My.Application.Info.DirectoryPath & "\「街の不動産屋さん」印刷プロジェクト.accdb")
+        Access.Visible = True
+        Access.DoCmd.OpenReport("R貸主情報", Microsoft.Office.Interop.Access.AcView.acViewPreview)
+        Access = Nothing
+        Me.Cursor = Cursors.Default
     End Sub
 
 #End Region
