@@ -46,10 +46,80 @@ Public Class LandlordTests
         Pump()
     End Sub
 
-    Private Function MenuItem(form As 貸主情報, name As String) As ToolStripMenuItem
-        Dim data = CType(Find(Of BindingNavigator)(form, "T貸主BindingNavigator").Items("データDToolStripMenuItem"), ToolStripMenuItem)
-        Return CType(data.DropDownItems(name), ToolStripMenuItem)
-    End Function
+    Private Sub Click(form As Form, name As String, ParamArray answers() As Object)
+        Using dialogs As New Dialogs(answers)
+            Find(Of Button)(form, name).PerformClick()
+            Pump()
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' From 物件情報's 貸主, with the buttons the screen shows: two landlords added, each found by
+    ''' typing his code and pressing 検索 (which leaves the shown one as he was), moved between,
+    ''' one deleted, one printed, the list opened and a mail drafted from it, and back.
+    ''' </summary>
+    <Fact>
+    Public Sub Job0_the_visible_buttons_add_find_move_delete_print_list_and_go_back()
+        EnsureDatabase()
+        OnUiThread(Sub()
+                       Dim menu As New 臨時メニュー()
+                       menu.Show()
+                       Pump()
+                       Find(Of Button)(menu, "物件情報Button").PerformClick()
+                       Pump()
+                       Click(OpenForm(Of 物件情報)(), "貸主Button", DialogResult.OK)
+                       Dim form = OpenForm(Of 貸主情報)()
+                       Dim code = Find(Of ComboBox)(form, "貸主コードComboBox")
+                       Dim name = Find(Of TextBox)(form, "貸主名TextBox")
+                       Dim codes As New List(Of String)
+                       For Each person In {"新井一郎", "新井二郎"}
+                           Click(form, "新規登録Button", DialogResult.Yes)
+                           codes.Add(code.Text)
+                           name.Select()
+                           name.Text = person
+                           Find(Of TextBox)(form, "貸主ＭａｉｌTextBox").Select()
+                           Find(Of TextBox)(form, "貸主ＭａｉｌTextBox").Text = "arai@example.jp"
+                           Find(Of Button)(form, "変更Button").Select()
+                           Click(form, "変更Button", DialogResult.OK)
+                       Next
+                       Assert.Equal("新井二郎", LandlordName(codes(1)))
+
+                       code.Select()
+                       code.Text = codes(0)
+                       ' A click reaches 検索 only when the focus can leave the code box for it.
+                       Find(Of Button)(form, "検索Button").Select()
+                       Assert.Same(Find(Of Button)(form, "検索Button"), form.ActiveControl)
+                       Click(form, "検索Button")
+                       Assert.Equal("新井一郎", name.Text)
+                       Click(form, "変更Button", DialogResult.OK)
+                       Assert.Equal("新井一郎", LandlordName(codes(0)))
+                       Assert.Equal("新井二郎", LandlordName(codes(1)))
+
+                       Click(form, "最後へButton")
+                       Assert.Equal("新井二郎", name.Text)
+                       Click(form, "前へButton")
+                       Assert.Equal("新井一郎", name.Text)
+                       Click(form, "次へButton")
+                       Click(form, "削除Button", DialogResult.Yes, DialogResult.OK)
+                       Assert.Null(LandlordName(codes(1)))
+
+                       Dim printed = Logged(Sub() Click(form, "印刷Button"))
+                       Assert.Contains(printed, Function(l) l.EndsWith("OpenReport" & vbTab & "R貸主情報" & vbTab & "acViewPreview"))
+                       Assert.Equal(code.Text, Sql("SELECT コード抽出 FROM T抽出").Rows(0)(0))
+
+                       Click(form, "一覧表Button")
+                       Dim list = OpenForm(Of 貸主一覧表)()
+                       ChooseRow(list, codes(0))
+                       Dim grid = Find(Of DataGridView)(list, "T貸主DataGridView")
+                       Dim send = grid.Columns.OfType(Of DataGridViewButtonColumn)().Single()
+                       Dim mailed = Logged(Sub() Raise(grid, "OnCellContentClick", New DataGridViewCellEventArgs(send.Index, grid.CurrentRow.Index)))
+                       Assert.Contains(mailed, Function(l) l.Contains("Display" & vbTab & "arai@example.jp") AndAlso l.Contains("新井一郎"))
+                       list.Close()
+
+                       Click(form, "戻るButton")
+                       Assert.True(form.IsDisposed)
+                   End Sub)
+    End Sub
 
     <Fact>
     Public Sub Job1_a_landlord_found_by_code_shows_his_record_properties_and_bank()
@@ -75,7 +145,7 @@ Public Class LandlordTests
     End Sub
 
     <Fact>
-    Public Sub Job2_change_and_save_delete_after_confirmation_and_back()
+    Public Sub Job2_a_change_is_saved_and_a_delete_answered_no_keeps_the_landlord()
         EnsureDatabase()
         Landlord("00721", "佐藤一郎")
         Landlord("00722", "佐藤二郎")
@@ -86,26 +156,15 @@ Public Class LandlordTests
                        name.Select()
                        name.Text = "佐藤一郎（変更）"
                        Find(Of TextBox)(form, "貸主フリガナTextBox").Select()
-                       Using dialogs As New Dialogs(DialogResult.OK)
-                           MenuItem(form, "SaveMenuItem").PerformClick()
-                       End Using
+                       Click(form, "変更Button", DialogResult.OK)
                        Assert.Equal("佐藤一郎（変更）", LandlordName("00721"))
 
                        Search(form, "00722")
                        Using dialogs As New Dialogs(DialogResult.No)
-                           MenuItem(form, "DeleteMenuItem").PerformClick()
+                           Find(Of Button)(form, "削除Button").PerformClick()
                            Assert.Contains(dialogs.Shown, Function(t) t.Contains("00722") AndAlso t.Contains("削除しますか"))
                        End Using
                        Assert.Equal("佐藤二郎", LandlordName("00722"))
-                       Using dialogs As New Dialogs(DialogResult.Yes, DialogResult.OK)
-                           MenuItem(form, "DeleteMenuItem").PerformClick()
-                       End Using
-                       Assert.Null(LandlordName("00722"))
-                       Assert.Equal("佐藤一郎（変更）", LandlordName("00721"))
-
-                       MenuItem(form, "BackMenuItem").PerformClick()
-                       Pump()
-                       Assert.True(form.IsDisposed OrElse Not form.Visible)
                    End Sub)
     End Sub
 
@@ -224,9 +283,7 @@ Public Class LandlordTests
                        Find(Of Button)(form, "検索Button2").PerformClick()
                        Pump()
                        Assert.Equal("渡辺七郎", Find(Of TextBox)(form, "貸主名TextBox").Text)
-                       Using dialogs As New Dialogs(DialogResult.OK)
-                           MenuItem(form, "SaveMenuItem").PerformClick()
-                       End Using
+                       Click(form, "変更Button", DialogResult.OK)
                        Assert.Equal("渡辺六郎", LandlordName("00761"))
                        Assert.Equal("渡辺七郎", LandlordName("00762"))
 
