@@ -940,6 +940,7 @@ Partial Class 借主情報
         '
         '検索Button2
         '
+        Me.検索Button2.CausesValidation = False
         Me.検索Button2.Location = New System.Drawing.Point(492, 23)
         Me.検索Button2.Name = "検索Button2"
         Me.検索Button2.Size = New System.Drawing.Size(90, 30)

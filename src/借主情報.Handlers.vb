@@ -60,22 +60,22 @@ Partial Public Class 借主情報
         借主コードTextBox2.Text = コード
     End Sub
 
-    Private Sub MoveFirstMenuItem_Click(sender As Object, e As EventArgs) Handles MoveFirstMenuItem.Click
+    Private Sub MoveFirstMenuItem_Click(sender As Object, e As EventArgs) Handles MoveFirstMenuItem.Click, 最初へButton.Click
         Me.T借主BindingSource.MoveFirst()
         抽出()
     End Sub
 
-    Private Sub MovePrevMenuItem_Click(sender As Object, e As EventArgs) Handles MovePrevMenuItem.Click
+    Private Sub MovePrevMenuItem_Click(sender As Object, e As EventArgs) Handles MovePrevMenuItem.Click, 前へButton.Click
         Me.T借主BindingSource.MovePrevious()
         抽出()
     End Sub
 
-    Private Sub MoveNextMenuItem_Click(sender As Object, e As EventArgs) Handles MoveNextMenuItem.Click
+    Private Sub MoveNextMenuItem_Click(sender As Object, e As EventArgs) Handles MoveNextMenuItem.Click, 次へButton.Click
         Me.T借主BindingSource.MoveNext()
         抽出()
     End Sub
 
-    Private Sub MoveLastMenuItem_Click(sender As Object, e As EventArgs) Handles MoveLastMenuItem.Click
+    Private Sub MoveLastMenuItem_Click(sender As Object, e As EventArgs) Handles MoveLastMenuItem.Click, 最後へButton.Click
         Me.T借主BindingSource.MoveLast()
         抽出()
     End Sub
@@ -84,7 +84,7 @@ Partial Public Class 借主情報
     ''' Adds an empty lessee under the code after the highest one, e.g. 00042 after 00041. It is
     ''' written to the database by SaveMenuItem.
     ''' </summary>
-    Private Sub NewMenuItem_Click(sender As Object, e As EventArgs) Handles NewMenuItem.Click
+    Private Sub NewMenuItem_Click(sender As Object, e As EventArgs) Handles NewMenuItem.Click, 新規登録Button.Click
         If MsgBox("　　　　新規登録しますか？", vbYesNo + vbDefaultButton2) = vbNo Then Exit Sub
         Dim 最大 As Integer = 0
         For Each 行 As DataRow In Me.__街の不動産屋さん_SQLDataSet.T借主.Rows
@@ -99,7 +99,7 @@ Partial Public Class 借主情報
         キャプションLabel.Text = "新規登録します。入力後、保存して下さい。"
     End Sub
 
-    Private Sub SaveMenuItem_Click(sender As Object, e As EventArgs) Handles SaveMenuItem.Click
+    Private Sub SaveMenuItem_Click(sender As Object, e As EventArgs) Handles SaveMenuItem.Click, 変更Button.Click
         Me.Cursor = Cursors.WaitCursor
         Me.Validate()
         Me.T借主BindingSource.EndEdit()
@@ -110,7 +110,7 @@ Partial Public Class 借主情報
         MsgBox("                     保存しました。    ")
     End Sub
 
-    Private Sub DeleteMenuItem_Click(sender As Object, e As EventArgs) Handles DeleteMenuItem.Click
+    Private Sub DeleteMenuItem_Click(sender As Object, e As EventArgs) Handles DeleteMenuItem.Click, 削除Button.Click
         If Me.T借主BindingSource.Current Is Nothing Then Exit Sub
         If MsgBox("　　借主コード" & 借主コードComboBox.Text & "を削除しますか？", vbYesNo + vbDefaultButton2) = vbNo Then Exit Sub
         Me.T借主BindingSource.RemoveCurrent()
@@ -121,7 +121,7 @@ Partial Public Class 借主情報
         MsgBox("　　　　削除しました。")
     End Sub
 
-    Private Sub BackMenuItem_Click(sender As Object, e As EventArgs) Handles BackMenuItem.Click
+    Private Sub BackMenuItem_Click(sender As Object, e As EventArgs) Handles BackMenuItem.Click, 戻るButton.Click
         Me.Close()
     End Sub
 
@@ -195,6 +195,10 @@ Partial Public Class 借主情報
             vbNewLine & Sign
         oMail.To = Me.借主ＭａｉｌTextBox.Text
         oMail.Display()
+    End Sub
+
+    Private Sub 郵便番号LinkLabel_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles 郵便番号LinkLabel.LinkClicked
+        System.Diagnostics.Process.Start("https://www.post.japanpost.jp/zipcode/")
     End Sub
 
     Private Sub 市外局番LinkLabel_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles 市外局番LinkLabel.LinkClicked

@@ -2,6 +2,7 @@ Partial Public Class 入居者情報
     Inherits System.Windows.Forms.Form
 
     Private Sub 入居者情報_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Me.Q借主コンボボックスTableAdapter.Fill(Me.__街の不動産屋さん_SQLDataSet.Q借主コンボボックス)
         ' The code list is read before the residents, so the code box ends on the first resident's code.
         Me.Q入居者コンボボックスTableAdapter.Fill(Me.__街の不動産屋さん_SQLDataSet.Q入居者コンボボックス)
         Me.T入居者TableAdapter.Fill(Me.__街の不動産屋さん_SQLDataSet.T入居者)
@@ -12,6 +13,8 @@ Partial Public Class 入居者情報
         Me.Q入居者件数TableAdapter.Fill(Me.__街の不動産屋さん_SQLDataSet.Q入居者件数)
         Me.Q入居者最終コードTableAdapter.Fill(Me.__街の不動産屋さん_SQLDataSet.Q入居者最終コード)
     End Sub
+
+#Region "検索・移動・登録・保存・削除"
 
     ''' <summary>
     ''' Looks up the code in 入居者コードComboBox, which is how 物件情報 and 入居者一覧表 hand a resident
@@ -25,8 +28,7 @@ Partial Public Class 入居者情報
         For i = 0 To Me.T入居者BindingSource.Count - 1
             If CType(Me.T入居者BindingSource(i), DataRowView)("入居者コード").ToString = コード Then
                 Me.T入居者BindingSource.Position = i
-                Me.Q入居者抽出TableAdapter.Fill(Me.__街の不動産屋さん_SQLDataSet.Q入居者抽出, CInt(Val(コード)))
-                入居者コードTextBox2.Text = コード
+                抽出()
                 キャプションLabel.Text = "検索しました。"
                 Exit Sub
             End If
@@ -34,7 +36,56 @@ Partial Public Class 入居者情報
         MsgBox("　　　入居者コード" & コード & "は登録されていません。")
     End Sub
 
-    Private Sub T入居者BindingNavigatorSaveItem_Click(sender As Object, e As EventArgs) Handles T入居者BindingNavigatorSaveItem.Click, SaveMenuItem.Click
+    ''' <summary>
+    ''' Shows the properties of the current resident (Q入居者抽出) and keeps his code in 入居者コードTextBox2.
+    ''' </summary>
+    Private Sub 抽出()
+        Dim コード As String = ""
+        If Me.T入居者BindingSource.Current IsNot Nothing Then コード = CType(Me.T入居者BindingSource.Current, DataRowView)("入居者コード").ToString
+        Me.Q入居者抽出TableAdapter.Fill(Me.__街の不動産屋さん_SQLDataSet.Q入居者抽出, CInt(Val(コード)))
+        入居者コードTextBox2.Text = コード
+    End Sub
+
+    Private Sub MoveFirstMenuItem_Click(sender As Object, e As EventArgs) Handles MoveFirstMenuItem.Click, 最初へButton.Click
+        Me.T入居者BindingSource.MoveFirst()
+        抽出()
+    End Sub
+
+    Private Sub MovePrevMenuItem_Click(sender As Object, e As EventArgs) Handles MovePrevMenuItem.Click, 前へButton.Click
+        Me.T入居者BindingSource.MovePrevious()
+        抽出()
+    End Sub
+
+    Private Sub MoveNextMenuItem_Click(sender As Object, e As EventArgs) Handles MoveNextMenuItem.Click, 次へButton.Click
+        Me.T入居者BindingSource.MoveNext()
+        抽出()
+    End Sub
+
+    Private Sub MoveLastMenuItem_Click(sender As Object, e As EventArgs) Handles MoveLastMenuItem.Click, 最後へButton.Click
+        Me.T入居者BindingSource.MoveLast()
+        抽出()
+    End Sub
+
+    ''' <summary>
+    ''' Adds an empty resident under the code after the highest one, e.g. 00042 after 00041. It is
+    ''' written to the database by 変更Button.
+    ''' </summary>
+    Private Sub NewMenuItem_Click(sender As Object, e As EventArgs) Handles NewMenuItem.Click, 新規登録Button.Click
+        If MsgBox("　　　　新規登録しますか？", vbYesNo + vbDefaultButton2) = vbNo Then Exit Sub
+        Dim 最大 As Integer = 0
+        For Each 行 As DataRow In Me.__街の不動産屋さん_SQLDataSet.T入居者.Rows
+            If 行.RowState <> DataRowState.Deleted AndAlso Val(行("入居者コード").ToString) > 最大 Then 最大 = CInt(Val(行("入居者コード").ToString))
+        Next
+        Dim 新行 = CType(Me.T入居者BindingSource.AddNew(), DataRowView)
+        ' Mono's AddNew leaves the position where it was, so the new row is made current here.
+        Me.T入居者BindingSource.Position = Me.T入居者BindingSource.IndexOf(新行)
+        新行("入居者コード") = (最大 + 1).ToString("D5")
+        入居者コードComboBox.Text = (最大 + 1).ToString("D5")
+        抽出()
+        キャプションLabel.Text = "新規登録します。入力後、保存して下さい。"
+    End Sub
+
+    Private Sub T入居者BindingNavigatorSaveItem_Click(sender As Object, e As EventArgs) Handles T入居者BindingNavigatorSaveItem.Click, SaveMenuItem.Click, 変更Button.Click
         Me.Cursor = Cursors.WaitCursor
         Me.Validate()
         Me.T入居者BindingSource.EndEdit()
@@ -45,11 +96,105 @@ Partial Public Class 入居者情報
         MsgBox("                     保存しました。    ")
     End Sub
 
+    Private Sub DeleteMenuItem_Click(sender As Object, e As EventArgs) Handles DeleteMenuItem.Click, 削除Button.Click
+        If Me.T入居者BindingSource.Current Is Nothing Then Exit Sub
+        If MsgBox("　　入居者コード" & 入居者コードComboBox.Text & "を削除しますか？", vbYesNo + vbDefaultButton2) = vbNo Then Exit Sub
+        Me.T入居者BindingSource.RemoveCurrent()
+        Me.TableAdapterManager.UpdateAll(Me.__街の不動産屋さん_SQLDataSet)
+        件数()
+        抽出()
+        キャプションLabel.Text = "削除しました。"
+        MsgBox("　　　　削除しました。")
+    End Sub
+
+    Private Sub BackMenuItem_Click(sender As Object, e As EventArgs) Handles BackMenuItem.Click, 戻るButton.Click
+        Me.Close()
+    End Sub
+
+    ''' <summary>
+    ''' Asks before abandoning the work, then closes every open form but the first, as 借主情報's
+    ''' メニュー does.
+    ''' </summary>
+    Private Sub メニューButton_Click(sender As Object, e As EventArgs) Handles メニューButton.Click
+        If MsgBox("　　処理を中止します。よろしいですか？", MsgBoxStyle.YesNo Or MsgBoxStyle.DefaultButton2) = vbNo Then Exit Sub
+        For i As Integer = System.Windows.Forms.Application.OpenForms.Count - 1 To 1 Step -1
+            System.Windows.Forms.Application.OpenForms(i).Close()
+        Next
+    End Sub
+
+#End Region
+
+#Region "物件・一覧表・印刷・転記"
+
+    ''' <summary>
+    ''' Opens the chosen property of the resident in 物件情報, as 借主情報 opens his.
+    ''' </summary>
+    Private Sub 開くButton_Click(sender As Object, e As EventArgs) Handles 開くButton.Click, 入居者抽出DataGridView.DoubleClick
+        If 入居者抽出DataGridView.CurrentRow Is Nothing Then Exit Sub
+        Dim CNum As Integer = Val(入居者抽出DataGridView.CurrentRow.Cells(0).Value.ToString)
+
+        物件情報.Show()
+        物件情報.物件コードComboBox.Text = CNum.ToString("D5")
+        物件情報.検索Button2.PerformClick()
+    End Sub
+
     Private Sub 一覧表Button_Click(sender As Object, e As EventArgs) Handles 一覧表Button.Click
         If frm_nkji Is Nothing OrElse frm_nkji.IsDisposed Then
             frm_nkji = New 入居者一覧表()
         End If
         frm_nkji.Show()
     End Sub
+
+    ''' <summary>
+    ''' Prints the resident's sheet from the print database, which takes the resident from T抽出,
+    ''' as 借主情報 prints the lessee's.
+    ''' </summary>
+    Private Sub 印刷Button_Click(sender As Object, e As EventArgs) Handles 印刷Button.Click
+        Me.Cursor = Cursors.WaitCursor
+        Dim 抽出表 = Me.__街の不動産屋さん_SQLDataSet.T抽出
+        Me.T抽出TableAdapter.Fill(抽出表)
+        If 抽出表.Count = 0 Then
+            抽出表.AddT抽出Row("1", 入居者コードComboBox.Text)
+        Else
+            For Each 行 In 抽出表
+                行.コード抽出 = 入居者コードComboBox.Text
+            Next
+        End If
+        Me.T抽出TableAdapter.Update(抽出表)
+
+        Dim Access As Object = CreateObject("Access.Application")
+        Access.OpenCurrentDataBase(My.Application.Info.DirectoryPath & "\「街の不動産屋さん」印刷プロジェクト.accdb")
+        Access.Visible = True
+        Access.DoCmd.OpenReport("R入居者情報", Microsoft.Office.Interop.Access.AcView.acViewPreview)
+        Access = Nothing
+        Me.Cursor = Cursors.Default
+    End Sub
+
+    ''' <summary>
+    ''' Copies the name and reading of the lessee chosen in 借主コードComboBox to the resident, where
+    ''' the lessee lives in the property himself.
+    ''' </summary>
+    Private Sub 借主転記Button_Click(sender As Object, e As EventArgs) Handles 借主転記Button.Click
+        If Me.T入居者BindingSource.Current Is Nothing OrElse Me.Q借主コンボボックスBindingSource.Current Is Nothing Then Exit Sub
+        Dim 借主 = CType(Me.Q借主コンボボックスBindingSource.Current, DataRowView)
+        Dim 入居者 = CType(Me.T入居者BindingSource.Current, DataRowView)
+        入居者("入居者名") = 借主("借主名")
+        入居者("入居者フリガナ") = 借主("借主フリガナ")
+        Me.T入居者BindingSource.ResetCurrentItem()
+    End Sub
+
+#End Region
+
+#Region "リンク"
+
+    Private Sub 郵便番号LinkLabel_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles 郵便番号LinkLabel.LinkClicked, 郵便番号LinkLabel2.LinkClicked, 郵便番号LinkLabel3.LinkClicked
+        System.Diagnostics.Process.Start("https://www.post.japanpost.jp/zipcode/")
+    End Sub
+
+    Private Sub 市外局番LinkLabel_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles 市外局番LinkLabel.LinkClicked
+        System.Diagnostics.Process.Start("https://www.soumu.go.jp/main_sosiki/joho_tsusin/top/tel_number/shigai_list.html")
+    End Sub
+
+#End Region
 
 End Class
