@@ -176,11 +176,11 @@ Partial Public Class 入居者情報
     ''' </summary>
     Private Sub 借主転記Button_Click(sender As Object, e As EventArgs) Handles 借主転記Button.Click
         If Me.T入居者BindingSource.Current Is Nothing OrElse Me.Q借主コンボボックスBindingSource.Current Is Nothing Then Exit Sub
-        Dim 借主 = CType(Me.Q借主コンボボックスBindingSource.Current, DataRowView)
-        Dim 入居者 = CType(Me.T入居者BindingSource.Current, DataRowView)
-        入居者("入居者名") = 借主("借主名")
-        入居者("入居者フリガナ") = 借主("借主フリガナ")
-        Me.T入居者BindingSource.ResetCurrentItem()
+        入居者名TextBox.Text = 借主名TextBox.Text
+        入居者フリガナTextBox.Text = CType(Me.Q借主コンボボックスBindingSource.Current, DataRowView)("借主フリガナ").ToString
+        ' Under Mono a box's value reaches its row only when the box loses the focus, so both are written here.
+        入居者名TextBox.DataBindings("Text").WriteValue()
+        入居者フリガナTextBox.DataBindings("Text").WriteValue()
     End Sub
 
 #End Region

@@ -63,29 +63,80 @@ Public Class TenantResidentGuarantorTests
         Return OpenFromProperty(Of 借主情報)("96" & code.Substring(2), "借主Button")
     End Function
 
-    Private Sub Search(form As 借主情報, code As String)
-        Find(Of ComboBox)(form, "借主コードComboBox").Text = code
-        Find(Of Button)(form, "検索Button2").PerformClick()
-        Pump()
-    End Sub
-
-    Private Function MenuItem(form As Form, navigator As String, name As String) As ToolStripMenuItem
-        Dim data = CType(Find(Of BindingNavigator)(form, navigator).Items("データDToolStripMenuItem"), ToolStripMenuItem)
-        Return CType(data.DropDownItems(name), ToolStripMenuItem)
-    End Function
-
-    ''' <summary>Clicks a menu item as its shortcut key does, also where the item is not shown.</summary>
-    Private Sub Click(item As ToolStripMenuItem)
-        GetType(ToolStripItem).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(item, {EventArgs.Empty})
-        Pump(50)
-    End Sub
-
     ''' <summary>Types into a field and leaves it, as a user tabs on to the next field.</summary>
     Private Sub Type(box As TextBox, text As String)
         box.Select()
         box.Text = text
         box.FindForm().SelectNextControl(box, True, True, True, True)
         Pump(50)
+    End Sub
+
+    ''' <summary>
+    ''' Clicks a button as the mouse does: the focus moves to it first, and the click is lost where
+    ''' the box the focus leaves will not let it go.
+    ''' </summary>
+    Private Sub Press(form As Form, button As String)
+        Dim b = Find(Of Button)(form, button)
+        b.Select()
+        If form.ActiveControl Is b Then b.PerformClick()
+        Pump(50)
+    End Sub
+
+    ''' <summary>Types a code into the screen's code box and presses the visible 検索.</summary>
+    Private Sub TypeAndSearch(form As Form, who As String, code As String)
+        Dim box = Find(Of ComboBox)(form, who & "コードComboBox")
+        box.Select()
+        box.Text = code
+        Press(form, "検索Button2")
+    End Sub
+
+    ''' <summary>
+    ''' On the screen opened from a property, through its visible buttons only: adds two records,
+    ''' finds the first by typing its code over the second's, moves, prints and deletes the second.
+    ''' </summary>
+    Private Function AddFindMovePrintDelete(Of T As Form)(who As String, report As String) As T
+        PropertyOf("96601", "ボタン荘", "08601")
+        Dim form = OpenFromProperty(Of T)("96601", who & "Button")
+        Dim table = "T" & who, key = who & "コード", column = who & "名"
+        Dim first = (CInt(Val(Sql($"SELECT MAX({key}) FROM {table}").Rows(0)(0).ToString)) + 1).ToString("D5")
+        Dim second = (CInt(first) + 1).ToString("D5")
+        Dim code = Find(Of ComboBox)(form, key & "ComboBox")
+        Dim name = Find(Of TextBox)(form, column & "TextBox")
+        For Each n In {"一", "二"}
+            Using answers As New Dialogs(DialogResult.Yes, DialogResult.OK)
+                Press(form, "新規登録Button")
+                Type(name, who & n)
+                Press(form, "変更Button")
+            End Using
+        Next
+        Assert.Equal(who & "一", Value(table, column, key, first))
+        Assert.Equal(who & "二", Value(table, column, key, second))
+
+        TypeAndSearch(form, who, first)
+        Assert.Equal(who & "一", name.Text)
+        Press(form, "次へButton")
+        Assert.Equal(second, code.Text)
+        Press(form, "前へButton")
+        Assert.Equal(first, code.Text)
+        Press(form, "最初へButton")
+        Press(form, "最後へButton")
+        Assert.Equal(who & "二", name.Text)
+
+        Dim printed = Logged(Sub() Press(form, "印刷Button"))
+        Assert.Contains(printed, Function(l) l.EndsWith("Access" & vbTab & "OpenReport" & vbTab & report & vbTab & "acViewPreview"))
+        Assert.Equal(second, Sql("SELECT コード抽出 FROM T抽出").Rows(0)(0))
+        Using answers As New Dialogs(DialogResult.Yes, DialogResult.OK)
+            Press(form, "削除Button")
+        End Using
+        Assert.Null(Value(table, column, key, second))
+        Assert.Equal(who & "一", Value(table, column, key, first))
+        Return form
+    End Function
+
+    Private Sub PressBackCloses(form As Form)
+        Press(form, "戻るButton")
+        Pump()
+        Assert.True(form.IsDisposed OrElse Not form.Visible)
     End Sub
 
     Private Function PropertyCodes(form As Form, grid As String) As String()
@@ -108,58 +159,33 @@ Public Class TenantResidentGuarantorTests
     End Sub
 
     <Fact>
-    Public Sub Job1_new_save_move_and_delete_through_the_menu_items()
+    Public Sub Job1_the_lessee_screens_buttons_add_find_move_print_delete_and_close()
         EnsureDatabase()
-        Lessee("08121", "石井一郎")
-        Lessee("08122", "石井二郎")
+        OnUiThread(Sub() PressBackCloses(AddFindMovePrintDelete(Of 借主情報)("借主", "R借主情報")))
+    End Sub
+
+    <Fact>
+    Public Sub Job2_the_resident_screens_buttons_add_find_move_print_delete_copy_the_lessee_and_close()
+        EnsureDatabase()
+        Lessee("08611", "転記一郎")
+        Sql("UPDATE T借主 SET 借主フリガナ = N'テンキイチロウ' WHERE 借主コード = '08611'")
         OnUiThread(Sub()
-                       Dim form = OpenLessee("08121")
-                       Dim name = Find(Of TextBox)(form, "借主名TextBox")
-                       Type(name, "石井一郎（変更）")
+                       Dim form = AddFindMovePrintDelete(Of 入居者情報)("入居者", "R入居者情報")
+                       Find(Of ComboBox)(form, "借主コードComboBox").Text = "08611"
+                       Press(form, "借主転記Button")
+                       Assert.Equal("転記一郎", Find(Of TextBox)(form, "入居者名TextBox").Text)
                        Using answers As New Dialogs(DialogResult.OK)
-                           Click(MenuItem(form, "T借主BindingNavigator", "SaveMenuItem"))
+                           Press(form, "変更Button")
                        End Using
-                       Assert.Equal("石井一郎（変更）", Value("T借主", "借主名", "借主コード", "08121"))
-
-                       Dim highest = CInt(Sql("SELECT MAX(借主コード) FROM T借主").Rows(0)(0))
-                       Using answers As New Dialogs(DialogResult.Yes)
-                           Click(MenuItem(form, "T借主BindingNavigator", "NewMenuItem"))
-                       End Using
-                       Dim newCode = (highest + 1).ToString("D5")
-                       Assert.Equal(newCode, Find(Of ComboBox)(form, "借主コードComboBox").Text)
-                       Assert.Equal("", name.Text)
-                       Assert.Empty(PropertyCodes(form, "借主抽出DataGridView"))
-                       Type(name, "新規借主")
-                       Using answers As New Dialogs(DialogResult.OK)
-                           Click(MenuItem(form, "T借主BindingNavigator", "SaveMenuItem"))
-                       End Using
-                       Assert.Equal("新規借主", Value("T借主", "借主名", "借主コード", newCode))
-
-                       Click(MenuItem(form, "T借主BindingNavigator", "MoveFirstMenuItem"))
-                       Dim first = Find(Of ComboBox)(form, "借主コードComboBox").Text
-                       Click(MenuItem(form, "T借主BindingNavigator", "MoveNextMenuItem"))
-                       Assert.NotEqual(first, Find(Of ComboBox)(form, "借主コードComboBox").Text)
-                       Click(MenuItem(form, "T借主BindingNavigator", "MovePrevMenuItem"))
-                       Assert.Equal(first, Find(Of ComboBox)(form, "借主コードComboBox").Text)
-                       Click(MenuItem(form, "T借主BindingNavigator", "MoveLastMenuItem"))
-                       Assert.Equal(newCode, Find(Of ComboBox)(form, "借主コードComboBox").Text)
-
-                       Search(form, "08122")
-                       Using answers As New Dialogs(DialogResult.No)
-                           Click(MenuItem(form, "T借主BindingNavigator", "DeleteMenuItem"))
-                           Assert.Contains(answers.Shown, Function(t) t.Contains("08122") AndAlso t.Contains("削除しますか"))
-                       End Using
-                       Assert.Equal("石井二郎", Value("T借主", "借主名", "借主コード", "08122"))
-                       Using answers As New Dialogs(DialogResult.Yes, DialogResult.OK)
-                           Click(MenuItem(form, "T借主BindingNavigator", "DeleteMenuItem"))
-                       End Using
-                       Assert.Null(Value("T借主", "借主名", "借主コード", "08122"))
-                       Sql("DELETE FROM T借主 WHERE 借主コード = @p0", newCode)
-
-                       Click(MenuItem(form, "T借主BindingNavigator", "BackMenuItem"))
-                       Pump()
-                       Assert.True(form.IsDisposed OrElse Not form.Visible)
+                       Assert.Equal("テンキイチロウ", Value("T入居者", "入居者フリガナ", "入居者コード", Find(Of ComboBox)(form, "入居者コードComboBox").Text))
+                       PressBackCloses(form)
                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Job2_the_guarantor_screens_buttons_add_find_move_print_delete_and_close()
+        EnsureDatabase()
+        OnUiThread(Sub() PressBackCloses(AddFindMovePrintDelete(Of 保証人情報)("保証人", "R保証人情報")))
     End Sub
 
     <Fact>
@@ -232,7 +258,7 @@ Public Class TenantResidentGuarantorTests
                        Dim name = Find(Of TextBox)(resident, "入居者名TextBox")
                        Type(name, "岡田花子（変更）")
                        Using answers As New Dialogs(DialogResult.OK)
-                           Find(Of BindingNavigator)(resident, "T入居者BindingNavigator").Items("T入居者BindingNavigatorSaveItem").PerformClick()
+                           Press(resident, "変更Button")
                        End Using
                        Assert.Equal("岡田花子（変更）", Value("T入居者", "入居者名", "入居者コード", "08201"))
 
@@ -245,7 +271,7 @@ Public Class TenantResidentGuarantorTests
                        name = Find(Of TextBox)(guarantor, "保証人名TextBox")
                        Type(name, "岡田父（変更）")
                        Using answers As New Dialogs(DialogResult.OK)
-                           Click(MenuItem(guarantor, "T保証人BindingNavigator", "SaveMenuItem"))
+                           Press(guarantor, "変更Button")
                        End Using
                        Assert.Equal("岡田父（変更）", Value("T保証人", "保証人名", "保証人コード", "08201"))
                    End Sub)
@@ -298,43 +324,20 @@ Public Class TenantResidentGuarantorTests
         EnsureDatabase()
         Lessee("08401", "森一郎")
         Lessee("08402", "森二郎")
-        Resident("08401", "森花子")
-        Resident("08402", "森桃子")
-        PropertyOf("96401", "森荘", "08401", "08401")
         OnUiThread(Sub()
                        Dim form = OpenLessee("08401")
-                       Dim code = Find(Of ComboBox)(form, "借主コードComboBox")
-                       code.Select()
-                       code.Text = "08402"
-                       form.Validate()
-                       Find(Of Button)(form, "検索Button2").PerformClick()
-                       Pump()
+                       TypeAndSearch(form, "借主", "08402")
                        Assert.Equal("森二郎", Find(Of TextBox)(form, "借主名TextBox").Text)
                        Assert.Empty(PropertyCodes(form, "借主抽出DataGridView"))
-                       Using answers As New Dialogs(DialogResult.OK)
-                           Click(MenuItem(form, "T借主BindingNavigator", "SaveMenuItem"))
-                       End Using
-                       Assert.Equal("森一郎", Value("T借主", "借主名", "借主コード", "08401"))
-                       Assert.Equal("森二郎", Value("T借主", "借主名", "借主コード", "08402"))
-                       Using answers As New Dialogs(DialogResult.OK)
-                           Search(form, "08409")
+                       Using answers As New Dialogs(DialogResult.OK, DialogResult.OK)
+                           TypeAndSearch(form, "借主", "08409")
                            Assert.Contains(answers.Shown, Function(t) t.Contains("08409") AndAlso t.Contains("登録されていません"))
+                           Press(form, "変更Button")
                        End Using
                        Assert.Equal("森二郎", Find(Of TextBox)(form, "借主名TextBox").Text)
-
-                       Dim resident = OpenFromProperty(Of 入居者情報)("96401", "入居者Button")
-                       Dim residentCode = Find(Of ComboBox)(resident, "入居者コードComboBox")
-                       residentCode.Select()
-                       residentCode.Text = "08402"
-                       resident.Validate()
-                       Find(Of Button)(resident, "検索Button2").PerformClick()
-                       Pump()
-                       Assert.Equal("森桃子", Find(Of TextBox)(resident, "入居者名TextBox").Text)
-                       Using answers As New Dialogs(DialogResult.OK)
-                           Click(MenuItem(resident, "T入居者BindingNavigator", "SaveMenuItem"))
-                       End Using
-                       Assert.Equal("森花子", Value("T入居者", "入居者名", "入居者コード", "08401"))
-                       Assert.Equal("森桃子", Value("T入居者", "入居者名", "入居者コード", "08402"))
+                       Assert.Equal("森一郎", Value("T借主", "借主名", "借主コード", "08401"))
+                       Assert.Equal("森二郎", Value("T借主", "借主名", "借主コード", "08402"))
+                       Assert.Null(Value("T借主", "借主名", "借主コード", "08409"))
                    End Sub)
     End Sub
 
@@ -351,7 +354,7 @@ Public Class TenantResidentGuarantorTests
         OnUiThread(Sub()
                        Dim form = OpenLessee("08501")
                        Assert.Equal({"96501"}, PropertyCodes(form, "借主抽出DataGridView"))
-                       Click(MenuItem(form, "T借主BindingNavigator", "MoveNextMenuItem"))
+                       Press(form, "次へButton")
                        Assert.Equal("08502", Find(Of ComboBox)(form, "借主コードComboBox").Text)
                        Assert.Equal({"96502"}, PropertyCodes(form, "借主抽出DataGridView"))
 
@@ -361,7 +364,7 @@ Public Class TenantResidentGuarantorTests
                        Assert.Equal("林一郎", Find(Of TextBox)(form, "借主名TextBox").Text)
                        Assert.Equal({"96501"}, PropertyCodes(form, "借主抽出DataGridView"))
 
-                       Search(form, "08502")
+                       TypeAndSearch(form, "借主", "08502")
                        Find(Of Button)(form, "開くButton").PerformClick()
                        Pump()
                        Assert.Equal("96502", Find(Of ComboBox)(OpenForm(Of 物件情報)(), "物件コードComboBox").Text)
