@@ -42,6 +42,9 @@ CREATE TABLE dbo.[T会社情報] (
 )
 GO
 
+INSERT INTO dbo.[T会社情報] ([会社名], [登録年月日], [有効期限年月日], [全面表示]) VALUES (N'', GETDATE(), GETDATE(), 0)
+GO
+
 CREATE TABLE dbo.[T物件情報] (
     [物件コード] nvarchar(5) NOT NULL,
     [種類] nvarchar(5) NULL,
@@ -934,6 +937,9 @@ CREATE TABLE dbo.[T設備項目] (
     [設備３０] nvarchar(50) NULL,
     CONSTRAINT [PK_T設備項目] PRIMARY KEY ([設備１])
 )
+GO
+
+INSERT INTO dbo.[T設備項目] ([設備１]) VALUES (N'')
 GO
 
 CREATE TABLE dbo.[Tセキュリティ] (
