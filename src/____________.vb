@@ -98,6 +98,7 @@ Public Class 全テーブルデータ一括削除
 
                     MsgBox("                     削除しました。    ")
 
+                    会社情報.ValidateChildren()     ' the blanked boxes write to the row (Mono's Validate does not)
                     会社情報.保存Button.PerformClick()     '保存ボタンをクリックする。
                     会社情報.Close()
                     会社情報.Show()

@@ -231,6 +231,7 @@ Public Class CompanyTests
                    End Sub)
         Assert.Equal(0, Count("T物件情報", "物件コード = @p0", "90601"))
         Assert.Equal(0, Count("T担当者", "担当者コード = @p0", "9061"))
+        Assert.Equal("||", $"{Profile()("会社名")}|{Profile()("住所１")}|{Profile()("銀行名")}")
     End Sub
 
     ' ---- 5. bulk export ----
