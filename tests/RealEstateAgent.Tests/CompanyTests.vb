@@ -84,7 +84,60 @@ Public Class CompanyTests
         Sql("INSERT INTO T物件情報 (物件コード, 物件名称, 入居有無, 賃料, 指定場所) VALUES (@p0, @p1, N'無', 50000, @p2)", code, name, note)
     End Sub
 
+    ''' <summary>Runs work on a database of its own, made from the schema on first use, as a new user's is.</summary>
+    Private Shared Sub OnNewDatabase(work As Action)
+        EnsureDatabase()
+        Dim usual = ConnectionString
+        SetConnectionString(usual.Replace("「街の不動産屋さん」SQL", "new-" & Guid.NewGuid().ToString("N")))
+        Try
+            work()
+        Finally
+            SetConnectionString(usual)
+        End Try
+    End Sub
+
     ' ---- 1. the company profile ----
+
+    <Fact>
+    Public Sub On_a_new_database_保存_saves_a_profile_that_reopens_with_every_value()
+        OnNewDatabase(Sub()
+                          OnUiThread(Sub()
+                                         Dim form = OpenCompany()
+                                         Type(form, "会社名TextBox", "新規不動産")
+                                         Type(form, "住所１TextBox", "港区芝公園2")
+                                         Using New Dialogs()
+                                             Click(form, "保存Button")
+                                         End Using
+                                         form.Close()
+                                         form = OpenCompany()
+                                         Assert.Equal("新規不動産|港区芝公園2", Find(Of TextBox)(form, "会社名TextBox").Text & "|" & Find(Of TextBox)(form, "住所１TextBox").Text)
+                                     End Sub)
+                          Assert.Equal("新規不動産", Profile()("会社名"))
+                      End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub On_a_new_database_設備登録_saves_items_that_reopen()
+        OnNewDatabase(Sub()
+                          OnUiThread(Sub()
+                                         Dim menu As New 臨時メニュー()
+                                         menu.Show()
+                                         Click(menu, "設備登録Button")
+                                         Dim form As Form = OpenForm(Of 設備登録)()
+                                         Find(Of CheckBox)(form, "ロック").Checked = False
+                                         Type(form, "Equipment1TextBox", "エアコン")
+                                         Type(form, "Equipment30TextBox", "宅配ボックス")
+                                         Using New Dialogs()
+                                             Click(form, "保存Button")
+                                         End Using
+                                         Click(form, "戻るButton")
+                                         Click(menu, "設備登録Button")
+                                         form = OpenForm(Of 設備登録)()
+                                         Assert.Equal("エアコン|宅配ボックス", Find(Of TextBox)(form, "Equipment1TextBox").Text & "|" & Find(Of TextBox)(form, "Equipment30TextBox").Text)
+                                     End Sub)
+                          Assert.Equal("エアコン", Sql("SELECT 設備１ FROM T設備項目").Rows(0)(0))
+                      End Sub)
+    End Sub
 
     <Fact>
     Public Sub Profile_opens_filled_and_保存_writes_it()

@@ -67,7 +67,7 @@ Public Module TestSupport
     ''' <summary>The program's connection setting, as My.MySettings reads it.</summary>
     Public Property ConnectionString As String
 
-    Private Sub SetConnectionString(value As String)
+    Public Sub SetConnectionString(value As String)
         ConnectionString = value
         Dim settingsType = GetType(臨時メニュー).Assembly.GetType("RealEstateAgent.My.MySettings")
         Dim settings = CType(settingsType.GetProperty("Default").GetValue(Nothing), System.Configuration.ApplicationSettingsBase)
