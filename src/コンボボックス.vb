@@ -10,6 +10,7 @@ Public Class コンボボックス
 
     Private Sub Tその他コンボBindingNavigatorSaveItem_Click(sender As Object, e As EventArgs) Handles Tその他コンボBindingNavigatorSaveItem.Click
         Me.Validate()
+        Me.Tその他コンボDataGridView.EndEdit()
         Me.Tその他コンボBindingSource.EndEdit()
         Me.Tその他コンボTableAdapter.Update(Me.__街の不動産屋さん_SQLDataSet.Tその他コンボ)
         ' Reloading gives added rows the 連番 the database assigned.

@@ -14,6 +14,7 @@ Public Class 修理管理情報
 
     Private Sub T修理BindingNavigatorSaveItem_Click(sender As Object, e As EventArgs) Handles T修理BindingNavigatorSaveItem.Click
         Me.Validate()
+        Me.T修理DataGridView.EndEdit()
         Me.T修理BindingSource.EndEdit()
         Me.T修理TableAdapter.Update(Me.__街の不動産屋さん_SQLDataSet.T修理)
         ' Reloading gives added rows the 明細コード the database assigned.

@@ -14,6 +14,7 @@ Public Class 入金管理情報
 
     Private Sub T管理BindingNavigatorSaveItem_Click(sender As Object, e As EventArgs) Handles T管理BindingNavigatorSaveItem.Click
         Me.Validate()
+        Me.T管理DataGridView.EndEdit()
         Me.T管理BindingSource.EndEdit()
         Me.T管理TableAdapter.Update(Me.__街の不動産屋さん_SQLDataSet.T管理)
         ' Reloading gives added rows the 明細コード the database assigned.

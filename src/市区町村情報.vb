@@ -6,6 +6,7 @@ Public Class 市区町村情報
 
     Private Sub T市区町村BindingNavigatorSaveItem_Click(sender As Object, e As EventArgs) Handles T市区町村BindingNavigatorSaveItem.Click
         Me.Validate()
+        Me.T市区町村DataGridView.EndEdit()
         Me.T市区町村BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.__街の不動産屋さん_SQLDataSet)
         MsgBox("                     保存しました。    ")

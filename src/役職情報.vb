@@ -6,6 +6,7 @@ Public Class 役職情報
 
     Private Sub T役職BindingNavigatorSaveItem_Click(sender As Object, e As EventArgs) Handles T役職BindingNavigatorSaveItem.Click
         Me.Validate()
+        Me.T役職DataGridView.EndEdit()
         Me.T役職BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.__街の不動産屋さん_SQLDataSet)
         MsgBox("                     保存しました。    ")

@@ -14,6 +14,7 @@ Public Class 損害保険管理
 
     Private Sub T損害保険BindingNavigatorSaveItem_Click(sender As Object, e As EventArgs) Handles T損害保険BindingNavigatorSaveItem.Click
         Me.Validate()
+        Me.T損害保険DataGridView.EndEdit()
         Me.T損害保険BindingSource.EndEdit()
         Me.T損害保険TableAdapter.Update(Me.__街の不動産屋さん_SQLDataSet.T損害保険)
         ' Reloading gives added rows the 明細コード the database assigned.

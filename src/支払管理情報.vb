@@ -14,6 +14,7 @@ Public Class 支払管理情報
 
     Private Sub T支払BindingNavigatorSaveItem_Click(sender As Object, e As EventArgs) Handles T支払BindingNavigatorSaveItem.Click
         Me.Validate()
+        Me.T支払DataGridView.EndEdit()
         Me.T支払BindingSource.EndEdit()
         Me.T支払TableAdapter.Update(Me.__街の不動産屋さん_SQLDataSet.T支払)
         ' Reloading gives added rows the 明細コード the database assigned.

@@ -6,6 +6,7 @@ Public Class 等級情報
 
     Private Sub T等級BindingNavigatorSaveItem_Click(sender As Object, e As EventArgs) Handles T等級BindingNavigatorSaveItem.Click
         Me.Validate()
+        Me.T等級DataGridView.EndEdit()
         Me.T等級BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.__街の不動産屋さん_SQLDataSet)
         MsgBox("                     保存しました。    ")

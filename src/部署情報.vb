@@ -6,6 +6,7 @@ Public Class 部署情報
 
     Private Sub T部署BindingNavigatorSaveItem_Click(sender As Object, e As EventArgs) Handles T部署BindingNavigatorSaveItem.Click
         Me.Validate()
+        Me.T部署DataGridView.EndEdit()
         Me.T部署BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.__街の不動産屋さん_SQLDataSet)
         MsgBox("                     保存しました。    ")
