@@ -24,6 +24,7 @@ Public Class 市区町村情報
 
     Private Sub 保存Button_Click(sender As Object, e As EventArgs) Handles 保存Button.Click
         Me.Validate()
+        Me.T市区町村DataGridView.EndEdit()
         Me.T市区町村BindingSource.EndEdit()
         Me.T市区町村TableAdapter.Update(Me.__街の不動産屋さん_SQLDataSet.T市区町村)
         MsgBox("                     保存しました。    ")

@@ -22,6 +22,7 @@ Public Class 役職情報
 
     Private Sub 保存Button_Click(sender As Object, e As EventArgs) Handles 保存Button.Click
         Me.Validate()
+        Me.T役職DataGridView.EndEdit()
         Me.T役職BindingSource.EndEdit()
         Me.T役職TableAdapter.Update(Me.__街の不動産屋さん_SQLDataSet.T役職)
         MsgBox("                     保存しました。    ")

@@ -22,6 +22,7 @@ Public Class 等級情報
 
     Private Sub 保存Button_Click(sender As Object, e As EventArgs) Handles 保存Button.Click
         Me.Validate()
+        Me.T等級DataGridView.EndEdit()
         Me.T等級BindingSource.EndEdit()
         Me.T等級TableAdapter.Update(Me.__街の不動産屋さん_SQLDataSet.T等級)
         MsgBox("                     保存しました。    ")

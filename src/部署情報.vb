@@ -22,6 +22,7 @@ Public Class 部署情報
 
     Private Sub 保存Button_Click(sender As Object, e As EventArgs) Handles 保存Button.Click
         Me.Validate()
+        Me.T部署DataGridView.EndEdit()
         Me.T部署BindingSource.EndEdit()
         Me.T部署TableAdapter.Update(Me.__街の不動産屋さん_SQLDataSet.T部署)
         MsgBox("                     保存しました。    ")
