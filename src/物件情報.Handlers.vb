@@ -2,6 +2,12 @@ Partial Public Class 物件情報
     Inherits System.Windows.Forms.Form
 
     Private Sub 物件情報_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        ' Today's date comes before the properties, so the age of the first building shown is counted from it.
+        本日日付TextBox.Text = Format(Today, "yyyy/MM/dd")
+        ' Under Mono an empty date box would be written back as 0001/01/01; it leaves the date empty.
+        For Each 結合 As Binding In Me.BindingContext(Me.T物件情報BindingSource).Bindings
+            AddHandler 結合.Parse, Sub(s, a) If a.DesiredType Is GetType(Date) AndAlso a.Value.Equals("") Then a.Value = DBNull.Value
+        Next
         Me.T抽出TableAdapter.Fill(Me.__街の不動産屋さん_SQLDataSet2.T抽出)
         Me.Q都道府県コンボボックスその２TableAdapter.Fill(Me.__街の不動産屋さん_SQLDataSet2.Q都道府県コンボボックスその２)
         Me.Q鉄道コンボボックスTableAdapter.Fill(Me.__街の不動産屋さん_SQLDataSet2.Q鉄道コンボボックス)
@@ -21,7 +27,6 @@ Partial Public Class 物件情報
         Me.Qコンボ退去時費用３TableAdapter.Fill(Me.__街の不動産屋さん_SQLDataSet2.Qコンボ退去時費用３)
         Me.Qコンボ退去時費用４TableAdapter.Fill(Me.__街の不動産屋さん_SQLDataSet2.Qコンボ退去時費用４)
         Me.T物件情報TableAdapter.Fill(Me.__街の不動産屋さん_SQLDataSet2.T物件情報)
-        本日日付TextBox.Text = Format(Today, "yyyy/MM/dd")
         キャプションLabel.Text = ""
     End Sub
 
@@ -129,7 +134,7 @@ Partial Public Class 物件情報
         新行("物件コード") = (最大 + 1).ToString("D5")
         ' The new row becomes the shown one, also where AddNew leaves the position on the old row.
         Me.T物件情報BindingSource.Position = Me.T物件情報BindingSource.IndexOf(新行)
-        Me.T物件情報BindingSource.ResetCurrentItem()
+        Me.T物件情報BindingSource.ResetBindings(False)
         タブインデックス.SelectedIndex = 0
         キャプションLabel.Text = "新規登録します。入力後、変更ボタンで保存して下さい。"
     End Sub
@@ -157,6 +162,13 @@ Partial Public Class 物件情報
 
     Private Sub BackMenuItem_Click(sender As Object, e As EventArgs) Handles BackMenuItem.Click
         Me.Close()
+    End Sub
+
+    ''' <summary>
+    ''' Under Mono closing validates every box, and an empty number box would keep the screen open.
+    ''' </summary>
+    Private Sub 物件情報_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
+        e.Cancel = False
     End Sub
 
     ''' <summary>

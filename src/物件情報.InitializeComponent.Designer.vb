@@ -3933,6 +3933,7 @@ Partial Class 物件情報
         '
         '検索Button2
         '
+        Me.検索Button2.CausesValidation = False
         Me.検索Button2.Location = New System.Drawing.Point(1098, 30)
         Me.検索Button2.Name = "検索Button2"
         Me.検索Button2.Size = New System.Drawing.Size(100, 28)

@@ -85,22 +85,23 @@ Public Class PropertyInfoTests
 
     <Fact>
     Public Sub Registers_a_new_property_under_the_next_code()
-        AddProperty("90021", "既存物件")
-        Dim expected = (Sql("SELECT 物件コード FROM T物件情報").Rows.Cast(Of DataRow)().Max(Function(r) CInt(r(0))) + 1).ToString("D5")
+        Sql("DELETE FROM T物件情報")
         OnUiThread(Sub()
                        Dim form As Object = OpenPropertyForm()
-                       Using New Dialogs(DialogResult.Yes)
-                           P(form, "新規登録Button").PerformClick()
-                       End Using
-                       Assert.Equal(expected, P(form, "物件コードComboBox").Text)
-                       P(form, "物件名称TextBox").Text = "新規物件"
-                       P(form, "貸主コードComboBox").Text = "00001"
-                       P(form, "入居有無ComboBox").Text = "無"
-                       Using New Dialogs(DialogResult.Yes, DialogResult.OK)
-                           P(form, "変更Button").PerformClick()
-                       End Using
+                       For Each code In {"00001", "00002"}
+                           Using New Dialogs(DialogResult.Yes)
+                               P(form, "新規登録Button").PerformClick()
+                           End Using
+                           Assert.Equal(code, P(form, "物件コードComboBox").Text)
+                           P(form, "物件名称TextBox").Text = "新規物件" & code
+                           P(form, "貸主コードComboBox").Text = "00001"
+                           P(form, "入居有無ComboBox").Text = "無"
+                           Using New Dialogs(DialogResult.Yes, DialogResult.OK)
+                               P(form, "変更Button").PerformClick()
+                           End Using
+                       Next
                    End Sub)
-        Assert.Equal("新規物件", Name(expected))
+        Assert.Equal("新規物件00002", Name("00002"))
     End Sub
 
     <Fact>
@@ -317,9 +318,13 @@ Public Class PropertyInfoTests
         OnUiThread(Sub()
                        Dim form As Object = OpenPropertyForm()
                        Search(form, "90091")
+                       P(form, "物件コードComboBox").Focus()
                        P(form, "物件コードComboBox").Text = "90092"
+                       ' A click moves the focus to the button first.
+                       Assert.True(P(form, "検索Button2").Focus(), "the focus stays in the code box")
                        P(form, "検索Button2").PerformClick()
                        Pump()
+                       Assert.Equal("探す物件", P(form, "物件名称TextBox").Text)
                        Using New Dialogs(DialogResult.Yes, DialogResult.OK)
                            P(form, "変更Button").PerformClick()
                        End Using
@@ -361,6 +366,69 @@ Public Class PropertyInfoTests
                        P(form, "賃料TextBox").Text = "70000"
                        Assert.Equal("70000", P(form, "更新料の金額TextBox").Text)
                        Assert.Equal("12345", P(form, "敷金の金額TextBox").Text)
+                   End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Back_closes_the_screen_while_a_property_with_empty_number_boxes_is_shown()
+        AddProperty("90121", "閉じる物件")
+        OnUiThread(Sub()
+                       Dim form As Object = OpenPropertyForm()
+                       Search(form, "90121")
+                       P(form, "戻るButton").PerformClick()
+                       Pump()
+                       Assert.False(IsOpen("物件情報"), "物件情報 is still open")
+                   End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub An_emptied_date_box_is_saved_as_no_date()
+        AddProperty("90131", "日付物件")
+        Sql("UPDATE T物件情報 SET 建築年 = '2020-04-01' WHERE 物件コード = '90131'")
+        OnUiThread(Sub()
+                       Dim form As Object = OpenPropertyForm()
+                       Search(form, "90131")
+                       P(form, "建築年TextBox").Text = ""
+                       Using New Dialogs(DialogResult.Yes, DialogResult.OK)
+                           P(form, "変更Button").PerformClick()
+                       End Using
+                   End Sub)
+        Assert.True(IsDBNull(Sql("SELECT 建築年 FROM T物件情報 WHERE 物件コード = '90131'").Rows(0)(0)))
+    End Sub
+
+    <Fact>
+    Public Sub A_building_of_this_year_is_0_years_old_when_the_screen_opens()
+        Sql("DELETE FROM T物件情報")
+        AddProperty("90141", "新築物件")
+        Sql("UPDATE T物件情報 SET 建築年 = @p0 WHERE 物件コード = '90141'", Today)
+        OnUiThread(Sub() Assert.Equal("0", P(OpenPropertyForm(), "築年数TextBox").Text))
+    End Sub
+
+    <Fact>
+    Public Sub City_and_station_names_follow_the_shown_property()
+        Sql("DELETE FROM T物件情報")
+        For Each i In {5, 6}
+            ' Each property's city and station come second in their lists.
+            Sql("DELETE FROM T都道府県 WHERE 都道府県コード = @p0", "9" & i)
+            Sql("DELETE FROM T鉄道 WHERE 鉄道コード = @p0", "9" & i & "01")
+            Sql("INSERT INTO T都道府県 (都道府県コード, 都道府県名) VALUES (@p0, N'県')", "9" & i)
+            Sql("INSERT INTO T鉄道 (鉄道コード, 鉄道名) VALUES (@p0, N'線')", "9" & i & "01")
+            Sql("DELETE FROM T市区町村 WHERE 都道府県コード = @p0", "9" & i)
+            Sql("DELETE FROM T駅名 WHERE 鉄道コード = @p0", "9" & i & "01")
+            Sql("INSERT INTO T市区町村 (市区町村コード, 市区町村名, 都道府県コード) VALUES (@p1, N'前市', @p0), (@p2, @p3, @p0)", "9" & i, "9" & i & "0001", "9" & i & "0002", "名" & i & "市")
+            Sql("INSERT INTO T駅名 (駅コード, 駅名, 鉄道コード) VALUES (@p1, N'前駅', @p0), (@p2, @p3, @p0)", "9" & i & "01", "9" & i & "1", "9" & i & "2", "名" & i & "駅")
+            AddProperty("9015" & i, "名前物件")
+            Sql("UPDATE T物件情報 SET 都道府県コード = @p1, 市区町村コード = @p2, 鉄道コード = @p3, 駅コード = @p4 WHERE 物件コード = @p0", "9015" & i, "9" & i, "9" & i & "0002", "9" & i & "01", "9" & i & "2")
+        Next
+        OnUiThread(Sub()
+                       Dim form As Object = OpenPropertyForm()
+                       For Each button In {"次へButton", "前へButton", "次へButton"}
+                           P(form, button).PerformClick()
+                           Pump()
+                           Dim shown = "名" & Right(P(form, "物件コードComboBox").Text, 1)
+                           Assert.Equal(shown & "市", P(form, "市区町村名TextBox").Text)
+                           Assert.Equal(shown & "駅", P(form, "駅名TextBox").Text)
+                       Next
                    End Sub)
     End Sub
 End Class
