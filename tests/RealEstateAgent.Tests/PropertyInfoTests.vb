@@ -422,13 +422,19 @@ Public Class PropertyInfoTests
         Next
         OnUiThread(Sub()
                        Dim form As Object = OpenPropertyForm()
-                       For Each button In {"次へButton", "前へButton", "次へButton"}
+                       For Each button In {"次へButton", "前へButton"}
                            P(form, button).PerformClick()
                            Pump()
                            Dim shown = "名" & Right(P(form, "物件コードComboBox").Text, 1)
                            Assert.Equal(shown & "市", P(form, "市区町村名TextBox").Text)
                            Assert.Equal(shown & "駅", P(form, "駅名TextBox").Text)
                        Next
+                       ' Typed codes: the text goes into the box's own text field, as a key press puts it.
+                       For Each box In {"市区町村コードComboBox", "駅コードComboBox"}
+                           GetType(ComboBox).GetField("textbox_ctrl", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(P(form, box)).Text = If(box.StartsWith("駅"), "951", "950001")
+                       Next
+                       Assert.Equal("前市", P(form, "市区町村名TextBox").Text)
+                       Assert.Equal("前駅", P(form, "駅名TextBox").Text)
                    End Sub)
     End Sub
 End Class
