@@ -384,16 +384,18 @@ Public Class PropertyInfoTests
     <Fact>
     Public Sub An_emptied_date_box_is_saved_as_no_date()
         AddProperty("90131", "日付物件")
-        Sql("UPDATE T物件情報 SET 建築年 = '2020-04-01' WHERE 物件コード = '90131'")
+        Sql("UPDATE T物件情報 SET 入居年月日 = '2020-04-01' WHERE 物件コード = '90131'")
         OnUiThread(Sub()
                        Dim form As Object = OpenPropertyForm()
                        Search(form, "90131")
-                       P(form, "建築年TextBox").Text = ""
+                       P(form, "タブインデックス").SelectedTab = P(form, "入居年月日TextBox").Parent
+                       Pump()
+                       P(form, "入居年月日TextBox").Text = ""
                        Using New Dialogs(DialogResult.Yes, DialogResult.OK)
                            P(form, "変更Button").PerformClick()
                        End Using
                    End Sub)
-        Assert.True(IsDBNull(Sql("SELECT 建築年 FROM T物件情報 WHERE 物件コード = '90131'").Rows(0)(0)))
+        Assert.True(IsDBNull(Sql("SELECT 入居年月日 FROM T物件情報 WHERE 物件コード = '90131'").Rows(0)(0)))
     End Sub
 
     <Fact>
