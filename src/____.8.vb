@@ -100,7 +100,7 @@ Partial Public Class 物件情報
         排水整備予定TextBox.Text = Today()
     End Sub
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click, 駅コードComboBox.TextChanged
 
         For i = 0 To 駅名抽出DataGridView.RowCount - 1
             ' Compares the combo text with each cell's text form, so a code matches only when the
@@ -115,7 +115,7 @@ Partial Public Class 物件情報
 
     End Sub
 
-    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click, 市区町村コードComboBox.TextChanged
 
         For i = 0 To 市区町村抽出DataGridView.RowCount - 1
             ' Same text-equality search as the station lookup, applied to municipality codes.

@@ -326,16 +326,6 @@ Partial Public Class 物件情報
         市区町村コードComboBox.Text = 市区町村
     End Sub
 
-    ''' <summary>
-    ''' The city and station names show the row of the code in their box, whether it came with the
-    ''' property shown or was typed.
-    ''' </summary>
-    Private Sub 市区町村コードComboBox_TextChanged(sender As Object, e As EventArgs) Handles 市区町村コードComboBox.TextChanged, 駅コードComboBox.TextChanged
-        Dim 一覧 = CType(CType(sender, ComboBox).DataSource, BindingSource)
-        Dim 行 = 一覧.Find(CType(sender, ComboBox).ValueMember, CType(sender, ComboBox).Text)
-        If 行 >= 0 Then 一覧.Position = 行
-    End Sub
-
     Private Sub 鉄道コードComboBox_TextChanged(sender As Object, e As EventArgs) Handles 鉄道コードComboBox.TextChanged, 鉄道コードComboBox.MouseDown, 駅コードComboBox.Enter, 駅コードComboBox.MouseDown
         Dim 駅 As String = 駅コードComboBox.Text
         抽出コード(鉄道コードComboBox.Text)
