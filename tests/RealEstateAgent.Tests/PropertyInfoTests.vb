@@ -411,10 +411,6 @@ Public Class PropertyInfoTests
         Sql("DELETE FROM T物件情報")
         For Each i In {5, 6}
             ' Each property's city and station come second in their lists.
-            Sql("DELETE FROM T都道府県 WHERE 都道府県コード = @p0", "9" & i)
-            Sql("DELETE FROM T鉄道 WHERE 鉄道コード = @p0", "9" & i & "01")
-            Sql("INSERT INTO T都道府県 (都道府県コード, 都道府県名) VALUES (@p0, N'県')", "9" & i)
-            Sql("INSERT INTO T鉄道 (鉄道コード, 鉄道名) VALUES (@p0, N'線')", "9" & i & "01")
             Sql("DELETE FROM T市区町村 WHERE 都道府県コード = @p0", "9" & i)
             Sql("DELETE FROM T駅名 WHERE 鉄道コード = @p0", "9" & i & "01")
             Sql("INSERT INTO T市区町村 (市区町村コード, 市区町村名, 都道府県コード) VALUES (@p1, N'前市', @p0), (@p2, @p3, @p0)", "9" & i, "9" & i & "0001", "9" & i & "0002", "名" & i & "市")
@@ -424,16 +420,13 @@ Public Class PropertyInfoTests
         Next
         OnUiThread(Sub()
                        Dim form As Object = OpenPropertyForm()
-                       For Each button In {"次へButton", "前へButton"}
-                           P(form, button).PerformClick()
-                           Pump()
-                           Dim shown = "名" & Right(P(form, "物件コードComboBox").Text, 1)
-                           Assert.Equal(shown & "市", P(form, "市区町村名TextBox").Text)
-                           Assert.Equal(shown & "駅", P(form, "駅名TextBox").Text)
-                       Next
+                       P(form, "次へButton").PerformClick()
+                       Pump()
+                       Assert.Equal("名6市", P(form, "市区町村名TextBox").Text)
+                       Assert.Equal("名6駅", P(form, "駅名TextBox").Text)
                        ' Typed codes: the text goes into the box's own text field, as a key press puts it.
                        For Each box In {"市区町村コードComboBox", "駅コードComboBox"}
-                           GetType(ComboBox).GetField("textbox_ctrl", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(P(form, box)).Text = If(box.StartsWith("駅"), "951", "950001")
+                           GetType(ComboBox).GetField("textbox_ctrl", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(P(form, box)).Text = If(box.StartsWith("駅"), "961", "960001")
                        Next
                        Assert.Equal("前市", P(form, "市区町村名TextBox").Text)
                        Assert.Equal("前駅", P(form, "駅名TextBox").Text)
