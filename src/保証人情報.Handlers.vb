@@ -150,22 +150,8 @@ Partial Public Class 保証人情報
     ''' </summary>
     Private Sub 印刷Button_Click(sender As Object, e As EventArgs) Handles 印刷Button.Click
         Me.Cursor = Cursors.WaitCursor
-        Dim 抽出表 = Me.__街の不動産屋さん_SQLDataSet.T抽出
-        Me.T抽出TableAdapter.Fill(抽出表)
-        If 抽出表.Count = 0 Then
-            抽出表.AddT抽出Row("1", 保証人コードComboBox.Text)
-        Else
-            For Each 行 In 抽出表
-                行.コード抽出 = 保証人コードComboBox.Text
-            Next
-        End If
-        Me.T抽出TableAdapter.Update(抽出表)
-
-        Dim Access As Object = CreateObject("Access.Application")
-        Access.OpenCurrentDataBase(My.Application.Info.DirectoryPath & "\「街の不動産屋さん」印刷プロジェクト.accdb")
-        Access.Visible = True
-        Access.DoCmd.OpenReport("R保証人情報", Microsoft.Office.Interop.Access.AcView.acViewPreview)
-        Access = Nothing
+        抽出コード(Me.T抽出TableAdapter, Me.__街の不動産屋さん_SQLDataSet.T抽出, 保証人コードComboBox.Text)
+        報告書印刷("R保証人情報")
         Me.Cursor = Cursors.Default
     End Sub
 

@@ -323,11 +323,7 @@ Partial Public Class 物件台帳
     ''' </summary>
     Private Sub 印刷Button_Click(sender As Object, e As EventArgs) Handles 印刷Button.Click
         Me.Cursor = Cursors.WaitCursor
-        Dim Access As Object = CreateObject("Access.Application")
-        Access.OpenCurrentDataBase(My.Application.Info.DirectoryPath & "\「街の不動産屋さん」印刷プロジェクト.accdb")
-        Access.Visible = True
-        Access.DoCmd.OpenReport("R物件台帳", Microsoft.Office.Interop.Access.AcView.acViewPreview)
-        Access = Nothing
+        報告書印刷("R物件台帳")
         Me.Cursor = Cursors.Default
     End Sub
 End Class

@@ -84,16 +84,7 @@ Partial Public Class 物件情報
     ''' database select.
     ''' </summary>
     Private Sub 抽出コード(ByVal コード As String)
-        Dim 抽出表 = Me.__街の不動産屋さん_SQLDataSet2.T抽出
-        Me.T抽出TableAdapter.Fill(抽出表)
-        If 抽出表.Count = 0 Then
-            抽出表.AddT抽出Row("1", コード)
-        Else
-            For Each 行 In 抽出表
-                行.コード抽出 = コード
-            Next
-        End If
-        Me.T抽出TableAdapter.Update(抽出表)
+        印刷プロジェクト.抽出コード(Me.T抽出TableAdapter, Me.__街の不動産屋さん_SQLDataSet2.T抽出, コード)
     End Sub
 
     Private Sub 最初へButton_Click(sender As Object, e As EventArgs) Handles 最初へButton.Click, MoveFirstMenuItem.Click
@@ -360,11 +351,7 @@ Partial Public Class 物件情報
     Private Sub 報告書印刷(ByVal 報告書 As String)
         Me.Cursor = Cursors.WaitCursor
         抽出コード(物件コードComboBox.Text)
-        Dim Access As Object = CreateObject("Access.Application")
-        Access.OpenCurrentDataBase(My.Application.Info.DirectoryPath & "\「街の不動産屋さん」印刷プロジェクト.accdb")
-        Access.Visible = True
-        Access.DoCmd.OpenReport(報告書, Microsoft.Office.Interop.Access.AcView.acViewPreview)
-        Access = Nothing
+        印刷プロジェクト.報告書印刷(報告書)
         Me.Cursor = Cursors.Default
     End Sub
 
