@@ -4,9 +4,9 @@ Partial Public Class 物件情報
     Private Sub 物件情報_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Today's date comes before the properties, so the age of the first building shown is counted from it.
         本日日付TextBox.Text = Format(Today, "yyyy/MM/dd")
-        ' Under Mono an empty date box would be written back as 0001/01/01; it leaves the date empty.
+        ' Under Mono an empty date box would be written back as 0001/01/01 and an empty number box would keep the focus; they leave the value empty.
         For Each 結合 As Binding In Me.BindingContext(Me.T物件情報BindingSource).Bindings
-            AddHandler 結合.Parse, Sub(s, a) If a.DesiredType Is GetType(Date) AndAlso a.Value.Equals("") Then a.Value = DBNull.Value
+            AddHandler 結合.Parse, Sub(s, a) If a.DesiredType IsNot GetType(String) AndAlso a.Value.Equals("") Then a.Value = DBNull.Value
         Next
         Me.T抽出TableAdapter.Fill(Me.__街の不動産屋さん_SQLDataSet2.T抽出)
         Me.Q都道府県コンボボックスその２TableAdapter.Fill(Me.__街の不動産屋さん_SQLDataSet2.Q都道府県コンボボックスその２)
@@ -192,7 +192,7 @@ Partial Public Class 物件情報
         Try
             For Each 結合 As Binding In Me.BindingContext(Me.T物件情報BindingSource).Bindings
                 ' An empty box over an empty column is left alone; text that is no value of its column
-                ' (an empty number box) leaves the row's value, as a formatting binding does.
+                ' leaves the row's value, as a formatting binding does.
                 If 結合.Control.Text = "" AndAlso IsDBNull(CType(Me.T物件情報BindingSource.Current, DataRowView)(結合.BindingMemberInfo.BindingField)) Then Continue For
                 Try
                     結合.WriteValue()

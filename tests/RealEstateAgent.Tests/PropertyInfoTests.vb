@@ -382,12 +382,15 @@ Public Class PropertyInfoTests
     End Sub
 
     <Fact>
-    Public Sub An_emptied_date_box_is_saved_as_no_date()
+    Public Sub Emptied_date_and_number_boxes_are_left_and_saved_as_no_value()
         AddProperty("90131", "日付物件")
-        Sql("UPDATE T物件情報 SET 入居年月日 = '2020-04-01' WHERE 物件コード = '90131'")
+        Sql("UPDATE T物件情報 SET 入居年月日 = '2020-04-01', 占有面積 = 50 WHERE 物件コード = '90131'")
         OnUiThread(Sub()
                        Dim form As Object = OpenPropertyForm()
                        Search(form, "90131")
+                       P(form, "占有面積TextBox").Focus()
+                       P(form, "占有面積TextBox").Text = ""
+                       Assert.True(P(form, "変更Button").Focus(), "the focus stays in the emptied number box")
                        P(form, "タブインデックス").SelectedTab = P(form, "入居年月日TextBox").Parent
                        Pump()
                        P(form, "入居年月日TextBox").Text = ""
@@ -396,6 +399,7 @@ Public Class PropertyInfoTests
                        End Using
                    End Sub)
         Assert.True(IsDBNull(Sql("SELECT 入居年月日 FROM T物件情報 WHERE 物件コード = '90131'").Rows(0)(0)))
+        Assert.True(IsDBNull(Sql("SELECT 占有面積 FROM T物件情報 WHERE 物件コード = '90131'").Rows(0)(0)))
     End Sub
 
     <Fact>
