@@ -21,6 +21,8 @@ Partial Public Class 物件情報
         ' The wait cursor stays on while the other form loads, searches and switches through its
         ' tabs. The whole copy runs on the UI thread.
         Me.Cursor = Cursors.WaitCursor
+        ' The copy goes into a new row, so the property shown keeps its own values; 新規登録 gives it its code.
+        If 変更Button.Enabled Then Me.T物件情報BindingSource.Position = Me.T物件情報BindingSource.IndexOf(Me.T物件情報BindingSource.AddNew())
 
         ' Show runs the other form's Load before its search box is written below. Anything Load
         ' sets up therefore cannot overwrite the code handed over at the next step.

@@ -117,25 +117,30 @@ Partial Public Class 物件情報
     ''' </summary>
     Private Sub 新規登録Button_Click(sender As Object, e As EventArgs) Handles 新規登録Button.Click, NewMenuItem.Click
         If MsgBox("　　　　新規登録しますか？", vbYesNo + vbDefaultButton2) = vbNo Then Exit Sub
-        ' After 物件転記, which leaves 変更 off, the values it copied onto the screen stay for the new property.
-        Dim 結合 = Me.BindingContext(Me.T物件情報BindingSource).Bindings.Cast(Of Binding)().ToList()
-        Dim 転記値 = 結合.Select(Function(b) CallByName(b.Control, b.PropertyName, CallType.Get)).ToList()
         Dim 最大 As Integer = 0
         For Each 行 As DataRow In Me.__街の不動産屋さん_SQLDataSet2.T物件情報.Rows
             If 行.RowState <> DataRowState.Deleted AndAlso Val(行("物件コード").ToString) > 最大 Then 最大 = CInt(Val(行("物件コード").ToString))
         Next
-        Dim 新行 = CType(Me.T物件情報BindingSource.AddNew(), DataRowView)
-        新行("物件コード") = (最大 + 1).ToString("D5")
-        ' The new row becomes the shown one, also where AddNew leaves the position on the old row.
-        Me.T物件情報BindingSource.Position = Me.T物件情報BindingSource.IndexOf(新行)
-        Me.T物件情報BindingSource.ResetBindings(False)
         If Not 変更Button.Enabled Then
-            For i = 0 To 結合.Count - 1
-                If 結合(i).BindingMemberInfo.BindingField <> "物件コード" Then CallByName(結合(i).Control, 結合(i).PropertyName, CallType.Let, 転記値(i))
+            ' After 物件転記, which leaves 変更 off, the copy already stands in a new row: it takes the code and can be saved.
+            ' The copied values reach the row, and through it the other box of a column bound twice (駅コード).
+            物件コードComboBox.Text = (最大 + 1).ToString("D5")
+            For Each 結合 As Binding In Me.BindingContext(Me.T物件情報BindingSource).Bindings
+                Try
+                    If 結合.Control.Text <> "" Then 結合.WriteValue()
+                Catch ex As ArgumentException
+                End Try
             Next
+            Me.T物件情報BindingSource.ResetBindings(False)
             For Each ボタン As Button In New Button() {変更Button, 最初へButton, 前へButton, 次へButton, 最後へButton, 検索Button, 検索Button2, 削除Button, クリアButton}
                 ボタン.Enabled = True
             Next
+        Else
+            Dim 新行 = CType(Me.T物件情報BindingSource.AddNew(), DataRowView)
+            新行("物件コード") = (最大 + 1).ToString("D5")
+            ' The new row becomes the shown one, also where AddNew leaves the position on the old row.
+            Me.T物件情報BindingSource.Position = Me.T物件情報BindingSource.IndexOf(新行)
+            Me.T物件情報BindingSource.ResetBindings(False)
         End If
         タブインデックス.SelectedIndex = 0
         キャプションLabel.Text = "新規登録します。入力後、変更ボタンで保存して下さい。"
