@@ -1,13 +1,10 @@
-Partial Public Class 物件情報
+﻿Partial Public Class 物件情報
     Inherits System.Windows.Forms.Form
 
     Private Sub 物件情報_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Today's date comes before the properties, so the age of the first building shown is counted from it.
         本日日付TextBox.Text = Format(Today, "yyyy/MM/dd")
-        ' Under Mono an empty date box would be written back as 0001/01/01 and an empty number box would keep the focus; they leave the value empty.
-        For Each 結合 As Binding In Me.BindingContext(Me.T物件情報BindingSource).Bindings
-            AddHandler 結合.Parse, Sub(s, a) If a.DesiredType IsNot GetType(String) AndAlso a.Value.Equals("") Then a.Value = DBNull.Value
-        Next
+        空欄は空値(Me.BindingContext(Me.T物件情報BindingSource).Bindings)
         Me.T抽出TableAdapter.Fill(Me.__街の不動産屋さん_SQLDataSet2.T抽出)
         Me.Q都道府県コンボボックスその２TableAdapter.Fill(Me.__街の不動産屋さん_SQLDataSet2.Q都道府県コンボボックスその２)
         Me.Q鉄道コンボボックスTableAdapter.Fill(Me.__街の不動産屋さん_SQLDataSet2.Q鉄道コンボボックス)
@@ -28,6 +25,16 @@ Partial Public Class 物件情報
         Me.Qコンボ退去時費用４TableAdapter.Fill(Me.__街の不動産屋さん_SQLDataSet2.Qコンボ退去時費用４)
         Me.T物件情報TableAdapter.Fill(Me.__街の不動産屋さん_SQLDataSet2.T物件情報)
         キャプションLabel.Text = ""
+    End Sub
+
+    ''' <summary>
+    ''' Under Mono an empty date box would be written back as 0001/01/01 and an empty number box would keep the focus;
+    ''' the boxes of these bindings leave the value empty instead. Each screen calls it in its Load.
+    ''' </summary>
+    Friend Shared Sub 空欄は空値(結合一覧 As BindingsCollection)
+        For Each 結合 As Binding In 結合一覧
+            AddHandler 結合.Parse, Sub(s, a) If a.DesiredType IsNot GetType(String) AndAlso a.Value.Equals("") Then a.Value = DBNull.Value
+        Next
     End Sub
 
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
