@@ -443,4 +443,24 @@ Public Class StaffTests
                        Assert.Contains(mailed, Function(l) l.Contains("Outlook" & vbTab & "Display" & vbTab & "fujita@example.jp" & vbTab) AndAlso l.Contains("藤田三郎"))
                    End Sub)
     End Sub
+
+    ''' <summary>
+    ''' 入力日 left empty after it has had the focus is saved as no date (Mono would write 0001/01/01 and the
+    ''' save would end the program).
+    ''' </summary>
+    <Fact>
+    Public Sub An_empty_入力日_that_had_the_focus_is_saved_as_no_date()
+        EnsureDatabase()
+        Staff("0995", "岡田一郎")
+        OnUiThread(Sub()
+                       Dim form = OpenStaff("0995")
+                       Find(Of TextBox)(form, "入力日TextBox").Select()
+                       Find(Of TextBox)(form, "担当者名TextBox").Select()
+                       Using dialogs As New Dialogs(DialogResult.OK)
+                           Find(Of Button)(form, "変更Button").PerformClick()
+                           Assert.Contains(dialogs.Shown, Function(t) t.Contains("保存しました"))
+                       End Using
+                   End Sub)
+        Assert.Equal(DBNull.Value, Sql("SELECT 入力日 FROM T担当者 WHERE 担当者コード = '0995'").Rows(0)(0))
+    End Sub
 End Class
