@@ -63,8 +63,8 @@ Public Class 会社情報
             Dim strAns2 As String
             strAns2 = MsgBox("　　削除したデータは元に戻せません。本当によろしいですか？　", MsgBoxStyle.OkCancel + MsgBoxStyle.Exclamation, "データの削除の確認")
             If strAns2 = 1 Then
-                ' This only clears the bound controls. The row in SQL Server keeps its values
-                ' until a save runs Update.
+                ' This clears the bound controls and writes them to the row. The row in SQL Server
+                ' keeps its values until a save runs Update.
                 Me.Cursor = Cursors.WaitCursor '砂時計の表示
                 会社名TextBox.Text = ""
                 代表者氏名TextBox.Text = ""
@@ -93,6 +93,7 @@ Public Class 会社情報
                 口座名義TextBox.Text = ""
                 口座名義フリガナTextBox.Text = ""
                 メール署名TextBox.Text = ""
+                ValidateChildren()     ' the blanked boxes write to the row (Mono's Validate does not)
                 Me.Cursor = Cursors.Default
                 MsgBox("                     削除しました。    ")
             End If

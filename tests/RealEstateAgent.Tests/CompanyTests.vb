@@ -174,7 +174,7 @@ Public Class CompanyTests
     End Sub
 
     <Fact>
-    Public Sub 全削除_clears_the_fields_after_two_confirmations_and_leaves_the_saving_to_保存()
+    Public Sub 全削除_clears_the_fields_after_two_confirmations_and_the_following_保存_writes_them_empty()
         SetProfile("試験不動産")
         OnUiThread(Sub()
                        Dim form = OpenCompany()
@@ -185,8 +185,12 @@ Public Class CompanyTests
                        For Each box In {"会社名TextBox", "住所１TextBox", "主たる事務所の所在地TextBox", "銀行名TextBox"}
                            Assert.Equal("", Find(Of TextBox)(form, box).Text)
                        Next
+                       Assert.Equal("試験不動産", Profile()("会社名"))
+                       Using New Dialogs()
+                           Click(form, "保存Button")
+                       End Using
                    End Sub)
-        Assert.Equal("試験不動産", Profile()("会社名"))
+        Assert.Equal("|||", $"{Profile()("会社名")}|{Profile()("住所１")}|{Profile()("主たる事務所の所在地")}|{Profile()("銀行名")}")
     End Sub
 
     <Fact>
