@@ -5631,6 +5631,7 @@ Partial Class 物件情報
         '
         'Q物件賃料共益費駐車場代金合計抽出DataGridView2
         '
+        Me.Q物件賃料共益費駐車場代金合計抽出DataGridView2.AllowUserToAddRows = False
         Me.Q物件賃料共益費駐車場代金合計抽出DataGridView2.AutoGenerateColumns = False
         Me.Q物件賃料共益費駐車場代金合計抽出DataGridView2.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.Q物件賃料共益費駐車場代金合計抽出DataGridView2.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.物件コードDataGridViewTextBoxColumn17, Me.種類DataGridViewTextBoxColumn17, Me.物件名称DataGridViewTextBoxColumn17, Me.指定場所DataGridViewTextBoxColumn17, Me.賃料DataGridViewTextBoxColumn17, Me.共益費の金額DataGridViewTextBoxColumn17, Me.駐車場の金額DataGridViewTextBoxColumn17, Me.賃料共益費駐車場代金合計DataGridViewTextBoxColumn17})
