@@ -3,6 +3,7 @@ Partial Public Class 保証人情報
 
     Private Sub 保証人情報_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' The code list is read before the guarantors, so the code box ends on the first guarantor's code.
+        物件情報.空欄は空値(Me.BindingContext(Me.T保証人BindingSource).Bindings)
         Me.Q保証人コンボボックスTableAdapter.Fill(Me.__街の不動産屋さん_SQLDataSet.Q保証人コンボボックス)
         Me.T保証人TableAdapter.Fill(Me.__街の不動産屋さん_SQLDataSet.T保証人)
         件数()

@@ -3,6 +3,7 @@ Partial Public Class 借主情報
 
     Private Sub 借主情報_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' The code list is read before the lessees, so the code box ends on the first lessee's code.
+        物件情報.空欄は空値(Me.BindingContext(Me.T借主BindingSource).Bindings)
         Me.T会社情報TableAdapter.Fill(Me.__街の不動産屋さん_SQLDataSet.T会社情報)
         Me.Q担当者コンボボックスTableAdapter.Fill(Me.__街の不動産屋さん_SQLDataSet.Q担当者コンボボックス)
         Me.Q借主コンボボックスTableAdapter.Fill(Me.__街の不動産屋さん_SQLDataSet.Q借主コンボボックス)

@@ -2,6 +2,7 @@ Partial Public Class 入居者情報
     Inherits System.Windows.Forms.Form
 
     Private Sub 入居者情報_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        物件情報.空欄は空値(Me.BindingContext(Me.T入居者BindingSource).Bindings)
         Me.Q借主コンボボックスTableAdapter.Fill(Me.__街の不動産屋さん_SQLDataSet.Q借主コンボボックス)
         ' The code list is read before the residents, so the code box ends on the first resident's code.
         Me.Q入居者コンボボックスTableAdapter.Fill(Me.__街の不動産屋さん_SQLDataSet.Q入居者コンボボックス)

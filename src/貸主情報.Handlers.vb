@@ -4,12 +4,14 @@ Partial Public Class 貸主情報
     Private Sub 貸主情報_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' The bank and branch lists are read before the landlords, so the first landlord's bank
         ' finds its branches.
+        物件情報.空欄は空値(Me.BindingContext(Me.T貸主BindingSource).Bindings)
         Me.T会社情報TableAdapter.Fill(Me.__街の不動産屋さん_SQLDataSet.T会社情報)
         Me.Q担当者コンボボックスTableAdapter.Fill(Me.__街の不動産屋さん_SQLDataSet.Q担当者コンボボックス)
         Me.QGINKOUコンボボックスTableAdapter.Fill(Me.__街の不動産屋さん_SQLDataSet.QGINKOUコンボボックス)
         Me.QSITENコンボボックスTableAdapter.Fill(Me.__街の不動産屋さん_SQLDataSet.QSITENコンボボックス)
         Me.Q貸主コンボボックスTableAdapter.Fill(Me.__街の不動産屋さん_SQLDataSet.Q貸主コンボボックス)
         Me.T貸主TableAdapter.Fill(Me.__街の不動産屋さん_SQLDataSet.T貸主)
+        抽出()
         件数()
         Timer1.Start()
     End Sub
@@ -179,10 +181,13 @@ Partial Public Class 貸主情報
     End Sub
 
     ''' <summary>
-    ''' Branch codes repeat from bank to bank, so the branch shown (支店名TextBox) is looked up by bank
-    ''' and branch code together, and the branch grid lists the bank's branches.
+    ''' The bank shown (銀行名TextBox) follows the bank code, typed or chosen. Branch codes repeat from
+    ''' bank to bank, so the branch shown (支店名TextBox) is looked up by bank and branch code together,
+    ''' and the branch grid lists the bank's branches.
     ''' </summary>
     Private Sub 銀行コードComboBox_TextChanged(sender As Object, e As EventArgs) Handles 銀行コードComboBox.TextChanged, 支店コードComboBox.Enter
+        Dim 銀行 As Integer = Me.QGINKOUコンボボックスBindingSource.Find("shGinCode", 銀行コードComboBox.Text)
+        If 銀行 >= 0 Then Me.QGINKOUコンボボックスBindingSource.Position = 銀行
         Dim 位置 As Integer = Me.QSITENコンボボックスBindingSource.Find("shGin+shStn", 銀行コードComboBox.Text & 支店コードComboBox.Text)
         If 位置 >= 0 Then Me.QSITENコンボボックスBindingSource.Position = 位置
         If IsNumeric(銀行コードComboBox.Text) Then

@@ -370,4 +370,26 @@ Public Class TenantResidentGuarantorTests
                        Assert.Equal("96502", Find(Of ComboBox)(OpenForm(Of 物件情報)(), "物件コードComboBox").Text)
                    End Sub)
     End Sub
+
+    ''' <summary>
+    ''' A guarantor added with the 入力日 box left empty, after the box has had the focus as a user
+    ''' tabbing through the fields gives it: 変更 saves him, with no 入力日.
+    ''' </summary>
+    <Fact>
+    Public Sub An_empty_date_box_that_had_the_focus_is_saved_as_no_date()
+        EnsureDatabase()
+        PropertyOf("96901", "入力日荘", "08901")
+        OnUiThread(Sub()
+                       Dim form = OpenFromProperty(Of 保証人情報)("96901", "保証人Button")
+                       Using answers As New Dialogs(DialogResult.Yes, DialogResult.OK)
+                           Press(form, "新規登録Button")
+                           Dim code = Find(Of ComboBox)(form, "保証人コードComboBox").Text
+                           Type(Find(Of TextBox)(form, "保証人名TextBox"), "日付空欄")
+                           Type(Find(Of TextBox)(form, "入力日TextBox"), "")
+                           Press(form, "変更Button")
+                           Assert.Equal("日付空欄", Value("T保証人", "保証人名", "保証人コード", code))
+                           Assert.Equal(DBNull.Value, Value("T保証人", "入力日", "保証人コード", code))
+                       End Using
+                   End Sub)
+    End Sub
 End Class
