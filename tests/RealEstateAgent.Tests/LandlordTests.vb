@@ -337,4 +337,69 @@ Public Class LandlordTests
                        Assert.DoesNotContain(mailed, Function(l) l.Contains("Outlook"))
                    End Sub)
     End Sub
+
+    ''' <summary>
+    ''' A bank code typed into the bank box shows that bank's name, its branch of the landlord's
+    ''' branch code and its branches, for one bank and then another.
+    ''' </summary>
+    <Fact>
+    Public Sub A_typed_bank_code_shows_the_banks_name_and_branches()
+        EnsureDatabase()
+        Banks()
+        Landlord("00791", "中村一郎", Nothing, "0705", "002")
+        OnUiThread(Sub()
+                       Dim form = OpenLandlord("00791")
+                       Dim bank = Find(Of ComboBox)(form, "銀行コードComboBox")
+                       For Each typed In {({"0709", "北銀行", "北港", "北港"}), ({"0705", "南銀行", "南駅前", "南本店 南駅前"})}
+                           ' The code goes into the box's own text field, as a key press puts it.
+                           GetType(ComboBox).GetField("textbox_ctrl", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(bank).Text = typed(0)
+                           Pump(50)
+                           Assert.Equal(typed(1), Find(Of TextBox)(form, "銀行名TextBox").Text)
+                           Assert.Equal(typed(2), Find(Of TextBox)(form, "支店名TextBox").Text)
+                           Dim branches = CType(P(form, "Q支店抽出BindingSource"), BindingSource).Cast(Of DataRowView)().Select(Function(r) CStr(r("sStnName2")))
+                           Assert.Equal(typed(3), String.Join(" ", branches.OrderBy(Function(b) b, StringComparer.Ordinal)))
+                       Next
+                   End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' 貸主一覧表's 貸主情報 opens 貸主情報 on the first landlord with his properties and bank shown.
+    ''' </summary>
+    <Fact>
+    Public Sub The_list_opens_the_landlord_screen_on_the_first_landlords_properties_and_bank()
+        EnsureDatabase()
+        Banks()
+        Landlord("00792", "中村二郎")
+        ' The landlord read first, whoever he is, is given the bank and a property.
+        Dim first = CStr(Sql("SELECT * FROM T貸主").Rows(0)("貸主コード"))
+        Sql("UPDATE T貸主 SET 貸主銀行コード = '0709', 貸主銀行支店コード = '002' WHERE 貸主コード = @p0", first)
+        Sql("DELETE FROM T物件情報 WHERE 物件コード = '00792'")
+        Sql("INSERT INTO T物件情報 (物件コード, 物件名称, 指定場所, 貸主コード) VALUES ('00792', 'コーポ一番', '201号室', @p0)", first)
+        Dim properties = Sql("SELECT 物件コード FROM T物件情報 WHERE 貸主コード = @p0", first).Rows.Cast(Of DataRow)().Select(Function(r) CStr(r(0))).OrderBy(Function(c) c).ToArray()
+        OnUiThread(Sub()
+                       Dim list As New 貸主一覧表()
+                       list.Show()
+                       Pump()
+                       Dim failure As Exception = Nothing
+                       Dim timer As New System.Windows.Forms.Timer With {.Interval = 300}
+                       AddHandler timer.Tick, Sub()
+                                                  Dim form = Application.OpenForms.OfType(Of 貸主情報)().FirstOrDefault(Function(f) f.Modal)
+                                                  If form Is Nothing Then Return
+                                                  timer.Stop()
+                                                  Try
+                                                      Assert.Equal(first, Find(Of ComboBox)(form, "貸主コードComboBox").Text)
+                                                      Assert.Equal(properties, Find(Of DataGridView)(form, "貸主抽出DataGridView").Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(0).Value)).OrderBy(Function(c) c).ToArray())
+                                                      Assert.Equal("北銀行", Find(Of TextBox)(form, "銀行名TextBox").Text)
+                                                      Assert.Equal("北港", Find(Of TextBox)(form, "支店名TextBox").Text)
+                                                  Catch ex As Exception
+                                                      failure = ex
+                                                  End Try
+                                                  form.Close()
+                                              End Sub
+                       timer.Start()
+                       Find(Of Button)(list, "貸主情報Button").PerformClick()
+                       timer.Dispose()
+                       If failure IsNot Nothing Then Throw failure
+                   End Sub)
+    End Sub
 End Class
