@@ -10,7 +10,7 @@ Public Class コンボボックス
 
     Private Sub Tその他コンボBindingNavigatorSaveItem_Click(sender As Object, e As EventArgs) Handles Tその他コンボBindingNavigatorSaveItem.Click
         Me.Validate()
-        Me.Tその他コンボDataGridView.EndEdit()
+        If Not Me.Tその他コンボDataGridView.EndEdit() Then Exit Sub
         Me.Tその他コンボBindingSource.EndEdit()
         Me.Tその他コンボTableAdapter.Update(Me.__街の不動産屋さん_SQLDataSet.Tその他コンボ)
         ' Reloading gives added rows the 連番 the database assigned.
@@ -22,6 +22,12 @@ Public Class コンボボックス
         If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso CType(Me.Tその他コンボBindingSource(e.NewIndex), DataRowView).IsNew Then
             Me.Tその他コンボBindingSource.Position = e.NewIndex
         End If
+    End Sub
+
+    Private Sub Tその他コンボDataGridView_MouseClick(sender As Object, e As MouseEventArgs) Handles Tその他コンボDataGridView.MouseClick
+        ' Mono raises no RowHeaderMouseClick and leaves the current row where it was: a click on a row header makes that row the current one.
+        Dim 位置 As DataGridView.HitTestInfo = Me.Tその他コンボDataGridView.HitTest(e.X, e.Y)
+        If 位置.Type = DataGridViewHitTestType.RowHeader Then Me.Tその他コンボDataGridView.CurrentCell = Me.Tその他コンボDataGridView(Me.Tその他コンボDataGridView.FirstDisplayedScrollingColumnIndex, 位置.RowIndex)
     End Sub
 
     Private Sub 戻るButton_Click(sender As Object, e As EventArgs) Handles 戻るButton.Click

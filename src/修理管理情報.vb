@@ -14,7 +14,7 @@ Public Class 修理管理情報
 
     Private Sub T修理BindingNavigatorSaveItem_Click(sender As Object, e As EventArgs) Handles T修理BindingNavigatorSaveItem.Click
         Me.Validate()
-        Me.T修理DataGridView.EndEdit()
+        If Not Me.T修理DataGridView.EndEdit() Then Exit Sub
         Me.T修理BindingSource.EndEdit()
         Me.T修理TableAdapter.Update(Me.__街の不動産屋さん_SQLDataSet.T修理)
         ' Reloading gives added rows the 明細コード the database assigned.
@@ -26,6 +26,12 @@ Public Class 修理管理情報
         If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso CType(Me.T修理BindingSource(e.NewIndex), DataRowView).IsNew Then
             Me.T修理BindingSource.Position = e.NewIndex
         End If
+    End Sub
+
+    Private Sub T修理DataGridView_MouseClick(sender As Object, e As MouseEventArgs) Handles T修理DataGridView.MouseClick
+        ' Mono raises no RowHeaderMouseClick and leaves the current row where it was: a click on a row header makes that row the current one.
+        Dim 位置 As DataGridView.HitTestInfo = Me.T修理DataGridView.HitTest(e.X, e.Y)
+        If 位置.Type = DataGridViewHitTestType.RowHeader Then Me.T修理DataGridView.CurrentCell = Me.T修理DataGridView(Me.T修理DataGridView.FirstDisplayedScrollingColumnIndex, 位置.RowIndex)
     End Sub
 
     Private Sub 戻るButton_Click(sender As Object, e As EventArgs) Handles 戻るButton.Click

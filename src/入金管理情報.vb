@@ -14,7 +14,7 @@ Public Class 入金管理情報
 
     Private Sub T管理BindingNavigatorSaveItem_Click(sender As Object, e As EventArgs) Handles T管理BindingNavigatorSaveItem.Click
         Me.Validate()
-        Me.T管理DataGridView.EndEdit()
+        If Not Me.T管理DataGridView.EndEdit() Then Exit Sub
         Me.T管理BindingSource.EndEdit()
         Me.T管理TableAdapter.Update(Me.__街の不動産屋さん_SQLDataSet.T管理)
         ' Reloading gives added rows the 明細コード the database assigned.
@@ -26,6 +26,12 @@ Public Class 入金管理情報
         If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso CType(Me.T管理BindingSource(e.NewIndex), DataRowView).IsNew Then
             Me.T管理BindingSource.Position = e.NewIndex
         End If
+    End Sub
+
+    Private Sub T管理DataGridView_MouseClick(sender As Object, e As MouseEventArgs) Handles T管理DataGridView.MouseClick
+        ' Mono raises no RowHeaderMouseClick and leaves the current row where it was: a click on a row header makes that row the current one.
+        Dim 位置 As DataGridView.HitTestInfo = Me.T管理DataGridView.HitTest(e.X, e.Y)
+        If 位置.Type = DataGridViewHitTestType.RowHeader Then Me.T管理DataGridView.CurrentCell = Me.T管理DataGridView(Me.T管理DataGridView.FirstDisplayedScrollingColumnIndex, 位置.RowIndex)
     End Sub
 
     Private Sub 戻るButton_Click(sender As Object, e As EventArgs) Handles 戻るButton.Click

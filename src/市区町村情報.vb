@@ -6,7 +6,7 @@ Public Class 市区町村情報
 
     Private Sub T市区町村BindingNavigatorSaveItem_Click(sender As Object, e As EventArgs) Handles T市区町村BindingNavigatorSaveItem.Click
         Me.Validate()
-        Me.T市区町村DataGridView.EndEdit()
+        If Not Me.T市区町村DataGridView.EndEdit() Then Exit Sub
         Me.T市区町村BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.__街の不動産屋さん_SQLDataSet)
         MsgBox("                     保存しました。    ")
@@ -18,13 +18,26 @@ Public Class 市区町村情報
         Me.T市区町村TableAdapter.Fill(Me.__街の不動産屋さん_SQLDataSet.T市区町村)
     End Sub
 
+    Private Sub T市区町村DataGridView_CellEndEdit(sender As Object, e As DataGridViewCellEventArgs) Handles T市区町村DataGridView.CellEndEdit
+        ' Under Mono the prefecture column hands back the name it shows; the row takes that prefecture's code.
+        If e.ColumnIndex <> Me.都道府県コードDataGridViewComboBoxColumn.Index Then Exit Sub
+        Dim 位置 As Integer = Me.Q都道府県コンボボックスBindingSource.Find("都道府県名", Me.T市区町村DataGridView(e.ColumnIndex, e.RowIndex).Value)
+        If 位置 >= 0 Then Me.T市区町村DataGridView(e.ColumnIndex, e.RowIndex).Value = CType(Me.Q都道府県コンボボックスBindingSource(位置), DataRowView)("都道府県コード")
+    End Sub
+
+    Private Sub T市区町村DataGridView_MouseClick(sender As Object, e As MouseEventArgs) Handles T市区町村DataGridView.MouseClick
+        ' Mono raises no RowHeaderMouseClick and leaves the current row where it was: a click on a row header makes that row the current one.
+        Dim 位置 As DataGridView.HitTestInfo = Me.T市区町村DataGridView.HitTest(e.X, e.Y)
+        If 位置.Type = DataGridViewHitTestType.RowHeader Then Me.T市区町村DataGridView.CurrentCell = Me.T市区町村DataGridView(Me.T市区町村DataGridView.FirstDisplayedScrollingColumnIndex, 位置.RowIndex)
+    End Sub
+
     Private Sub 戻るButton_Click(sender As Object, e As EventArgs) Handles 戻るButton.Click
         Me.Close()
     End Sub
 
     Private Sub 保存Button_Click(sender As Object, e As EventArgs) Handles 保存Button.Click
         Me.Validate()
-        Me.T市区町村DataGridView.EndEdit()
+        If Not Me.T市区町村DataGridView.EndEdit() Then Exit Sub
         Me.T市区町村BindingSource.EndEdit()
         Me.T市区町村TableAdapter.Update(Me.__街の不動産屋さん_SQLDataSet.T市区町村)
         MsgBox("                     保存しました。    ")

@@ -6,7 +6,7 @@ Public Class 役職情報
 
     Private Sub T役職BindingNavigatorSaveItem_Click(sender As Object, e As EventArgs) Handles T役職BindingNavigatorSaveItem.Click
         Me.Validate()
-        Me.T役職DataGridView.EndEdit()
+        If Not Me.T役職DataGridView.EndEdit() Then Exit Sub
         Me.T役職BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.__街の不動産屋さん_SQLDataSet)
         MsgBox("                     保存しました。    ")
@@ -16,13 +16,19 @@ Public Class 役職情報
         Me.T役職TableAdapter.Fill(Me.__街の不動産屋さん_SQLDataSet.T役職)
     End Sub
 
+    Private Sub T役職DataGridView_MouseClick(sender As Object, e As MouseEventArgs) Handles T役職DataGridView.MouseClick
+        ' Mono raises no RowHeaderMouseClick and leaves the current row where it was: a click on a row header makes that row the current one.
+        Dim 位置 As DataGridView.HitTestInfo = Me.T役職DataGridView.HitTest(e.X, e.Y)
+        If 位置.Type = DataGridViewHitTestType.RowHeader Then Me.T役職DataGridView.CurrentCell = Me.T役職DataGridView(Me.T役職DataGridView.FirstDisplayedScrollingColumnIndex, 位置.RowIndex)
+    End Sub
+
     Private Sub 戻るButton_Click(sender As Object, e As EventArgs) Handles 戻るButton.Click
         Me.Close()
     End Sub
 
     Private Sub 保存Button_Click(sender As Object, e As EventArgs) Handles 保存Button.Click
         Me.Validate()
-        Me.T役職DataGridView.EndEdit()
+        If Not Me.T役職DataGridView.EndEdit() Then Exit Sub
         Me.T役職BindingSource.EndEdit()
         Me.T役職TableAdapter.Update(Me.__街の不動産屋さん_SQLDataSet.T役職)
         MsgBox("                     保存しました。    ")

@@ -14,7 +14,7 @@ Public Class 損害保険管理
 
     Private Sub T損害保険BindingNavigatorSaveItem_Click(sender As Object, e As EventArgs) Handles T損害保険BindingNavigatorSaveItem.Click
         Me.Validate()
-        Me.T損害保険DataGridView.EndEdit()
+        If Not Me.T損害保険DataGridView.EndEdit() Then Exit Sub
         Me.T損害保険BindingSource.EndEdit()
         Me.T損害保険TableAdapter.Update(Me.__街の不動産屋さん_SQLDataSet.T損害保険)
         ' Reloading gives added rows the 明細コード the database assigned.
@@ -26,6 +26,12 @@ Public Class 損害保険管理
         If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso CType(Me.T損害保険BindingSource(e.NewIndex), DataRowView).IsNew Then
             Me.T損害保険BindingSource.Position = e.NewIndex
         End If
+    End Sub
+
+    Private Sub T損害保険DataGridView_MouseClick(sender As Object, e As MouseEventArgs) Handles T損害保険DataGridView.MouseClick
+        ' Mono raises no RowHeaderMouseClick and leaves the current row where it was: a click on a row header makes that row the current one.
+        Dim 位置 As DataGridView.HitTestInfo = Me.T損害保険DataGridView.HitTest(e.X, e.Y)
+        If 位置.Type = DataGridViewHitTestType.RowHeader Then Me.T損害保険DataGridView.CurrentCell = Me.T損害保険DataGridView(Me.T損害保険DataGridView.FirstDisplayedScrollingColumnIndex, 位置.RowIndex)
     End Sub
 
     Private Sub 戻るButton_Click(sender As Object, e As EventArgs) Handles 戻るButton.Click

@@ -14,7 +14,7 @@ Public Class 支払管理情報
 
     Private Sub T支払BindingNavigatorSaveItem_Click(sender As Object, e As EventArgs) Handles T支払BindingNavigatorSaveItem.Click
         Me.Validate()
-        Me.T支払DataGridView.EndEdit()
+        If Not Me.T支払DataGridView.EndEdit() Then Exit Sub
         Me.T支払BindingSource.EndEdit()
         Me.T支払TableAdapter.Update(Me.__街の不動産屋さん_SQLDataSet.T支払)
         ' Reloading gives added rows the 明細コード the database assigned.
@@ -26,6 +26,12 @@ Public Class 支払管理情報
         If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso CType(Me.T支払BindingSource(e.NewIndex), DataRowView).IsNew Then
             Me.T支払BindingSource.Position = e.NewIndex
         End If
+    End Sub
+
+    Private Sub T支払DataGridView_MouseClick(sender As Object, e As MouseEventArgs) Handles T支払DataGridView.MouseClick
+        ' Mono raises no RowHeaderMouseClick and leaves the current row where it was: a click on a row header makes that row the current one.
+        Dim 位置 As DataGridView.HitTestInfo = Me.T支払DataGridView.HitTest(e.X, e.Y)
+        If 位置.Type = DataGridViewHitTestType.RowHeader Then Me.T支払DataGridView.CurrentCell = Me.T支払DataGridView(Me.T支払DataGridView.FirstDisplayedScrollingColumnIndex, 位置.RowIndex)
     End Sub
 
     Private Sub 戻るButton_Click(sender As Object, e As EventArgs) Handles 戻るButton.Click

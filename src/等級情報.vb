@@ -6,7 +6,7 @@ Public Class 等級情報
 
     Private Sub T等級BindingNavigatorSaveItem_Click(sender As Object, e As EventArgs) Handles T等級BindingNavigatorSaveItem.Click
         Me.Validate()
-        Me.T等級DataGridView.EndEdit()
+        If Not Me.T等級DataGridView.EndEdit() Then Exit Sub
         Me.T等級BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.__街の不動産屋さん_SQLDataSet)
         MsgBox("                     保存しました。    ")
@@ -16,13 +16,19 @@ Public Class 等級情報
         Me.T等級TableAdapter.Fill(Me.__街の不動産屋さん_SQLDataSet.T等級)
     End Sub
 
+    Private Sub T等級DataGridView_MouseClick(sender As Object, e As MouseEventArgs) Handles T等級DataGridView.MouseClick
+        ' Mono raises no RowHeaderMouseClick and leaves the current row where it was: a click on a row header makes that row the current one.
+        Dim 位置 As DataGridView.HitTestInfo = Me.T等級DataGridView.HitTest(e.X, e.Y)
+        If 位置.Type = DataGridViewHitTestType.RowHeader Then Me.T等級DataGridView.CurrentCell = Me.T等級DataGridView(Me.T等級DataGridView.FirstDisplayedScrollingColumnIndex, 位置.RowIndex)
+    End Sub
+
     Private Sub 戻るButton_Click(sender As Object, e As EventArgs) Handles 戻るButton.Click
         Me.Close()
     End Sub
 
     Private Sub 保存Button_Click(sender As Object, e As EventArgs) Handles 保存Button.Click
         Me.Validate()
-        Me.T等級DataGridView.EndEdit()
+        If Not Me.T等級DataGridView.EndEdit() Then Exit Sub
         Me.T等級BindingSource.EndEdit()
         Me.T等級TableAdapter.Update(Me.__街の不動産屋さん_SQLDataSet.T等級)
         MsgBox("                     保存しました。    ")

@@ -6,7 +6,7 @@ Public Class 部署情報
 
     Private Sub T部署BindingNavigatorSaveItem_Click(sender As Object, e As EventArgs) Handles T部署BindingNavigatorSaveItem.Click
         Me.Validate()
-        Me.T部署DataGridView.EndEdit()
+        If Not Me.T部署DataGridView.EndEdit() Then Exit Sub
         Me.T部署BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.__街の不動産屋さん_SQLDataSet)
         MsgBox("                     保存しました。    ")
@@ -16,13 +16,19 @@ Public Class 部署情報
         Me.T部署TableAdapter.Fill(Me.__街の不動産屋さん_SQLDataSet.T部署)
     End Sub
 
+    Private Sub T部署DataGridView_MouseClick(sender As Object, e As MouseEventArgs) Handles T部署DataGridView.MouseClick
+        ' Mono raises no RowHeaderMouseClick and leaves the current row where it was: a click on a row header makes that row the current one.
+        Dim 位置 As DataGridView.HitTestInfo = Me.T部署DataGridView.HitTest(e.X, e.Y)
+        If 位置.Type = DataGridViewHitTestType.RowHeader Then Me.T部署DataGridView.CurrentCell = Me.T部署DataGridView(Me.T部署DataGridView.FirstDisplayedScrollingColumnIndex, 位置.RowIndex)
+    End Sub
+
     Private Sub 戻るButton_Click(sender As Object, e As EventArgs) Handles 戻るButton.Click
         Me.Close()
     End Sub
 
     Private Sub 保存Button_Click(sender As Object, e As EventArgs) Handles 保存Button.Click
         Me.Validate()
-        Me.T部署DataGridView.EndEdit()
+        If Not Me.T部署DataGridView.EndEdit() Then Exit Sub
         Me.T部署BindingSource.EndEdit()
         Me.T部署TableAdapter.Update(Me.__街の不動産屋さん_SQLDataSet.T部署)
         MsgBox("                     保存しました。    ")
