@@ -27,7 +27,7 @@ Public Class コンボボックス
     Private Sub Tその他コンボDataGridView_MouseClick(sender As Object, e As MouseEventArgs) Handles Tその他コンボDataGridView.MouseClick
         ' Mono raises no RowHeaderMouseClick and leaves the current row where it was: a click on a row header makes that row the current one.
         Dim 位置 As DataGridView.HitTestInfo = Me.Tその他コンボDataGridView.HitTest(e.X, e.Y)
-        If 位置.Type = DataGridViewHitTestType.RowHeader Then Me.Tその他コンボDataGridView.CurrentCell = Me.Tその他コンボDataGridView(Me.Tその他コンボDataGridView.FirstDisplayedScrollingColumnIndex, 位置.RowIndex)
+        If 位置.Type = DataGridViewHitTestType.RowHeader Then Me.Tその他コンボBindingSource.Position = 位置.RowIndex
     End Sub
 
     Private Sub 戻るButton_Click(sender As Object, e As EventArgs) Handles 戻るButton.Click

@@ -31,7 +31,7 @@ Public Class 修理管理情報
     Private Sub T修理DataGridView_MouseClick(sender As Object, e As MouseEventArgs) Handles T修理DataGridView.MouseClick
         ' Mono raises no RowHeaderMouseClick and leaves the current row where it was: a click on a row header makes that row the current one.
         Dim 位置 As DataGridView.HitTestInfo = Me.T修理DataGridView.HitTest(e.X, e.Y)
-        If 位置.Type = DataGridViewHitTestType.RowHeader Then Me.T修理DataGridView.CurrentCell = Me.T修理DataGridView(Me.T修理DataGridView.FirstDisplayedScrollingColumnIndex, 位置.RowIndex)
+        If 位置.Type = DataGridViewHitTestType.RowHeader Then Me.T修理BindingSource.Position = 位置.RowIndex
     End Sub
 
     Private Sub 戻るButton_Click(sender As Object, e As EventArgs) Handles 戻るButton.Click

@@ -31,7 +31,7 @@ Public Class 入金管理情報
     Private Sub T管理DataGridView_MouseClick(sender As Object, e As MouseEventArgs) Handles T管理DataGridView.MouseClick
         ' Mono raises no RowHeaderMouseClick and leaves the current row where it was: a click on a row header makes that row the current one.
         Dim 位置 As DataGridView.HitTestInfo = Me.T管理DataGridView.HitTest(e.X, e.Y)
-        If 位置.Type = DataGridViewHitTestType.RowHeader Then Me.T管理DataGridView.CurrentCell = Me.T管理DataGridView(Me.T管理DataGridView.FirstDisplayedScrollingColumnIndex, 位置.RowIndex)
+        If 位置.Type = DataGridViewHitTestType.RowHeader Then Me.T管理BindingSource.Position = 位置.RowIndex
     End Sub
 
     Private Sub 戻るButton_Click(sender As Object, e As EventArgs) Handles 戻るButton.Click

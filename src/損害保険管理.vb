@@ -31,7 +31,7 @@ Public Class 損害保険管理
     Private Sub T損害保険DataGridView_MouseClick(sender As Object, e As MouseEventArgs) Handles T損害保険DataGridView.MouseClick
         ' Mono raises no RowHeaderMouseClick and leaves the current row where it was: a click on a row header makes that row the current one.
         Dim 位置 As DataGridView.HitTestInfo = Me.T損害保険DataGridView.HitTest(e.X, e.Y)
-        If 位置.Type = DataGridViewHitTestType.RowHeader Then Me.T損害保険DataGridView.CurrentCell = Me.T損害保険DataGridView(Me.T損害保険DataGridView.FirstDisplayedScrollingColumnIndex, 位置.RowIndex)
+        If 位置.Type = DataGridViewHitTestType.RowHeader Then Me.T損害保険BindingSource.Position = 位置.RowIndex
     End Sub
 
     Private Sub 戻るButton_Click(sender As Object, e As EventArgs) Handles 戻るButton.Click
