@@ -244,7 +244,45 @@ Partial Public Class 物件情報
     Private Sub 物件コードComboBox_MouseDown(sender As Object, e As MouseEventArgs) Handles 物件コードComboBox.MouseDown
     End Sub
 
-    Private Sub グループコードComboBox_MouseDown(sender As Object, e As MouseEventArgs) Handles グループコードComboBox.MouseDown, 貸主コードComboBox.MouseDown, 借主コードComboBox.MouseDown, 入居者コードComboBox.MouseDown, 保証人コードComboBox.MouseDown, 担当者コードComboBox.MouseDown, 構造コードComboBox.MouseDown, 間取りコードComboBox.MouseDown
+    Private Sub グループコードComboBox_MouseDown(sender As Object, e As MouseEventArgs) Handles グループコードComboBox.MouseDown
+    End Sub
+
+    ''' <summary>
+    ''' A code box's list is read again from its table each time the box is pressed (物件情報_Load reads it first),
+    ''' so that a landlord, lessee, resident, guarantor or staff member added on its own screen is in it. Mono opens
+    ''' the list before the MouseDown handlers run, so a list still empty would not open: it is read on Enter too.
+    ''' The box keeps the code it shows, and the name box beside it shows the name of that code.
+    ''' </summary>
+    Private Sub コードComboBox_MouseDown(sender As Object, e As EventArgs) Handles 貸主コードComboBox.MouseDown, 借主コードComboBox.MouseDown, 入居者コードComboBox.MouseDown, 保証人コードComboBox.MouseDown, 担当者コードComboBox.MouseDown, 構造コードComboBox.MouseDown, 間取りコードComboBox.MouseDown, 貸主コードComboBox.Enter, 借主コードComboBox.Enter, 入居者コードComboBox.Enter, 保証人コードComboBox.Enter, 担当者コードComboBox.Enter, 構造コードComboBox.Enter, 間取りコードComboBox.Enter
+        Dim コードBox As ComboBox = CType(sender, ComboBox)
+        Dim 項目 As String = コードBox.Name.Replace("コードComboBox", "")
+        Dim コード As String = コードBox.Text
+        Select Case 項目
+            Case "貸主" : Call New __街の不動産屋さん_SQLDataSetTableAdapters.Q貸主コンボボックスTableAdapter().Fill(Me.__街の不動産屋さん_SQLDataSet2.Q貸主コンボボックス)
+            Case "借主" : Call New __街の不動産屋さん_SQLDataSetTableAdapters.Q借主コンボボックスTableAdapter().Fill(Me.__街の不動産屋さん_SQLDataSet2.Q借主コンボボックス)
+            Case "入居者" : Call New __街の不動産屋さん_SQLDataSetTableAdapters.Q入居者コンボボックスTableAdapter().Fill(Me.__街の不動産屋さん_SQLDataSet2.Q入居者コンボボックス)
+            Case "保証人" : Call New __街の不動産屋さん_SQLDataSetTableAdapters.Q保証人コンボボックスTableAdapter().Fill(Me.__街の不動産屋さん_SQLDataSet2.Q保証人コンボボックス)
+            Case "担当者" : Call New __街の不動産屋さん_SQLDataSetTableAdapters.Q担当者コンボボックスTableAdapter().Fill(Me.__街の不動産屋さん_SQLDataSet2.Q担当者コンボボックス)
+            Case "構造" : Call New __街の不動産屋さん_SQLDataSetTableAdapters.Q構造コンボボックスTableAdapter().Fill(Me.__街の不動産屋さん_SQLDataSet2.Q構造コンボボックス)
+            Case "間取り" : Call New __街の不動産屋さん_SQLDataSetTableAdapters.Q間取りコンボボックスTableAdapter().Fill(Me.__街の不動産屋さん_SQLDataSet2.Q間取りコンボボックス)
+        End Select
+        ' 借主コードComboBox and its name box are bound to their list in the designer; the other boxes get theirs here once.
+        If コードBox.DataSource Is Nothing Then
+            コードBox.DisplayMember = 項目 & "コード"
+            コードBox.DataSource = Me.__街の不動産屋さん_SQLDataSet2.Tables("Q" & 項目 & "コンボボックス")
+            CType(Me.Controls.Find(項目 & "名TextBox", True)(0), TextBox).DataBindings.Add("Text", コードBox.DataSource, 項目 & "名")
+        End If
+        ' As for 市区町村コードComboBox: under Mono a list of one code keeps it selected behind the text put back.
+        コードBox.SelectedIndex = -1
+        コードBox.Text = コード
+    End Sub
+
+    ''' <summary>
+    ''' Under Mono the box keeps the prefecture of the property shown before as its selection when a new property
+    ''' empties its text, and choosing that prefecture from the list again changes nothing: the choice is put into the box.
+    ''' </summary>
+    Private Sub 都道府県コードComboBox_SelectionChangeCommitted(sender As Object, e As EventArgs) Handles 都道府県コードComboBox.SelectionChangeCommitted
+        都道府県コードComboBox.Text = 都道府県コードComboBox.GetItemText(都道府県コードComboBox.SelectedItem)
     End Sub
 
     ''' <summary>

@@ -23,6 +23,9 @@
         Me.Qコンボ退去時費用２TableAdapter.Fill(Me.__街の不動産屋さん_SQLDataSet2.Qコンボ退去時費用２)
         Me.Qコンボ退去時費用３TableAdapter.Fill(Me.__街の不動産屋さん_SQLDataSet2.Qコンボ退去時費用３)
         Me.Qコンボ退去時費用４TableAdapter.Fill(Me.__街の不動産屋さん_SQLDataSet2.Qコンボ退去時費用４)
+        For Each コードBox As ComboBox In New ComboBox() {貸主コードComboBox, 借主コードComboBox, 入居者コードComboBox, 保証人コードComboBox, 担当者コードComboBox, 構造コードComboBox, 間取りコードComboBox}
+            コードComboBox_MouseDown(コードBox, Nothing)
+        Next
         Me.T物件情報TableAdapter.Fill(Me.__街の不動産屋さん_SQLDataSet2.T物件情報)
         キャプションLabel.Text = ""
     End Sub
@@ -337,6 +340,8 @@
         Else
             Me.__街の不動産屋さん_SQLDataSet2.Q市区町村抽出.Clear()
         End If
+        ' Under Mono a list of one city keeps that city selected behind the text put back, and choosing it then changes nothing.
+        市区町村コードComboBox.SelectedIndex = -1
         市区町村コードComboBox.Text = 市区町村
     End Sub
 

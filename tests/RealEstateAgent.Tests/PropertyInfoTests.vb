@@ -436,4 +436,32 @@ Public Class PropertyInfoTests
                        Assert.Equal("前駅", P(form, "駅名TextBox").Text)
                    End Sub)
     End Sub
+
+    <Fact>
+    Public Sub Code_boxes_list_the_codes_added_since_the_screen_opened_and_keep_the_one_chosen()
+        AddProperty("90161", "一覧物件")
+        Dim codes As New Dictionary(Of String, String) From {{"貸主", "90161"}, {"借主", "90161"}, {"入居者", "90161"}, {"保証人", "90161"}, {"担当者", "9161"}, {"構造", "96"}, {"間取り", "96"}}
+        For Each item In codes
+            Sql($"DELETE FROM T{item.Key} WHERE {item.Key}コード = @p0", item.Value)
+        Next
+        OnUiThread(Sub()
+                       Dim form As Object = OpenPropertyForm()
+                       Search(form, "90161")
+                       For Each item In codes
+                           ' Added as on its own screen while 物件情報 is open; pressing the box reads it into the list.
+                           Sql($"INSERT INTO T{item.Key} ({item.Key}コード, {item.Key}名) VALUES (@p0, @p1)", item.Value, item.Key & "一覧")
+                           Dim box As ComboBox = P(form, item.Key & "コードComboBox")
+                           Raise(box, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
+                           box.SelectedIndex = box.FindStringExact(item.Value)
+                           Assert.Equal(item.Key & "一覧", P(form, item.Key & "名TextBox").Text)
+                       Next
+                       Using New Dialogs(DialogResult.Yes, DialogResult.OK)
+                           P(form, "変更Button").PerformClick()
+                       End Using
+                   End Sub)
+        Dim saved = Sql("SELECT * FROM T物件情報 WHERE 物件コード = '90161'").Rows(0)
+        For Each item In codes
+            Assert.Equal(item.Value, saved(item.Key & "コード"))
+        Next
+    End Sub
 End Class
