@@ -18,6 +18,18 @@ Public Class 市区町村情報
         Me.T市区町村TableAdapter.Fill(Me.__街の不動産屋さん_SQLDataSet.T市区町村)
     End Sub
 
+    Private Sub T市区町村DataGridView_CellFormatting(sender As Object, e As DataGridViewCellFormattingEventArgs) Handles T市区町村DataGridView.CellFormatting
+        ' Under Mono the prefecture column shows the code it holds: the cell shows that prefecture's name instead.
+        If e.ColumnIndex <> Me.都道府県コードDataGridViewComboBoxColumn.Index Then Exit Sub
+        Dim 位置 As Integer = Me.Q都道府県コンボボックスBindingSource.Find("都道府県コード", e.Value)
+        If 位置 >= 0 Then e.Value = CType(Me.Q都道府県コンボボックスBindingSource(位置), DataRowView)("都道府県名")
+    End Sub
+
+    Private Sub T市区町村DataGridView_CellBeginEdit(sender As Object, e As DataGridViewCellCancelEventArgs) Handles T市区町村DataGridView.CellBeginEdit
+        ' Under Mono the prefecture list opens on the list's shared position: that position is moved to the row's own prefecture first.
+        If e.ColumnIndex = Me.都道府県コードDataGridViewComboBoxColumn.Index Then Me.Q都道府県コンボボックスBindingSource.Position = Me.Q都道府県コンボボックスBindingSource.Find("都道府県コード", Me.T市区町村DataGridView(e.ColumnIndex, e.RowIndex).Value)
+    End Sub
+
     Private Sub T市区町村DataGridView_CellEndEdit(sender As Object, e As DataGridViewCellEventArgs) Handles T市区町村DataGridView.CellEndEdit
         ' Under Mono the prefecture column hands back the name it shows; the row takes that prefecture's code.
         If e.ColumnIndex <> Me.都道府県コードDataGridViewComboBoxColumn.Index Then Exit Sub
