@@ -9,6 +9,8 @@ Public Class 市区町村情報
         If Not Me.T市区町村DataGridView.EndEdit() Then Exit Sub
         Me.T市区町村BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.__街の不動産屋さん_SQLDataSet)
+        ' Reloading makes the grid show the saved rows (under Mono it keeps one row too many once an added row is saved).
+        Me.T市区町村TableAdapter.Fill(Me.__街の不動産屋さん_SQLDataSet.T市区町村)
         MsgBox("                     保存しました。    ")
     End Sub
 
@@ -52,6 +54,8 @@ Public Class 市区町村情報
         If Not Me.T市区町村DataGridView.EndEdit() Then Exit Sub
         Me.T市区町村BindingSource.EndEdit()
         Me.T市区町村TableAdapter.Update(Me.__街の不動産屋さん_SQLDataSet.T市区町村)
+        ' Reloading makes the grid show the saved rows (under Mono it keeps one row too many once an added row is saved).
+        Me.T市区町村TableAdapter.Fill(Me.__街の不動産屋さん_SQLDataSet.T市区町村)
         MsgBox("                     保存しました。    ")
     End Sub
 End Class

@@ -9,6 +9,8 @@ Public Class 役職情報
         If Not Me.T役職DataGridView.EndEdit() Then Exit Sub
         Me.T役職BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.__街の不動産屋さん_SQLDataSet)
+        ' Reloading makes the grid show the saved rows (under Mono it keeps one row too many once an added row is saved).
+        Me.T役職TableAdapter.Fill(Me.__街の不動産屋さん_SQLDataSet.T役職)
         MsgBox("                     保存しました。    ")
     End Sub
 
@@ -31,6 +33,8 @@ Public Class 役職情報
         If Not Me.T役職DataGridView.EndEdit() Then Exit Sub
         Me.T役職BindingSource.EndEdit()
         Me.T役職TableAdapter.Update(Me.__街の不動産屋さん_SQLDataSet.T役職)
+        ' Reloading makes the grid show the saved rows (under Mono it keeps one row too many once an added row is saved).
+        Me.T役職TableAdapter.Fill(Me.__街の不動産屋さん_SQLDataSet.T役職)
         MsgBox("                     保存しました。    ")
     End Sub
 End Class

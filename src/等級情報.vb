@@ -9,6 +9,8 @@ Public Class 等級情報
         If Not Me.T等級DataGridView.EndEdit() Then Exit Sub
         Me.T等級BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.__街の不動産屋さん_SQLDataSet)
+        ' Reloading makes the grid show the saved rows (under Mono it keeps one row too many once an added row is saved).
+        Me.T等級TableAdapter.Fill(Me.__街の不動産屋さん_SQLDataSet.T等級)
         MsgBox("                     保存しました。    ")
     End Sub
 
@@ -31,6 +33,8 @@ Public Class 等級情報
         If Not Me.T等級DataGridView.EndEdit() Then Exit Sub
         Me.T等級BindingSource.EndEdit()
         Me.T等級TableAdapter.Update(Me.__街の不動産屋さん_SQLDataSet.T等級)
+        ' Reloading makes the grid show the saved rows (under Mono it keeps one row too many once an added row is saved).
+        Me.T等級TableAdapter.Fill(Me.__街の不動産屋さん_SQLDataSet.T等級)
         MsgBox("                     保存しました。    ")
     End Sub
 End Class

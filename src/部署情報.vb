@@ -9,6 +9,8 @@ Public Class 部署情報
         If Not Me.T部署DataGridView.EndEdit() Then Exit Sub
         Me.T部署BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.__街の不動産屋さん_SQLDataSet)
+        ' Reloading makes the grid show the saved rows (under Mono it keeps one row too many once an added row is saved).
+        Me.T部署TableAdapter.Fill(Me.__街の不動産屋さん_SQLDataSet.T部署)
         MsgBox("                     保存しました。    ")
     End Sub
 
@@ -31,6 +33,8 @@ Public Class 部署情報
         If Not Me.T部署DataGridView.EndEdit() Then Exit Sub
         Me.T部署BindingSource.EndEdit()
         Me.T部署TableAdapter.Update(Me.__街の不動産屋さん_SQLDataSet.T部署)
+        ' Reloading makes the grid show the saved rows (under Mono it keeps one row too many once an added row is saved).
+        Me.T部署TableAdapter.Fill(Me.__街の不動産屋さん_SQLDataSet.T部署)
         MsgBox("                     保存しました。    ")
     End Sub
 End Class
