@@ -278,11 +278,12 @@ Partial Public Class 物件情報
     End Sub
 
     ''' <summary>
-    ''' Under Mono the box keeps the prefecture of the property shown before as its selection when a new property
-    ''' empties its text, and choosing that prefecture from the list again changes nothing: the choice is put into the box.
+    ''' Under Mono the prefecture, railway and group boxes keep the code of the property shown before as their selection when a new property
+    ''' empties their text, and choosing that code from the list again changes nothing: the choice is put into the box.
     ''' </summary>
-    Private Sub 都道府県コードComboBox_SelectionChangeCommitted(sender As Object, e As EventArgs) Handles 都道府県コードComboBox.SelectionChangeCommitted
-        都道府県コードComboBox.Text = 都道府県コードComboBox.GetItemText(都道府県コードComboBox.SelectedItem)
+    Private Sub 都道府県コードComboBox_SelectionChangeCommitted(sender As Object, e As EventArgs) Handles 都道府県コードComboBox.SelectionChangeCommitted, 鉄道コードComboBox.SelectionChangeCommitted, グループコードComboBox.SelectionChangeCommitted
+        Dim コードBox As ComboBox = CType(sender, ComboBox)
+        コードBox.Text = コードBox.GetItemText(コードBox.SelectedItem)
     End Sub
 
     ''' <summary>

@@ -349,6 +349,8 @@
         Dim 駅 As String = 駅コードComboBox.Text
         抽出コード(鉄道コードComboBox.Text)
         Me.Q駅名抽出TableAdapter.Fill(Me.__街の不動産屋さん_SQLDataSet2.Q駅名抽出)
+        ' Under Mono a list of one station keeps that station selected behind the text put back, and choosing it then changes nothing.
+        駅コードComboBox.SelectedIndex = -1
         駅コードComboBox.Text = 駅
     End Sub
 

@@ -464,4 +464,39 @@ Public Class PropertyInfoTests
             Assert.Equal(item.Value, saved(item.Key & "コード"))
         Next
     End Sub
+
+    <Fact>
+    Public Sub A_new_property_keeps_the_railway_station_and_group_of_the_one_shown_before_when_chosen_from_their_lists()
+        ' A railway with one station, and a group, held by the property shown before the new one.
+        Sql("DELETE FROM T鉄道 WHERE 鉄道コード = '9171'")
+        Sql("DELETE FROM T駅名 WHERE 鉄道コード = '9171'")
+        Sql("INSERT INTO T鉄道 (鉄道コード, 鉄道名) VALUES ('9171', N'一駅線')")
+        Sql("INSERT INTO T駅名 (駅コード, 駅名, 鉄道コード) VALUES ('9171', N'一駅', '9171')")
+        AddProperty("90171", "前の物件")
+        Sql("UPDATE T物件情報 SET 鉄道コード = '9171', 駅コード = '9171', グループコード = '917' WHERE 物件コード = '90171'")
+        Dim code As String = Nothing
+        OnUiThread(Sub()
+                       Dim form As Object = OpenPropertyForm()
+                       Search(form, "90171")
+                       Using New Dialogs(DialogResult.Yes)
+                           P(form, "新規登録Button").PerformClick()
+                       End Using
+                       code = P(form, "物件コードComboBox").Text
+                       For Each item In {"鉄道コード", "駅コード", "グループコード"}
+                           ' Pressed, then the item clicked in its list, as Mono's list does it.
+                           Dim box As ComboBox = P(form, item & "ComboBox")
+                           Raise(box, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
+                           box.SelectedIndex = box.FindStringExact(If(item.StartsWith("グループ"), "917", "9171"))
+                           Raise(box, "OnSelectionChangeCommitted", EventArgs.Empty)
+                       Next
+                       P(form, "物件名称TextBox").Text = "次の物件"
+                       P(form, "貸主コードComboBox").Text = "00001"
+                       P(form, "入居有無ComboBox").Text = "無"
+                       Using New Dialogs(DialogResult.Yes, DialogResult.OK)
+                           P(form, "変更Button").PerformClick()
+                       End Using
+                   End Sub)
+        Dim saved = Sql("SELECT 鉄道コード, 駅コード, グループコード FROM T物件情報 WHERE 物件コード = @p0", code).Rows(0)
+        Assert.Equal({"9171", "9171", "917"}, saved.ItemArray.Select(Function(v) v.ToString()).ToArray())
+    End Sub
 End Class
