@@ -183,9 +183,11 @@ Partial Public Class 貸主情報
     ''' <summary>
     ''' The bank shown (銀行名TextBox) follows the bank code, typed or chosen. Branch codes repeat from
     ''' bank to bank, so the branch shown (支店名TextBox) is looked up by bank and branch code together,
-    ''' and the branch grid lists the bank's branches.
+    ''' as the branch code is typed or chosen, and again when the box's SelectedValue binding puts the
+    ''' landlord's branch code back (it takes the first branch of that code in any bank); the branch
+    ''' grid lists the bank's branches.
     ''' </summary>
-    Private Sub 銀行コードComboBox_TextChanged(sender As Object, e As EventArgs) Handles 銀行コードComboBox.TextChanged, 支店コードComboBox.Enter
+    Private Sub 銀行コードComboBox_TextChanged(sender As Object, e As EventArgs) Handles 銀行コードComboBox.TextChanged, 支店コードComboBox.Enter, 支店コードComboBox.TextChanged, 支店コードComboBox.SelectedIndexChanged
         Dim 銀行 As Integer = Me.QGINKOUコンボボックスBindingSource.Find("shGinCode", 銀行コードComboBox.Text)
         If 銀行 >= 0 Then Me.QGINKOUコンボボックスBindingSource.Position = 銀行
         Dim 位置 As Integer = Me.QSITENコンボボックスBindingSource.Find("shGin+shStn", 銀行コードComboBox.Text & 支店コードComboBox.Text)
@@ -195,6 +197,15 @@ Partial Public Class 貸主情報
         Else
             Me.__街の不動産屋さん_SQLDataSet.Q支店抽出.Clear()
         End If
+    End Sub
+
+    ''' <summary>
+    ''' The bank and branch boxes draw their own items (DrawMode OwnerDrawFixed): each item shows its
+    ''' code, so that the drop-down can be read and an item chosen from it.
+    ''' </summary>
+    Private Sub 銀行コードComboBox_DrawItem(sender As Object, e As DrawItemEventArgs) Handles 銀行コードComboBox.DrawItem, 支店コードComboBox.DrawItem
+        e.DrawBackground()
+        If e.Index >= 0 Then TextRenderer.DrawText(e.Graphics, sender.GetItemText(sender.Items(e.Index)), e.Font, e.Bounds, e.ForeColor, TextFormatFlags.Left Or TextFormatFlags.VerticalCenter)
     End Sub
 
     ''' <summary>

@@ -363,6 +363,40 @@ Public Class LandlordTests
     End Sub
 
     ''' <summary>
+    ''' On a new landlord, a branch code typed into the branch box shows the bank's branch of that
+    ''' code at once, and still after the save, though another bank's branch of that code comes first
+    ''' in the list; the drop-down draws its codes.
+    ''' </summary>
+    <Fact>
+    Public Sub A_typed_branch_code_shows_the_banks_branch_before_and_after_the_save()
+        EnsureDatabase()
+        Banks()
+        Landlord("00793", "中村三郎")
+        OnUiThread(Sub()
+                       Dim form = OpenLandlord("00793")
+                       Click(form, "新規登録Button", DialogResult.Yes)
+                       Dim code = Find(Of ComboBox)(form, "貸主コードComboBox").Text
+                       Dim name = Find(Of TextBox)(form, "支店名TextBox")
+                       For Each typed In {({"銀行コードComboBox", "0705"}), ({"支店コードComboBox", "002"})}
+                           Find(Of ComboBox)(form, typed(0)).Select()
+                           GetType(ComboBox).GetField("textbox_ctrl", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Find(Of ComboBox)(form, typed(0))).Text = typed(1)
+                           Pump(50)
+                       Next
+                       Assert.Equal("南駅前", name.Text)
+                       Find(Of TextBox)(form, "貸主名TextBox").Select()
+                       Click(form, "変更Button", DialogResult.OK)
+                       Assert.Equal("002", Sql("SELECT 貸主銀行支店コード FROM T貸主 WHERE 貸主コード = @p0", code).Rows(0)(0))
+                       Assert.Equal("南駅前", name.Text)
+                       Dim branch = Find(Of ComboBox)(form, "支店コードComboBox")
+                       Using picture As New Drawing.Bitmap(100, 20), g = Drawing.Graphics.FromImage(picture)
+                           g.Clear(Drawing.Color.White)
+                           Raise(branch, "OnDrawItem", New DrawItemEventArgs(g, branch.Font, New Drawing.Rectangle(0, 0, 100, 20), 0, DrawItemState.None, Drawing.Color.Black, Drawing.Color.White))
+                           Assert.Contains(Enumerable.Range(0, 2000), Function(i) picture.GetPixel(i Mod 100, i \ 100).R < 128)
+                       End Using
+                   End Sub)
+    End Sub
+
+    ''' <summary>
     ''' 貸主一覧表's 貸主情報 opens 貸主情報 on the first landlord with his properties and bank shown.
     ''' </summary>
     <Fact>
