@@ -14,6 +14,10 @@ Partial Public Class 保証人情報
         Me.Q保証人最終コードTableAdapter.Fill(Me.__街の不動産屋さん_SQLDataSet.Q保証人最終コード)
     End Sub
 
+    Private Sub コードComboBox_DrawItem(sender As Object, e As DrawItemEventArgs) Handles 保証人コードComboBox.DrawItem
+        貸主情報.コード描画(sender, e)
+    End Sub
+
 #Region "検索・移動・登録・保存・削除"
 
     ''' <summary>

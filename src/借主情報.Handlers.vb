@@ -22,6 +22,10 @@ Partial Public Class 借主情報
         Me.Q借主最終コードTableAdapter.Fill(Me.__街の不動産屋さん_SQLDataSet.Q借主最終コード)
     End Sub
 
+    Private Sub コードComboBox_DrawItem(sender As Object, e As DrawItemEventArgs) Handles 借主コードComboBox.DrawItem, 借主担当者コードComboBox.DrawItem
+        貸主情報.コード描画(sender, e)
+    End Sub
+
 #Region "検索・移動・登録・保存・削除"
 
     ''' <summary>

@@ -15,6 +15,10 @@ Partial Public Class 入居者情報
         Me.Q入居者最終コードTableAdapter.Fill(Me.__街の不動産屋さん_SQLDataSet.Q入居者最終コード)
     End Sub
 
+    Private Sub コードComboBox_DrawItem(sender As Object, e As DrawItemEventArgs) Handles 入居者コードComboBox.DrawItem, 借主コードComboBox.DrawItem
+        貸主情報.コード描画(sender, e)
+    End Sub
+
 #Region "検索・移動・登録・保存・削除"
 
     ''' <summary>

@@ -1,4 +1,4 @@
-Partial Public Class 貸主情報
+﻿Partial Public Class 貸主情報
     Inherits System.Windows.Forms.Form
 
     Private Sub 貸主情報_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -199,11 +199,15 @@ Partial Public Class 貸主情報
         End If
     End Sub
 
+    Private Sub 銀行コードComboBox_DrawItem(sender As Object, e As DrawItemEventArgs) Handles 銀行コードComboBox.DrawItem, 支店コードComboBox.DrawItem, 貸主コードComboBox.DrawItem, 貸主担当者コードComboBox.DrawItem
+        コード描画(sender, e)
+    End Sub
+
     ''' <summary>
-    ''' The bank and branch boxes draw their own items (DrawMode OwnerDrawFixed): each item shows its
-    ''' code, so that the drop-down can be read and an item chosen from it.
+    ''' The code boxes of the person and staff screens draw their own items (DrawMode OwnerDrawFixed): each
+    ''' item shows its code, so that the drop-down can be read and an item chosen from it.
     ''' </summary>
-    Private Sub 銀行コードComboBox_DrawItem(sender As Object, e As DrawItemEventArgs) Handles 銀行コードComboBox.DrawItem, 支店コードComboBox.DrawItem
+    Friend Shared Sub コード描画(sender As Object, e As DrawItemEventArgs)
         e.DrawBackground()
         If e.Index >= 0 Then TextRenderer.DrawText(e.Graphics, sender.GetItemText(sender.Items(e.Index)), e.Font, e.Bounds, e.ForeColor, TextFormatFlags.Left Or TextFormatFlags.VerticalCenter)
     End Sub
