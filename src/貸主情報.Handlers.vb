@@ -236,7 +236,7 @@
     ''' its name gives.
     ''' </summary>
     Private Sub インポートButton_Click(sender As Object, e As EventArgs) Handles インポートButton.Click
-        Dim 選択 As New OpenFileDialog With {.Filter = "CSV (GINKOU.CSV, SITEN.CSV)|*.csv", .Multiselect = True}
+        Dim 選択 As New OpenFileDialog With {.Filter = "CSV (GINKOU.CSV, SITEN.CSV)|*.csv;*.CSV", .Multiselect = True}
         If 選択.ShowDialog() <> DialogResult.OK Then Exit Sub
         Me.Cursor = Cursors.WaitCursor
         Using cn As New SqlClient.SqlConnection(My.Settings._街の不動産屋さん_SQLConnectionString)
