@@ -18,16 +18,11 @@ Public Class コンボボックス
     End Sub
 
     Private Sub Tその他コンボBindingSource_ListChanged(sender As Object, e As System.ComponentModel.ListChangedEventArgs) Handles Tその他コンボBindingSource.ListChanged
-        ' The row the navigator adds becomes the current one (Mono's AddNew leaves the position where it was).
-        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso CType(Me.Tその他コンボBindingSource(e.NewIndex), DataRowView).IsNew Then
-            Me.Tその他コンボBindingSource.Position = e.NewIndex
-        End If
+        入金管理情報.追加行へ移動(sender, e)
     End Sub
 
     Private Sub Tその他コンボDataGridView_MouseClick(sender As Object, e As MouseEventArgs) Handles Tその他コンボDataGridView.MouseClick
-        ' Mono raises no RowHeaderMouseClick and leaves the current row where it was: a click on a row header makes that row the current one.
-        Dim 位置 As DataGridView.HitTestInfo = Me.Tその他コンボDataGridView.HitTest(e.X, e.Y)
-        If 位置.Type = DataGridViewHitTestType.RowHeader Then Me.Tその他コンボBindingSource.Position = 位置.RowIndex
+        入金管理情報.行見出しクリック(sender, e)
     End Sub
 
     Private Sub 戻るButton_Click(sender As Object, e As EventArgs) Handles 戻るButton.Click

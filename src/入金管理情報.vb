@@ -22,16 +22,32 @@ Public Class 入金管理情報
     End Sub
 
     Private Sub T管理BindingSource_ListChanged(sender As Object, e As System.ComponentModel.ListChangedEventArgs) Handles T管理BindingSource.ListChanged
-        ' The row the navigator adds becomes the current one (Mono's AddNew leaves the position where it was).
-        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso CType(Me.T管理BindingSource(e.NewIndex), DataRowView).IsNew Then
-            Me.T管理BindingSource.Position = e.NewIndex
+        追加行へ移動(sender, e)
+    End Sub
+
+    ''' <summary>
+    ''' On the grid screens the row the navigator adds becomes the current one of its BindingSource (Mono's AddNew
+    ''' leaves the position where it was).
+    ''' </summary>
+    Friend Shared Sub 追加行へ移動(sender As Object, e As System.ComponentModel.ListChangedEventArgs)
+        Dim 一覧 As BindingSource = CType(sender, BindingSource)
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso CType(一覧(e.NewIndex), DataRowView).IsNew Then
+            一覧.Position = e.NewIndex
         End If
     End Sub
 
     Private Sub T管理DataGridView_MouseClick(sender As Object, e As MouseEventArgs) Handles T管理DataGridView.MouseClick
-        ' Mono raises no RowHeaderMouseClick and leaves the current row where it was: a click on a row header makes that row the current one.
-        Dim 位置 As DataGridView.HitTestInfo = Me.T管理DataGridView.HitTest(e.X, e.Y)
-        If 位置.Type = DataGridViewHitTestType.RowHeader Then Me.T管理BindingSource.Position = 位置.RowIndex
+        行見出しクリック(sender, e)
+    End Sub
+
+    ''' <summary>
+    ''' Mono raises no RowHeaderMouseClick and leaves the current row where it was: on the grid screens a click on a
+    ''' row header makes that row the current one of the grid's BindingSource.
+    ''' </summary>
+    Friend Shared Sub 行見出しクリック(sender As Object, e As MouseEventArgs)
+        Dim 表 As DataGridView = CType(sender, DataGridView)
+        Dim 位置 As DataGridView.HitTestInfo = 表.HitTest(e.X, e.Y)
+        If 位置.Type = DataGridViewHitTestType.RowHeader Then CType(表.DataSource, BindingSource).Position = 位置.RowIndex
     End Sub
 
     Private Sub 戻るButton_Click(sender As Object, e As EventArgs) Handles 戻るButton.Click

@@ -40,9 +40,7 @@ Public Class 市区町村情報
     End Sub
 
     Private Sub T市区町村DataGridView_MouseClick(sender As Object, e As MouseEventArgs) Handles T市区町村DataGridView.MouseClick
-        ' Mono raises no RowHeaderMouseClick and leaves the current row where it was: a click on a row header makes that row the current one.
-        Dim 位置 As DataGridView.HitTestInfo = Me.T市区町村DataGridView.HitTest(e.X, e.Y)
-        If 位置.Type = DataGridViewHitTestType.RowHeader Then Me.T市区町村BindingSource.Position = 位置.RowIndex
+        入金管理情報.行見出しクリック(sender, e)
     End Sub
 
     Private Sub 戻るButton_Click(sender As Object, e As EventArgs) Handles 戻るButton.Click

@@ -22,16 +22,11 @@ Public Class 支払管理情報
     End Sub
 
     Private Sub T支払BindingSource_ListChanged(sender As Object, e As System.ComponentModel.ListChangedEventArgs) Handles T支払BindingSource.ListChanged
-        ' The row the navigator adds becomes the current one (Mono's AddNew leaves the position where it was).
-        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso CType(Me.T支払BindingSource(e.NewIndex), DataRowView).IsNew Then
-            Me.T支払BindingSource.Position = e.NewIndex
-        End If
+        入金管理情報.追加行へ移動(sender, e)
     End Sub
 
     Private Sub T支払DataGridView_MouseClick(sender As Object, e As MouseEventArgs) Handles T支払DataGridView.MouseClick
-        ' Mono raises no RowHeaderMouseClick and leaves the current row where it was: a click on a row header makes that row the current one.
-        Dim 位置 As DataGridView.HitTestInfo = Me.T支払DataGridView.HitTest(e.X, e.Y)
-        If 位置.Type = DataGridViewHitTestType.RowHeader Then Me.T支払BindingSource.Position = 位置.RowIndex
+        入金管理情報.行見出しクリック(sender, e)
     End Sub
 
     Private Sub 戻るButton_Click(sender As Object, e As EventArgs) Handles 戻るButton.Click
