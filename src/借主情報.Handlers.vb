@@ -91,15 +91,12 @@ Partial Public Class 借主情報
     ''' </summary>
     Private Sub NewMenuItem_Click(sender As Object, e As EventArgs) Handles NewMenuItem.Click, 新規登録Button.Click
         If MsgBox("　　　　新規登録しますか？", vbYesNo + vbDefaultButton2) = vbNo Then Exit Sub
-        Dim 最大 As Integer = 0
-        For Each 行 As DataRow In Me.__街の不動産屋さん_SQLDataSet.T借主.Rows
-            If 行.RowState <> DataRowState.Deleted AndAlso Val(行("借主コード").ToString) > 最大 Then 最大 = CInt(Val(行("借主コード").ToString))
-        Next
+        Dim 新コード As String = 物件情報.次のコード(Me.__街の不動産屋さん_SQLDataSet.T借主, "借主コード")
         Dim 新行 = CType(Me.T借主BindingSource.AddNew(), DataRowView)
         ' Mono's AddNew leaves the position where it was, so the new row is made current here.
         Me.T借主BindingSource.Position = Me.T借主BindingSource.IndexOf(新行)
-        新行("借主コード") = (最大 + 1).ToString("D5")
-        借主コードComboBox.Text = (最大 + 1).ToString("D5")
+        新行("借主コード") = 新コード
+        借主コードComboBox.Text = 新コード
         抽出()
         キャプションLabel.Text = "新規登録します。入力後、保存して下さい。"
     End Sub

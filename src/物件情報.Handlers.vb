@@ -40,6 +40,18 @@
         Next
     End Sub
 
+    ''' <summary>
+    ''' The code after the highest one of the table's rows, e.g. 00042 after 00041, for a new property, landlord,
+    ''' lessee, resident or guarantor.
+    ''' </summary>
+    Friend Shared Function 次のコード(表 As DataTable, 列 As String) As String
+        Dim 最大 As Integer = 0
+        For Each 行 As DataRow In 表.Rows
+            If 行.RowState <> DataRowState.Deleted AndAlso Val(行(列).ToString) > 最大 Then 最大 = CInt(Val(行(列).ToString))
+        Next
+        Return (最大 + 1).ToString("D5")
+    End Function
+
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
         本日日付TextBox.Text = Format(Today, "yyyy/MM/dd")
     End Sub
@@ -127,14 +139,11 @@
     ''' </summary>
     Private Sub 新規登録Button_Click(sender As Object, e As EventArgs) Handles 新規登録Button.Click, NewMenuItem.Click
         If MsgBox("　　　　新規登録しますか？", vbYesNo + vbDefaultButton2) = vbNo Then Exit Sub
-        Dim 最大 As Integer = 0
-        For Each 行 As DataRow In Me.__街の不動産屋さん_SQLDataSet2.T物件情報.Rows
-            If 行.RowState <> DataRowState.Deleted AndAlso Val(行("物件コード").ToString) > 最大 Then 最大 = CInt(Val(行("物件コード").ToString))
-        Next
+        Dim 新コード As String = 次のコード(Me.__街の不動産屋さん_SQLDataSet2.T物件情報, "物件コード")
         If Not 変更Button.Enabled Then
             ' After 物件転記, which leaves 変更 off, the copy already stands in a new row: it takes the code and can be saved.
             ' The copied values reach the row, and through it the other box of a column bound twice (駅コード).
-            物件コードComboBox.Text = (最大 + 1).ToString("D5")
+            物件コードComboBox.Text = 新コード
             For Each 結合 As Binding In Me.BindingContext(Me.T物件情報BindingSource).Bindings
                 Try
                     If 結合.Control.Text <> "" Then 結合.WriteValue()
@@ -147,7 +156,7 @@
             Next
         Else
             Dim 新行 = CType(Me.T物件情報BindingSource.AddNew(), DataRowView)
-            新行("物件コード") = (最大 + 1).ToString("D5")
+            新行("物件コード") = 新コード
             ' The new row becomes the shown one, also where AddNew leaves the position on the old row.
             Me.T物件情報BindingSource.Position = Me.T物件情報BindingSource.IndexOf(新行)
             Me.T物件情報BindingSource.ResetBindings(False)

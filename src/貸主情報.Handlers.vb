@@ -87,15 +87,12 @@
     ''' </summary>
     Private Sub 新規登録Button_Click(sender As Object, e As EventArgs) Handles 新規登録Button.Click, NewMenuItem.Click
         If MsgBox("　　　　新規登録しますか？", vbYesNo + vbDefaultButton2) = vbNo Then Exit Sub
-        Dim 最大 As Integer = 0
-        For Each 行 As DataRow In Me.__街の不動産屋さん_SQLDataSet.T貸主.Rows
-            If 行.RowState <> DataRowState.Deleted AndAlso Val(行("貸主コード").ToString) > 最大 Then 最大 = CInt(Val(行("貸主コード").ToString))
-        Next
+        Dim 新コード As String = 物件情報.次のコード(Me.__街の不動産屋さん_SQLDataSet.T貸主, "貸主コード")
         Dim 新行 = CType(Me.T貸主BindingSource.AddNew(), DataRowView)
         ' Mono's AddNew leaves the position where it was, so the new row is made current here.
         Me.T貸主BindingSource.Position = Me.T貸主BindingSource.IndexOf(新行)
-        新行("貸主コード") = (最大 + 1).ToString("D5")
-        貸主コードComboBox.Text = (最大 + 1).ToString("D5")
+        新行("貸主コード") = 新コード
+        貸主コードComboBox.Text = 新コード
         抽出()
         キャプションLabel.Text = "新規登録します。入力後、変更ボタンで保存して下さい。"
     End Sub
