@@ -182,9 +182,10 @@
     ''' bank to bank, so the branch shown (支店名TextBox) is looked up by bank and branch code together,
     ''' as the branch code is typed or chosen, and again when the box's SelectedValue binding puts the
     ''' landlord's branch code back (it takes the first branch of that code in any bank); the branch
-    ''' grid lists the bank's branches.
+    ''' grid lists the bank's branches. Under Mono a box raises no TextChanged when the code typed is
+    ''' the one it showed before (another landlord's), so a key typed into either box looks them up too.
     ''' </summary>
-    Private Sub 銀行コードComboBox_TextChanged(sender As Object, e As EventArgs) Handles 銀行コードComboBox.TextChanged, 支店コードComboBox.Enter, 支店コードComboBox.TextChanged, 支店コードComboBox.SelectedIndexChanged
+    Private Sub 銀行コードComboBox_TextChanged(sender As Object, e As EventArgs) Handles 銀行コードComboBox.TextChanged, 支店コードComboBox.Enter, 支店コードComboBox.TextChanged, 支店コードComboBox.SelectedIndexChanged, 銀行コードComboBox.KeyUp, 支店コードComboBox.KeyUp
         Dim 銀行 As Integer = Me.QGINKOUコンボボックスBindingSource.Find("shGinCode", 銀行コードComboBox.Text)
         If 銀行 >= 0 Then Me.QGINKOUコンボボックスBindingSource.Position = 銀行
         Dim 位置 As Integer = Me.QSITENコンボボックスBindingSource.Find("shGin+shStn", 銀行コードComboBox.Text & 支店コードComboBox.Text)

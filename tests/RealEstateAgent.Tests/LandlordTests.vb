@@ -1,4 +1,4 @@
-' Landlords: 貸主情報 and its list 貸主一覧表, opened and driven as the program does (the list is made
+﻿' Landlords: 貸主情報 and its list 貸主一覧表, opened and driven as the program does (the list is made
 ' with New as 物件情報 makes it; its 開く and double click open the default 貸主情報).
 
 Public Class LandlordTests
@@ -380,6 +380,8 @@ Public Class LandlordTests
                        For Each typed In {({"銀行コードComboBox", "0705"}), ({"支店コードComboBox", "002"})}
                            Find(Of ComboBox)(form, typed(0)).Select()
                            GetType(ComboBox).GetField("textbox_ctrl", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Find(Of ComboBox)(form, typed(0))).Text = typed(1)
+                           ' as a key typed into the box: its KeyUp follows the text
+                           Raise(Find(Of ComboBox)(form, typed(0)), "OnKeyUp", New KeyEventArgs(Keys.D2))
                            Pump(50)
                        Next
                        Assert.Equal("南駅前", name.Text)
