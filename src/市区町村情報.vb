@@ -39,6 +39,10 @@ Public Class 市区町村情報
         If 位置 >= 0 Then Me.T市区町村DataGridView(e.ColumnIndex, e.RowIndex).Value = CType(Me.Q都道府県コンボボックスBindingSource(位置), DataRowView)("都道府県コード")
     End Sub
 
+    Private Sub T市区町村BindingSource_ListChanged(sender As Object, e As System.ComponentModel.ListChangedEventArgs) Handles T市区町村BindingSource.ListChanged
+        入金管理情報.追加行へ移動(sender, e)
+    End Sub
+
     Private Sub T市区町村DataGridView_MouseClick(sender As Object, e As MouseEventArgs) Handles T市区町村DataGridView.MouseClick
         入金管理情報.行見出しクリック(sender, e)
     End Sub

@@ -18,6 +18,10 @@ Public Class 役職情報
         Me.T役職TableAdapter.Fill(Me.__街の不動産屋さん_SQLDataSet.T役職)
     End Sub
 
+    Private Sub T役職BindingSource_ListChanged(sender As Object, e As System.ComponentModel.ListChangedEventArgs) Handles T役職BindingSource.ListChanged
+        入金管理情報.追加行へ移動(sender, e)
+    End Sub
+
     Private Sub T役職DataGridView_MouseClick(sender As Object, e As MouseEventArgs) Handles T役職DataGridView.MouseClick
         入金管理情報.行見出しクリック(sender, e)
     End Sub

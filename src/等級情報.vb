@@ -18,6 +18,10 @@ Public Class 等級情報
         Me.T等級TableAdapter.Fill(Me.__街の不動産屋さん_SQLDataSet.T等級)
     End Sub
 
+    Private Sub T等級BindingSource_ListChanged(sender As Object, e As System.ComponentModel.ListChangedEventArgs) Handles T等級BindingSource.ListChanged
+        入金管理情報.追加行へ移動(sender, e)
+    End Sub
+
     Private Sub T等級DataGridView_MouseClick(sender As Object, e As MouseEventArgs) Handles T等級DataGridView.MouseClick
         入金管理情報.行見出しクリック(sender, e)
     End Sub

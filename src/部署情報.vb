@@ -18,6 +18,10 @@ Public Class 部署情報
         Me.T部署TableAdapter.Fill(Me.__街の不動産屋さん_SQLDataSet.T部署)
     End Sub
 
+    Private Sub T部署BindingSource_ListChanged(sender As Object, e As System.ComponentModel.ListChangedEventArgs) Handles T部署BindingSource.ListChanged
+        入金管理情報.追加行へ移動(sender, e)
+    End Sub
+
     Private Sub T部署DataGridView_MouseClick(sender As Object, e As MouseEventArgs) Handles T部署DataGridView.MouseClick
         入金管理情報.行見出しクリック(sender, e)
     End Sub

@@ -1,0 +1,19 @@
+Namespace My
+
+    ''' <summary>
+    ''' An exception that an event handler leaves unhandled is shown in WinForms' error dialog, as .NET does by itself
+    ''' (Mono would end the program): Abort ends the program, Ignore goes back to the screen.
+    ''' </summary>
+    Partial Friend Class MyApplication
+
+        Private Sub MyApplication_Startup(sender As Object, e As ApplicationServices.StartupEventArgs) Handles Me.Startup
+            AddHandler System.Windows.Forms.Application.ThreadException, AddressOf 例外表示
+        End Sub
+
+        Private Sub 例外表示(sender As Object, e As System.Threading.ThreadExceptionEventArgs)
+            If New ThreadExceptionDialog(e.Exception).ShowDialog() = DialogResult.Abort Then System.Windows.Forms.Application.Exit()
+        End Sub
+
+    End Class
+
+End Namespace
