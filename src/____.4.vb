@@ -248,7 +248,7 @@ Partial Public Class 物件情報
     End Sub
 
     ''' <summary>
-    ''' Copies the current property, column by column, into a new line of T物件台帳.
+    ''' Copies the current property, column by column, into a new line of T物件台帳, which the tab then shows.
     ''' </summary>
     Private Sub 台帳に追加Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 台帳に追加Button.Click
         If Me.T物件情報BindingSource.Current Is Nothing Then Exit Sub
@@ -263,6 +263,7 @@ Partial Public Class 物件情報
         Next
         台帳.Rows.Add(行)
         Me.T物件台帳TableAdapter.Update(台帳)
+        抽出()
         MsgBox("　　　　物件台帳に追加しました。")
     End Sub
 

@@ -26,10 +26,17 @@ Public Class 物件一覧表
     ''' 開く, 物件情報 and a double click open the chosen property in 物件情報 by its code.
     ''' </summary>
     Private Sub 開くButton_Click(sender As Object, e As EventArgs) Handles 開くButton.Click, 物件情報Button.Click, Q物件一覧表DataGridView.DoubleClick
+        物件を開く(Me.Q物件一覧表DataGridView, 0)
+    End Sub
+
+    ''' <summary>
+    ''' Opens the property of the grid's current row, whose code is in column 列, in 物件情報 (物件台帳 opens its lines so too).
+    ''' </summary>
+    Friend Shared Sub 物件を開く(表 As DataGridView, 列 As Integer)
         Dim コード As Integer
         ' With no current row, コード stays 0 and the box gets "00000"; 42 becomes "00042".
         On Error Resume Next
-        コード = Me.Q物件一覧表DataGridView.CurrentRow.Cells(0).Value.ToString
+        コード = 表.CurrentRow.Cells(列).Value.ToString
 
         物件情報.Show()
         物件情報.物件コードComboBox.Text = コード.ToString("D5")
@@ -52,14 +59,21 @@ Public Class 物件一覧表
     End Sub
 
     Private Sub メニューButton_Click(sender As Object, e As EventArgs) Handles メニューButton.Click
+        メニューへ戻る(Me)
+    End Sub
+
+    ''' <summary>
+    ''' Asks, then closes every form but the menu (物件台帳's メニュー too); 画面 shows the wait cursor.
+    ''' </summary>
+    Friend Shared Sub メニューへ戻る(画面 As Form)
         If MsgBox("　　処理を中止します。よろしいですか？", vbYesNo + vbDefaultButton2) = vbNo Then Exit Sub
-        Me.Cursor = Cursors.WaitCursor
+        画面.Cursor = Cursors.WaitCursor
         ' Closes every open form except index 0, the menu, counting down because each Close
         ' removes a form from OpenForms.
         For I As Integer = Application.OpenForms.Count - 1 To 1 Step -1
             Application.OpenForms(I).Close()
         Next I
-        Me.Cursor = Cursors.Default
+        画面.Cursor = Cursors.Default
     End Sub
 
     Private Sub 戻るButton_Click(sender As Object, e As EventArgs) Handles 戻るButton.Click

@@ -297,7 +297,23 @@ Partial Public Class 物件台帳
     Private Sub 物件台帳_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' The grid and the navigator show T物件台帳 through T物件台帳BindingSource.
         Me.T物件台帳TableAdapter.Fill(Me.__街の不動産屋さん_SQLDataSet.T物件台帳)
+    End Sub
+
+    Private Sub T物件台帳BindingSource_ListChanged(sender As Object, e As System.ComponentModel.ListChangedEventArgs) Handles T物件台帳BindingSource.ListChanged
         件数TextBox.Text = String.Format("{0:##,###,###}", Me.T物件台帳BindingSource.Count)
+    End Sub
+
+    ''' <summary>
+    ''' 開く and 物件情報 show the chosen line's property in 物件情報, as 物件一覧表's do. The ledger is a dialog over
+    ''' 物件情報, which takes no click while it is open (under Mono), so it closes and the property opens after.
+    ''' </summary>
+    Private Sub 開くButton_Click(sender As Object, e As EventArgs) Handles 開くButton.Click, 物件情報Button.Click
+        Me.BeginInvoke(Sub() 物件一覧表.物件を開く(Me.T物件台帳DataGridView, Me.物件コードDataGridViewTextBoxColumn.Index))
+        Me.Close()
+    End Sub
+
+    Private Sub メニューButton_Click(sender As Object, e As EventArgs) Handles メニューButton.Click
+        物件一覧表.メニューへ戻る(Me)
     End Sub
 
     Private Sub T物件台帳BindingNavigatorSaveItem_Click(sender As Object, e As EventArgs) Handles T物件台帳BindingNavigatorSaveItem.Click, 保存Button.Click, 変更Button.Click
