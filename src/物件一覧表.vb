@@ -36,10 +36,38 @@ Public Class 物件一覧表
         物件情報.検索Button2.PerformClick()
     End Sub
 
+    ''' <summary>
+    ''' The 30 設備 boxes, the n-th for the list's 設備ｎチェック.
+    ''' </summary>
+    Private Function 設備チェック() As CheckBox()
+        Return New CheckBox() {EquipmentCheckBox1, EquipmentCheckBox2, EquipmentCheckBox3, EquipmentCheckBox4, EquipmentCheckBox5, EquipmentCheckBox6, EquipmentCheckBox7, EquipmentCheckBox8, EquipmentCheckBox9, EquipmentCheckBox10,
+                                 EquipmentCheckBox11, EquipmentCheckBox12, EquipmentCheckBox13, EquipmentCheckBox14, EquipmentCheckBox15, EquipmentCheckBox16, EquipmentCheckBox17, EquipmentCheckBox18, EquipmentCheckBox19, EquipmentCheckBox20,
+                                 EquipmentCheckBox21, EquipmentCheckBox22, 設備２３チェックCheckBox, 設備２４チェックCheckBox, 設備２５チェックCheckBox, 設備２６チェックCheckBox, 設備２７チェックCheckBox, 設備２８チェックCheckBox, 設備２９チェックCheckBox, 設備３０チェックCheckBox}
+    End Function
+
+    ''' <summary>
+    ''' The ticked 設備, 住居 or 駐車場 (told apart as 物件情報 does: 駐車場 or not) and 入居有無 narrow the list together.
+    ''' </summary>
+    Private Sub 絞り込み(sender As Object, e As EventArgs) Handles EquipmentCheckBox1.CheckedChanged, EquipmentCheckBox2.CheckedChanged, EquipmentCheckBox3.CheckedChanged, EquipmentCheckBox4.CheckedChanged, EquipmentCheckBox5.CheckedChanged, EquipmentCheckBox6.CheckedChanged,
+                                                                             EquipmentCheckBox7.CheckedChanged, EquipmentCheckBox8.CheckedChanged, EquipmentCheckBox9.CheckedChanged, EquipmentCheckBox10.CheckedChanged, EquipmentCheckBox11.CheckedChanged, EquipmentCheckBox12.CheckedChanged,
+                                                                             EquipmentCheckBox13.CheckedChanged, EquipmentCheckBox14.CheckedChanged, EquipmentCheckBox15.CheckedChanged, EquipmentCheckBox16.CheckedChanged, EquipmentCheckBox17.CheckedChanged, EquipmentCheckBox18.CheckedChanged,
+                                                                             EquipmentCheckBox19.CheckedChanged, EquipmentCheckBox20.CheckedChanged, EquipmentCheckBox21.CheckedChanged, EquipmentCheckBox22.CheckedChanged, 設備２３チェックCheckBox.CheckedChanged, 設備２４チェックCheckBox.CheckedChanged,
+                                                                             設備２５チェックCheckBox.CheckedChanged, 設備２６チェックCheckBox.CheckedChanged, 設備２７チェックCheckBox.CheckedChanged, 設備２８チェックCheckBox.CheckedChanged, 設備２９チェックCheckBox.CheckedChanged, 設備３０チェックCheckBox.CheckedChanged,
+                                                                             全てRadioButton.CheckedChanged, 住居RadioButton.CheckedChanged, 駐車場RadioButton.CheckedChanged, 入居有無ComboBox.TextChanged
+        Dim 条件 As New List(Of String)
+        Dim 設備() As CheckBox = 設備チェック()
+        For I As Integer = 0 To 29
+            If 設備(I).Checked Then 条件.Add("[設備" & StrConv(I + 1, VbStrConv.Wide) & "チェック] = True")
+        Next I
+        If 住居RadioButton.Checked Then 条件.Add("ISNULL([種類], '') <> '駐車場'")
+        If 駐車場RadioButton.Checked Then 条件.Add("[種類] = '駐車場'")
+        If 入居有無ComboBox.Text <> "" Then 条件.Add("[入居有無] = '" & 入居有無ComboBox.Text & "'")
+        Me.Q物件一覧表BindingSource.Filter = String.Join(" AND ", 条件)
+        件数表示()
+    End Sub
+
     Private Sub 設備クリアButton_Click(sender As Object, e As EventArgs) Handles 設備クリアButton.Click
-        For Each 設備 As CheckBox In New CheckBox() {EquipmentCheckBox1, EquipmentCheckBox2, EquipmentCheckBox3, EquipmentCheckBox4, EquipmentCheckBox5, EquipmentCheckBox6, EquipmentCheckBox7, EquipmentCheckBox8, EquipmentCheckBox9, EquipmentCheckBox10,
-                                                      EquipmentCheckBox11, EquipmentCheckBox12, EquipmentCheckBox13, EquipmentCheckBox14, EquipmentCheckBox15, EquipmentCheckBox16, EquipmentCheckBox17, EquipmentCheckBox18, EquipmentCheckBox19, EquipmentCheckBox20,
-                                                      EquipmentCheckBox21, EquipmentCheckBox22, 設備２３チェックCheckBox, 設備２４チェックCheckBox, 設備２５チェックCheckBox, 設備２６チェックCheckBox, 設備２７チェックCheckBox, 設備２８チェックCheckBox, 設備２９チェックCheckBox, 設備３０チェックCheckBox}
+        For Each 設備 As CheckBox In 設備チェック()
             設備.Checked = False
         Next
         Me.Q物件一覧表BindingSource.RemoveFilter()
