@@ -2,9 +2,7 @@ Partial Public Class 保証人情報
     Inherits System.Windows.Forms.Form
 
     Private Sub 保証人情報_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        ' The code list is read before the guarantors, so the code box ends on the first guarantor's code.
         物件情報.空欄は空値(Me.BindingContext(Me.T保証人BindingSource).Bindings)
-        Me.Q保証人コンボボックスTableAdapter.Fill(Me.__街の不動産屋さん_SQLDataSet.Q保証人コンボボックス)
         Me.T保証人TableAdapter.Fill(Me.__街の不動産屋さん_SQLDataSet.T保証人)
         件数()
     End Sub
@@ -12,6 +10,9 @@ Partial Public Class 保証人情報
     Private Sub 件数()
         Me.Q保証人件数TableAdapter.Fill(Me.__街の不動産屋さん_SQLDataSet.Q保証人件数)
         Me.Q保証人最終コードTableAdapter.Fill(Me.__街の不動産屋さん_SQLDataSet.Q保証人最終コード)
+        Me.Q保証人コンボボックスTableAdapter.Fill(Me.__街の不動産屋さん_SQLDataSet.Q保証人コンボボックス)
+        ' Reading the code list again puts its first code into the box; the shown record's code is put back.
+        保証人コードComboBox.DataBindings("Text").ReadValue()
     End Sub
 
     Private Sub コードComboBox_DrawItem(sender As Object, e As DrawItemEventArgs) Handles 保証人コードComboBox.DrawItem

@@ -2,11 +2,9 @@ Partial Public Class 借主情報
     Inherits System.Windows.Forms.Form
 
     Private Sub 借主情報_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        ' The code list is read before the lessees, so the code box ends on the first lessee's code.
         物件情報.空欄は空値(Me.BindingContext(Me.T借主BindingSource).Bindings)
         Me.T会社情報TableAdapter.Fill(Me.__街の不動産屋さん_SQLDataSet.T会社情報)
         Me.Q担当者コンボボックスTableAdapter.Fill(Me.__街の不動産屋さん_SQLDataSet.Q担当者コンボボックス)
-        Me.Q借主コンボボックスTableAdapter.Fill(Me.__街の不動産屋さん_SQLDataSet.Q借主コンボボックス)
         Me.T借主TableAdapter.Fill(Me.__街の不動産屋さん_SQLDataSet.T借主)
         件数()
         Timer1.Start()
@@ -20,6 +18,9 @@ Partial Public Class 借主情報
     Private Sub 件数()
         Me.Q借主件数TableAdapter.Fill(Me.__街の不動産屋さん_SQLDataSet.Q借主件数)
         Me.Q借主最終コードTableAdapter.Fill(Me.__街の不動産屋さん_SQLDataSet.Q借主最終コード)
+        Me.Q借主コンボボックスTableAdapter.Fill(Me.__街の不動産屋さん_SQLDataSet.Q借主コンボボックス)
+        ' Reading the code list again puts its first code into the box; the shown record's code is put back.
+        借主コードComboBox.DataBindings("Text").ReadValue()
     End Sub
 
     Private Sub コードComboBox_DrawItem(sender As Object, e As DrawItemEventArgs) Handles 借主コードComboBox.DrawItem, 借主担当者コードComboBox.DrawItem

@@ -4,8 +4,6 @@ Partial Public Class 入居者情報
     Private Sub 入居者情報_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         物件情報.空欄は空値(Me.BindingContext(Me.T入居者BindingSource).Bindings)
         Me.Q借主コンボボックスTableAdapter.Fill(Me.__街の不動産屋さん_SQLDataSet.Q借主コンボボックス)
-        ' The code list is read before the residents, so the code box ends on the first resident's code.
-        Me.Q入居者コンボボックスTableAdapter.Fill(Me.__街の不動産屋さん_SQLDataSet.Q入居者コンボボックス)
         Me.T入居者TableAdapter.Fill(Me.__街の不動産屋さん_SQLDataSet.T入居者)
         件数()
     End Sub
@@ -13,6 +11,9 @@ Partial Public Class 入居者情報
     Private Sub 件数()
         Me.Q入居者件数TableAdapter.Fill(Me.__街の不動産屋さん_SQLDataSet.Q入居者件数)
         Me.Q入居者最終コードTableAdapter.Fill(Me.__街の不動産屋さん_SQLDataSet.Q入居者最終コード)
+        Me.Q入居者コンボボックスTableAdapter.Fill(Me.__街の不動産屋さん_SQLDataSet.Q入居者コンボボックス)
+        ' Reading the code list again puts its first code into the box; the shown record's code is put back.
+        入居者コードComboBox.DataBindings("Text").ReadValue()
     End Sub
 
     Private Sub コードComboBox_DrawItem(sender As Object, e As DrawItemEventArgs) Handles 入居者コードComboBox.DrawItem, 借主コードComboBox.DrawItem

@@ -9,7 +9,6 @@
         Me.Q担当者コンボボックスTableAdapter.Fill(Me.__街の不動産屋さん_SQLDataSet.Q担当者コンボボックス)
         Me.QGINKOUコンボボックスTableAdapter.Fill(Me.__街の不動産屋さん_SQLDataSet.QGINKOUコンボボックス)
         Me.QSITENコンボボックスTableAdapter.Fill(Me.__街の不動産屋さん_SQLDataSet.QSITENコンボボックス)
-        Me.Q貸主コンボボックスTableAdapter.Fill(Me.__街の不動産屋さん_SQLDataSet.Q貸主コンボボックス)
         Me.T貸主TableAdapter.Fill(Me.__街の不動産屋さん_SQLDataSet.T貸主)
         抽出()
         件数()
@@ -24,6 +23,9 @@
     Private Sub 件数()
         Me.Q貸主件数TableAdapter.Fill(Me.__街の不動産屋さん_SQLDataSet.Q貸主件数)
         Me.Q貸主最終コードTableAdapter.Fill(Me.__街の不動産屋さん_SQLDataSet.Q貸主最終コード)
+        Me.Q貸主コンボボックスTableAdapter.Fill(Me.__街の不動産屋さん_SQLDataSet.Q貸主コンボボックス)
+        ' Reading the code list again puts its first code into the box; the shown record's code is put back.
+        貸主コードComboBox.DataBindings("Text").ReadValue()
     End Sub
 
 #Region "検索・移動・登録・保存・削除"
