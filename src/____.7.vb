@@ -251,9 +251,10 @@ Partial Public Class 物件情報
     ''' A code box's list is read again from its table each time the box is pressed (物件情報_Load reads it first),
     ''' so that a landlord, lessee, resident, guarantor or staff member added on its own screen is in it. Mono opens
     ''' the list before the MouseDown handlers run, so a list still empty would not open: it is read on Enter too.
-    ''' The box keeps the code it shows, and the name box beside it shows the name of that code.
+    ''' The box keeps the code it shows, and the name box beside it shows the name of that code, also of a code typed
+    ''' (read on Leave: under Mono a key typed leaves the list on the item it was on).
     ''' </summary>
-    Private Sub コードComboBox_MouseDown(sender As Object, e As EventArgs) Handles 貸主コードComboBox.MouseDown, 借主コードComboBox.MouseDown, 入居者コードComboBox.MouseDown, 保証人コードComboBox.MouseDown, 担当者コードComboBox.MouseDown, 構造コードComboBox.MouseDown, 間取りコードComboBox.MouseDown, 貸主コードComboBox.Enter, 借主コードComboBox.Enter, 入居者コードComboBox.Enter, 保証人コードComboBox.Enter, 担当者コードComboBox.Enter, 構造コードComboBox.Enter, 間取りコードComboBox.Enter
+    Private Sub コードComboBox_MouseDown(sender As Object, e As EventArgs) Handles 貸主コードComboBox.MouseDown, 借主コードComboBox.MouseDown, 入居者コードComboBox.MouseDown, 保証人コードComboBox.MouseDown, 担当者コードComboBox.MouseDown, 構造コードComboBox.MouseDown, 間取りコードComboBox.MouseDown, 貸主コードComboBox.Enter, 借主コードComboBox.Enter, 入居者コードComboBox.Enter, 保証人コードComboBox.Enter, 担当者コードComboBox.Enter, 構造コードComboBox.Enter, 間取りコードComboBox.Enter, 貸主コードComboBox.Leave, 借主コードComboBox.Leave, 入居者コードComboBox.Leave, 保証人コードComboBox.Leave, 担当者コードComboBox.Leave, 構造コードComboBox.Leave, 間取りコードComboBox.Leave
         Dim コードBox As ComboBox = CType(sender, ComboBox)
         Dim 項目 As String = コードBox.Name.Replace("コードComboBox", "")
         Dim コード As String = コードBox.Text
@@ -272,9 +273,7 @@ Partial Public Class 物件情報
             コードBox.DataSource = Me.__街の不動産屋さん_SQLDataSet2.Tables("Q" & 項目 & "コンボボックス")
             CType(Me.Controls.Find(項目 & "名TextBox", True)(0), TextBox).DataBindings.Add("Text", コードBox.DataSource, 項目 & "名")
         End If
-        ' As for 市区町村コードComboBox: under Mono a list of one code keeps it selected behind the text put back.
-        コードBox.SelectedIndex = -1
-        コードBox.Text = コード
+        コードを戻す(コードBox, コード)
     End Sub
 
     ''' <summary>

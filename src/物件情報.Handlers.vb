@@ -349,18 +349,25 @@
         Else
             Me.__街の不動産屋さん_SQLDataSet2.Q市区町村抽出.Clear()
         End If
-        ' Under Mono a list of one city keeps that city selected behind the text put back, and choosing it then changes nothing.
-        市区町村コードComboBox.SelectedIndex = -1
-        市区町村コードComboBox.Text = 市区町村
+        コードを戻す(市区町村コードComboBox, 市区町村)
     End Sub
 
     Private Sub 鉄道コードComboBox_TextChanged(sender As Object, e As EventArgs) Handles 鉄道コードComboBox.TextChanged, 鉄道コードComboBox.MouseDown, 駅コードComboBox.Enter, 駅コードComboBox.MouseDown
         Dim 駅 As String = 駅コードComboBox.Text
         抽出コード(鉄道コードComboBox.Text)
         Me.Q駅名抽出TableAdapter.Fill(Me.__街の不動産屋さん_SQLDataSet2.Q駅名抽出)
-        ' Under Mono a list of one station keeps that station selected behind the text put back, and choosing it then changes nothing.
-        駅コードComboBox.SelectedIndex = -1
-        駅コードComboBox.Text = 駅
+        コードを戻す(駅コードComboBox, 駅)
+    End Sub
+
+    ''' <summary>
+    ''' Puts the code back into a box whose list was read again. Under Mono a list of one code keeps it selected behind
+    ''' the text put back, and choosing it then changes nothing, so the selection is cleared first; the list then stays on
+    ''' its first row, so the item with the code is selected, and the name box beside the box shows that code's name.
+    ''' </summary>
+    Private Sub コードを戻す(ByVal コードBox As ComboBox, ByVal コード As String)
+        コードBox.SelectedIndex = -1
+        コードBox.Text = コード
+        If コードBox.FindStringExact(コード) > -1 Then コードBox.SelectedIndex = コードBox.FindStringExact(コード)
     End Sub
 
     ''' <summary>
