@@ -286,6 +286,13 @@ Partial Public Class 物件情報
     End Sub
 
     ''' <summary>
+    ''' A code typed into the prefecture or railway box shows that code's name, as in the code boxes.
+    ''' </summary>
+    Private Sub 都道府県コードComboBox_Leave(sender As Object, e As EventArgs) Handles 都道府県コードComboBox.Leave, 鉄道コードComboBox.Leave
+        コードを戻す(CType(sender, ComboBox), CType(sender, ComboBox).Text)
+    End Sub
+
+    ''' <summary>
     ''' The name is copied from グループ名TextBox2 on leaving and is not looked up from the chosen code.
     ''' Whatever TextBox2 holds at that moment is used, even if it is empty.
     ''' </summary>
