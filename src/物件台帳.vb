@@ -312,6 +312,10 @@ Partial Public Class 物件台帳
         Me.Close()
     End Sub
 
+    Private Sub T物件台帳DataGridView_MouseClick(sender As Object, e As MouseEventArgs) Handles T物件台帳DataGridView.MouseClick
+        入金管理情報.行見出しクリック(sender, e)
+    End Sub
+
     Private Sub メニューButton_Click(sender As Object, e As EventArgs) Handles メニューButton.Click
         物件一覧表.メニューへ戻る(Me)
     End Sub
