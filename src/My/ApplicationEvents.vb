@@ -11,7 +11,11 @@ Namespace My
         End Sub
 
         Private Sub 例外表示(sender As Object, e As System.Threading.ThreadExceptionEventArgs)
-            If New ThreadExceptionDialog(e.Exception).ShowDialog() = DialogResult.Abort Then System.Windows.Forms.Application.Exit()
+            If New ThreadExceptionDialog(e.Exception).ShowDialog() = DialogResult.Abort Then
+                System.Windows.Forms.Application.Exit()
+                ' Under Mono the loop of a dialog still open takes the end that Exit posts, and the program would go on unseen.
+                End
+            End If
         End Sub
 
     End Class
