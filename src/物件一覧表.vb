@@ -54,13 +54,14 @@ Public Class 物件一覧表
 
     ''' <summary>
     ''' The ticked 設備, 住居 or 駐車場 (told apart as 物件情報 does: 駐車場 or not) and 入居有無 narrow the list together.
+    ''' Under Mono choosing the 入居有無 that the box held before it was emptied raises no TextChanged, only SelectionChangeCommitted.
     ''' </summary>
     Private Sub 絞り込み(sender As Object, e As EventArgs) Handles EquipmentCheckBox1.CheckedChanged, EquipmentCheckBox2.CheckedChanged, EquipmentCheckBox3.CheckedChanged, EquipmentCheckBox4.CheckedChanged, EquipmentCheckBox5.CheckedChanged, EquipmentCheckBox6.CheckedChanged,
                                                                              EquipmentCheckBox7.CheckedChanged, EquipmentCheckBox8.CheckedChanged, EquipmentCheckBox9.CheckedChanged, EquipmentCheckBox10.CheckedChanged, EquipmentCheckBox11.CheckedChanged, EquipmentCheckBox12.CheckedChanged,
                                                                              EquipmentCheckBox13.CheckedChanged, EquipmentCheckBox14.CheckedChanged, EquipmentCheckBox15.CheckedChanged, EquipmentCheckBox16.CheckedChanged, EquipmentCheckBox17.CheckedChanged, EquipmentCheckBox18.CheckedChanged,
                                                                              EquipmentCheckBox19.CheckedChanged, EquipmentCheckBox20.CheckedChanged, EquipmentCheckBox21.CheckedChanged, EquipmentCheckBox22.CheckedChanged, 設備２３チェックCheckBox.CheckedChanged, 設備２４チェックCheckBox.CheckedChanged,
                                                                              設備２５チェックCheckBox.CheckedChanged, 設備２６チェックCheckBox.CheckedChanged, 設備２７チェックCheckBox.CheckedChanged, 設備２８チェックCheckBox.CheckedChanged, 設備２９チェックCheckBox.CheckedChanged, 設備３０チェックCheckBox.CheckedChanged,
-                                                                             全てRadioButton.CheckedChanged, 住居RadioButton.CheckedChanged, 駐車場RadioButton.CheckedChanged, 入居有無ComboBox.TextChanged
+                                                                             全てRadioButton.CheckedChanged, 住居RadioButton.CheckedChanged, 駐車場RadioButton.CheckedChanged, 入居有無ComboBox.TextChanged, 入居有無ComboBox.SelectionChangeCommitted
         Dim 条件 As New List(Of String)
         Dim 設備() As CheckBox = 設備チェック()
         For I As Integer = 0 To 29
