@@ -1,4 +1,4 @@
-﻿Partial Public Class 物件情報
+Partial Public Class 物件情報
     Inherits System.Windows.Forms.Form
 
     Private Sub 物件情報_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -367,7 +367,8 @@
     Private Sub コードを戻す(ByVal コードBox As ComboBox, ByVal コード As String)
         コードBox.SelectedIndex = -1
         コードBox.Text = コード
-        If コードBox.FindStringExact(コード) > -1 Then コードBox.SelectedIndex = コードBox.FindStringExact(コード)
+        Dim 位置 As Integer = コードBox.FindStringExact(コード)
+        If 位置 > -1 Then コードBox.SelectedIndex = 位置
     End Sub
 
     ''' <summary>

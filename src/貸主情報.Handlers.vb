@@ -1,4 +1,4 @@
-﻿Partial Public Class 貸主情報
+Partial Public Class 貸主情報
     Inherits System.Windows.Forms.Form
 
     Private Sub 貸主情報_Load(sender As Object, e As EventArgs) Handles MyBase.Load

@@ -1,4 +1,4 @@
-﻿' Landlords: 貸主情報 and its list 貸主一覧表, opened and driven as the program does (the list is made
+' Landlords: 貸主情報 and its list 貸主一覧表, opened and driven as the program does (the list is made
 ' with New as 物件情報 makes it; its 開く and double click open the default 貸主情報).
 
 Public Class LandlordTests
