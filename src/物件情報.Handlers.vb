@@ -226,9 +226,9 @@ Partial Public Class 物件情報
         ' is already in use makes it fail, and the user stays on the record.
         Try
             For Each 結合 As Binding In Me.BindingContext(Me.T物件情報BindingSource).Bindings
-                ' An empty box over an empty column is left alone; text that is no value of its column
+                ' An empty text over an empty column is left alone; text that is no value of its column
                 ' leaves the row's value, as a formatting binding does.
-                If 結合.Control.Text = "" AndAlso IsDBNull(CType(Me.T物件情報BindingSource.Current, DataRowView)(結合.BindingMemberInfo.BindingField)) Then Continue For
+                If 結合.PropertyName = "Text" AndAlso 結合.Control.Text = "" AndAlso IsDBNull(CType(Me.T物件情報BindingSource.Current, DataRowView)(結合.BindingMemberInfo.BindingField)) Then Continue For
                 Try
                     結合.WriteValue()
                 Catch ex As ArgumentException

@@ -499,4 +499,33 @@ Public Class PropertyInfoTests
         Dim saved = Sql("SELECT 鉄道コード, 駅コード, グループコード FROM T物件情報 WHERE 物件コード = @p0", code).Rows(0)
         Assert.Equal({"9171", "9171", "917"}, saved.ItemArray.Select(Function(v) v.ToString()).ToArray())
     End Sub
+
+    <Fact>
+    Public Sub A_new_property_keeps_all_its_equipment_ticks_and_a_tick_taken_off_stays_off()
+        EnsureDatabase()
+        Dim code As String = Nothing
+        Dim ticks = Function() Sql("SELECT 設備１チェック, 設備２チェック, 設備３チェック FROM T物件情報 WHERE 物件コード = @p0", code).Rows(0).ItemArray.Select(Function(v) v.ToString()).ToArray()
+        OnUiThread(Sub()
+                       Dim form As Object = OpenPropertyForm()
+                       Using New Dialogs(DialogResult.Yes)
+                           P(form, "新規登録Button").PerformClick()
+                       End Using
+                       code = P(form, "物件コードComboBox").Text
+                       P(form, "物件名称TextBox").Text = "設備物件"
+                       P(form, "貸主コードComboBox").Text = "00001"
+                       P(form, "入居有無ComboBox").Text = "無"
+                       For Each i In {1, 2, 3}
+                           P(form, "Equipment" & i & "CheckBox").Checked = True
+                       Next
+                       Using New Dialogs(DialogResult.Yes, DialogResult.OK)
+                           P(form, "変更Button").PerformClick()
+                       End Using
+                       Assert.Equal({"True", "True", "True"}, ticks())
+                       P(form, "Equipment2CheckBox").Checked = False
+                       Using New Dialogs(DialogResult.Yes, DialogResult.OK)
+                           P(form, "変更Button").PerformClick()
+                       End Using
+                   End Sub)
+        Assert.Equal({"True", "False", "True"}, ticks())
+    End Sub
 End Class
