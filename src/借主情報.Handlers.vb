@@ -92,6 +92,8 @@ Partial Public Class 借主情報
     ''' </summary>
     Private Sub NewMenuItem_Click(sender As Object, e As EventArgs) Handles NewMenuItem.Click, 新規登録Button.Click
         If MsgBox("　　　　新規登録しますか？", vbYesNo + vbDefaultButton2) = vbNo Then Exit Sub
+        ' A new record not yet saved joins the table first, so that the next code follows its code too.
+        Me.T借主BindingSource.EndEdit()
         Dim 新コード As String = 物件情報.次のコード(Me.__街の不動産屋さん_SQLDataSet.T借主, "借主コード")
         Dim 新行 = CType(Me.T借主BindingSource.AddNew(), DataRowView)
         ' Mono's AddNew leaves the position where it was, so the new row is made current here.

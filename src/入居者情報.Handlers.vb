@@ -78,6 +78,8 @@ Partial Public Class 入居者情報
     ''' </summary>
     Private Sub NewMenuItem_Click(sender As Object, e As EventArgs) Handles NewMenuItem.Click, 新規登録Button.Click
         If MsgBox("　　　　新規登録しますか？", vbYesNo + vbDefaultButton2) = vbNo Then Exit Sub
+        ' A new record not yet saved joins the table first, so that the next code follows its code too.
+        Me.T入居者BindingSource.EndEdit()
         Dim 新コード As String = 物件情報.次のコード(Me.__街の不動産屋さん_SQLDataSet.T入居者, "入居者コード")
         Dim 新行 = CType(Me.T入居者BindingSource.AddNew(), DataRowView)
         ' Mono's AddNew leaves the position where it was, so the new row is made current here.
