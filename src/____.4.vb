@@ -160,6 +160,7 @@ Partial Public Class 物件情報
         End If
 
         _incomeForm.ShowDialog()
+        抽出()
         Me.Cursor = Cursors.Default
     End Sub
 
@@ -170,6 +171,7 @@ Partial Public Class 物件情報
         End If
 
         _paymentForm.ShowDialog()
+        抽出()
         Me.Cursor = Cursors.Default
 
     End Sub
@@ -181,6 +183,7 @@ Partial Public Class 物件情報
         End If
 
         _repairForm.ShowDialog()
+        抽出()
         Me.Cursor = Cursors.Default
 
     End Sub
@@ -192,6 +195,7 @@ Partial Public Class 物件情報
         End If
 
         frm_sonp.ShowDialog()
+        抽出()
         Me.Cursor = Cursors.Default
 
     End Sub

@@ -27,6 +27,7 @@ Partial Public Class 物件情報
             コードComboBox_MouseDown(コードBox, Nothing)
         Next
         Me.T物件情報TableAdapter.Fill(Me.__街の不動産屋さん_SQLDataSet2.T物件情報)
+        抽出()
         キャプションLabel.Text = ""
     End Sub
 
