@@ -105,6 +105,8 @@ Partial Public Class 貸主情報
         Me.T貸主BindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.__街の不動産屋さん_SQLDataSet)
         件数()
+        ' The code saved may not be the one the lists were read for (a code typed over a new landlord's).
+        抽出()
         キャプションLabel.Text = "保存しました。"
         Me.Cursor = Cursors.Default
         MsgBox("                     保存しました。    ")
