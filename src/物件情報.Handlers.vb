@@ -140,8 +140,9 @@ Partial Public Class 物件情報
     ''' </summary>
     Private Sub 新規登録Button_Click(sender As Object, e As EventArgs) Handles 新規登録Button.Click, NewMenuItem.Click
         If MsgBox("　　　　新規登録しますか？", vbYesNo + vbDefaultButton2) = vbNo Then Exit Sub
-        ' A new property not yet saved joins the table first, so that the next code follows its code too (after 物件転記 the new row is the copy, which takes the code below).
-        If 変更Button.Enabled Then Me.T物件情報BindingSource.EndEdit()
+        ' The shown property is checked and joins the table first, as on a move, so that the next code follows an unsaved
+        ' new one too (after 物件転記 the new row is the copy, which takes the code below).
+        If 変更Button.Enabled AndAlso Me.CheckEditData() = False Then Exit Sub
         Dim 新コード As String = 次のコード(Me.__街の不動産屋さん_SQLDataSet2.T物件情報, "物件コード")
         If Not 変更Button.Enabled Then
             ' After 物件転記, which leaves 変更 off, the copy already stands in a new row: it takes the code and can be saved.
