@@ -43,7 +43,7 @@ Partial Public Class 物件情報
 
     ''' <summary>
     ''' The code after the highest one of the table's rows, e.g. 00042 after 00041, for a new property, landlord,
-    ''' lessee, resident or guarantor.
+    ''' lessee, resident, guarantor or staff member (whose 担当者情報 makes it four digits).
     ''' </summary>
     Friend Shared Function 次のコード(表 As DataTable, 列 As String) As String
         Dim 最大 As Integer = 0
