@@ -146,11 +146,11 @@ Partial Public Class 物件情報
         Dim 新コード As String = 次のコード(Me.__街の不動産屋さん_SQLDataSet2.T物件情報, "物件コード")
         If Not 変更Button.Enabled Then
             ' After 物件転記, which leaves 変更 off, the copy already stands in a new row: it takes the code and can be saved.
-            ' The copied values reach the row, and through it the other box of a column bound twice (駅コード).
+            ' The copied values, its ticks too, reach the row, and through it the other box of a column bound twice (駅コード).
             物件コードComboBox.Text = 新コード
             For Each 結合 As Binding In Me.BindingContext(Me.T物件情報BindingSource).Bindings
                 Try
-                    If 結合.Control.Text <> "" Then 結合.WriteValue()
+                    If 結合.PropertyName <> "Text" OrElse 結合.Control.Text <> "" Then 結合.WriteValue()
                 Catch ex As ArgumentException
                 End Try
             Next

@@ -81,7 +81,7 @@ Public Class CompanyTests
 
     Private Shared Sub AddProperty(code As String, name As String, Optional note As String = Nothing)
         Sql("DELETE FROM T物件情報 WHERE 物件コード = @p0", code)
-        Sql("INSERT INTO T物件情報 (物件コード, 物件名称, 入居有無, 賃料, 指定場所) VALUES (@p0, @p1, N'無', 50000, @p2)", code, name, note)
+        Sql("INSERT INTO T物件情報 (物件コード, 物件名称, 貸主コード, 入居有無, 賃料, 指定場所) VALUES (@p0, @p1, '00001', N'無', 50000, @p2)", code, name, note)
     End Sub
 
     ''' <summary>Runs work on a database of its own, made from the schema on first use, as a new user's is.</summary>

@@ -53,7 +53,7 @@ Public Class DatabaseTests
 
     <Fact>
     Public Sub A_stored_procedure_returns_the_rows_of_its_parameter_only()
-        Sql("INSERT INTO T物件情報 (物件コード, 物件名称) VALUES (@p0, @p1), (@p2, @p3)", "00401", "駅前ハイツ", "00402", "川沿いコーポ")
+        Sql("INSERT INTO T物件情報 (物件コード, 物件名称, 貸主コード, 入居有無) VALUES (@p0, @p1, '00001', N'無'), (@p2, @p3, '00001', N'無')", "00401", "駅前ハイツ", "00402", "川沿いコーポ")
         Sql("INSERT INTO T管理 (物件コード, 入金額, 顛末) VALUES (@p0, 50000, N'入金済'), (@p0, 60000, N'未入金'), (@p1, 70000, N'入金済')", "00401", "00402")
 
         Dim payments = New Q管理抽出TableAdapter().GetData(401)
