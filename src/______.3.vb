@@ -9,7 +9,7 @@ Public Class 臨時メニュー
     End Sub
 
     Private Sub 物件情報2Button_Click(sender As Object, e As EventArgs) Handles 物件情報2Button.Click
-        物件情報２.Show()
+        PropertyInfoForm.Show()
     End Sub
 
     Private Sub 会社情報Button_Click(sender As Object, e As EventArgs) Handles 会社情報Button.Click

@@ -462,6 +462,14 @@ Public Class 物件情報２
 End Class
 
 ''' <summary>
+''' PropertyInfoForm is 物件情報 under its other name: the second property screen that 臨時メニュー opens, other than
+''' the 物件情報２ that its 物件転記 reads from and closes.
+''' </summary>
+Public Class PropertyInfoForm
+    Inherits 物件情報
+End Class
+
+''' <summary>
 ''' The windows that show a photo of 物件情報 enlarged: 拡大画像 for photos one to eight, 拡大画像２
 ''' for nine to eleven.
 ''' </summary>
