@@ -195,6 +195,15 @@ Partial Public Class 物件情報
     End Sub
 
     ''' <summary>
+    ''' Under Mono a click into an amount box gives the box the mouse only after its Enter has shown the message and
+    ''' put the focus in the months box, so the next click anywhere would go to the amount box and enter it again:
+    ''' the box lets the mouse go when the focus has moved on.
+    ''' </summary>
+    Private Sub 金額TextBox_MouseDown(sender As Object, e As MouseEventArgs) Handles 礼金の金額TextBox.MouseDown, 敷金の金額TextBox.MouseDown, 更新料の金額TextBox.MouseDown
+        If ActiveControl IsNot sender Then CType(sender, Control).Capture = False
+    End Sub
+
+    ''' <summary>
     ''' Both the item name and its amount are cleared on uncheck, so neither is left without the
     ''' other.
     ''' </summary>

@@ -370,6 +370,32 @@ Public Class PropertyInfoTests
     End Sub
 
     <Fact>
+    Public Sub A_click_into_an_amount_with_no_months_shows_the_hint_and_then_lets_the_months_be_chosen()
+        AddProperty("90112", "月数物件", 100000)
+        OnUiThread(Sub()
+                       Dim form As Object = OpenPropertyForm()
+                       Search(form, "90112")
+                       For Each item In {"礼金", "敷金", "更新料"}
+                           P(form, item & "の有無CheckBox").Checked = True
+                           Dim amount As TextBox = P(form, item & "の金額TextBox")
+                           Using d As New Dialogs()
+                               ' The button-down of a click, as Mono hands it to the box; the message box takes the button-up.
+                               GetType(TextBox).GetMethod("WndProc", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(amount, {Message.Create(amount.Handle, &H201, New IntPtr(1), New IntPtr(&H50005))})
+                               Pump()
+                               Assert.InRange(d.Shown.Count, 1, 2)
+                               Assert.All(d.Shown, Sub(s) Assert.Contains(item & "の月数を入力してください。", s))
+                               ' Holding the mouse, the amount box would take the next click (into the months box) and show the hint again.
+                               Assert.False(amount.Capture, item & "の金額TextBox holds the mouse")
+                               P(form, item & "の月数ComboBox").Text = "2"
+                               amount.Focus()
+                               Assert.Equal("200000", amount.Text)
+                               Assert.InRange(d.Shown.Count, 1, 2)
+                           End Using
+                       Next
+                   End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Back_closes_the_screen_while_a_property_with_empty_number_boxes_is_shown()
         AddProperty("90121", "閉じる物件")
         OnUiThread(Sub()
