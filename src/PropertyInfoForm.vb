@@ -305,12 +305,16 @@ Partial Public Class PropertyInfoForm
             End If
         End With
 
-        ' EndEdit commits the control values to the current row. Any exception raised here is
-        ' reported as a duplicate property code, and the user stays on the record.
+        ' EndEdit commits the control values to the current row. A constraint violation raised here
+        ' is reported as a duplicate property code, other errors show their own message, and the
+        ' user stays on the record.
         Try
             Me.T物件情報BindingSource.EndEdit()
-        Catch ex As Exception
+        Catch ex As System.Data.ConstraintException
             MsgBox("　　物件コード" & 物件コードComboBox.Text & "は既に用いられています。")
+            Return False
+        Catch ex As Exception
+            MsgBox(ex.Message)
             Return False
         End Try
 
@@ -382,11 +386,18 @@ Partial Public Class PropertyInfoForm
 
         ' Validate pushes the focused control's pending value into its binding. Without it, the
         ' last edit would be missing when EndEdit and UpdateAll run.
-        Me.Validate()
-        Me.T物件情報BindingSource.EndEdit()
-        ' UpdateAll writes the pending inserts, updates and deletes of every table in the DataSet,
-        ' not only the property table.
-        Me.TableAdapterManager.UpdateAll(Me.__街の不動産屋さん_SQLDataSet)
+        Try
+            Me.Validate()
+            Me.T物件情報BindingSource.EndEdit()
+            ' UpdateAll writes the pending inserts, updates and deletes of every table in the DataSet,
+            ' not only the property table.
+            Me.TableAdapterManager.UpdateAll(Me.__街の不動産屋さん_SQLDataSet)
+        Catch ex As Exception
+            Me.キャプションLabel.Text = ""
+            Me.Cursor = Cursors.Default
+            MsgBox(ex.Message)
+            Exit Sub
+        End Try
 
         MsgBox("                     保存しました。    ")
 

@@ -174,7 +174,13 @@ Partial Public Class 物件情報
         Me.Validate()
         If Me.CheckEditData() = False Then Exit Sub
         Me.Cursor = Cursors.WaitCursor
-        Me.TableAdapterManager.UpdateAll(Me.__街の不動産屋さん_SQLDataSet2)
+        Try
+            Me.TableAdapterManager.UpdateAll(Me.__街の不動産屋さん_SQLDataSet2)
+        Catch ex As Exception
+            Me.Cursor = Cursors.Default
+            MsgBox(ex.Message)
+            Exit Sub
+        End Try
         抽出()
         キャプションLabel.Text = "保存しました。"
         Me.Cursor = Cursors.Default
@@ -227,7 +233,8 @@ Partial Public Class 物件情報
         Next
 
         ' The values shown are written to the current row, then EndEdit commits it. A code that
-        ' is already in use makes it fail, and the user stays on the record.
+        ' is already in use makes it fail, other errors show their own message, and the user stays
+        ' on the record.
         Try
             For Each 結合 As Binding In Me.BindingContext(Me.T物件情報BindingSource).Bindings
                 ' An empty text over an empty column is left alone; text that is no value of its column
@@ -239,8 +246,11 @@ Partial Public Class 物件情報
                 End Try
             Next
             Me.T物件情報BindingSource.EndEdit()
-        Catch ex As Exception
+        Catch ex As ConstraintException
             MsgBox("　　物件コード" & 物件コードComboBox.Text & "は既に用いられています。")
+            Return False
+        Catch ex As Exception
+            MsgBox(ex.Message)
             Return False
         End Try
 
