@@ -114,7 +114,7 @@ Partial Public Class 貸主情報
     ''' Returns the milliseconds since Windows started. The count wraps to zero after about 49.7
     ''' days (2^32 ms), so only subtract two readings taken over shorter spans than that.
     ''' </summary>
-    Public Declare Function timeGetTime Lib "winmm.dll" () As Long
+    Public Declare Function timeGetTime Lib "winmm.dll" () As UInteger
 
     ''' <summary>
     ''' Private to this form and Nothing until first assigned. Code that reads it before then must
