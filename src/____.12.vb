@@ -19,16 +19,19 @@ Partial Public Class 貸主情報
 
         'マウスカーソルを砂時計にする
         Cursor = Cursors.WaitCursor
+        Try
 
-        'パス指定でデータベースを開く
-        Access.OpenCurrentDataBase(DLookUpDir)
+            'パス指定でデータベースを開く
+            Access.OpenCurrentDataBase(DLookUpDir)
 
-        'F支払フォームを開く
-        Access.DoCmd.OpenForm("F支払")
-        Access = Nothing
+            'F支払フォームを開く
+            Access.DoCmd.OpenForm("F支払")
+            Access = Nothing
 
-        'マウスカーソルをデフォルトに戻す
-        Cursor = Cursors.Default
+        Finally
+            'マウスカーソルをデフォルトに戻す
+            Cursor = Cursors.Default
+        End Try
 
     End Sub
 

@@ -122,14 +122,17 @@ Public Class 貸主一覧表
         Me.Cursor = Cursors.WaitCursor
 
 
-        Dim appAccess As Object = CreateObject("Access.Application")
+        Try
+            Dim appAccess As Object = CreateObject("Access.Application")
 
 
-        appAccess.opencurrentdatabase(FileName)
-        appAccess.visible = True
+            appAccess.opencurrentdatabase(FileName)
+            appAccess.visible = True
 
-        appAccess.DoCmd.OpenReport("R貸主一覧表", Microsoft.Office.Interop.Access.AcView.acViewPreview)
-        appAccess = Nothing
-        Me.Cursor = Cursors.Default
+            appAccess.DoCmd.OpenReport("R貸主一覧表", Microsoft.Office.Interop.Access.AcView.acViewPreview)
+            appAccess = Nothing
+        Finally
+            Me.Cursor = Cursors.Default
+        End Try
     End Sub
 End Class

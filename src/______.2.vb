@@ -51,17 +51,20 @@ Public Class 損保更新管理
 
         Me.Cursor = Cursors.WaitCursor
 
-        With objAccessApp
-            .OpenCurrentDataBase(accdbFileName)
-            ' Printing continues inside Access, and this method neither waits for it nor quits it.
-            .DoCmd.OpenForm("F損害保険管理")
+        Try
+            With objAccessApp
+                .OpenCurrentDataBase(accdbFileName)
+                ' Printing continues inside Access, and this method neither waits for it nor quits it.
+                .DoCmd.OpenForm("F損害保険管理")
 
-        End With
-        '処理終了後の手当
+            End With
+            '処理終了後の手当
 
-        objAccessApp = Nothing
+            objAccessApp = Nothing
 
-        Me.Cursor = Cursors.Default
+        Finally
+            Me.Cursor = Cursors.Default
+        End Try
     End Sub
 
     Private Sub 開くButton_Click(sender As Object, e As EventArgs) Handles 開くButton.Click

@@ -138,13 +138,16 @@ Public Class 担当者一覧表
             Dim rtn As Object
             DBパス = My.Application.Info.DirectoryPath & "\「街の不動産屋さん」印刷プロジェクト.accdb"
             Me.Cursor = Cursors.WaitCursor
-            rtn = CreateObject("Access.Application")
-            Call rtn.opencurrentdatabase(DBパス)
-            rtn.visible = True                                             '印刷用Ａｃｃ
+            Try
+                rtn = CreateObject("Access.Application")
+                Call rtn.opencurrentdatabase(DBパス)
+                rtn.visible = True                                             '印刷用Ａｃｃ
 
-            rtn.DoCmd.OpenReport("R担当者一覧表", Microsoft.Office.Interop.Access.AcView.acViewPreview)
+                rtn.DoCmd.OpenReport("R担当者一覧表", Microsoft.Office.Interop.Access.AcView.acViewPreview)
 
-            rtn = Nothing
-            Me.Cursor = Cursors.Default
+                rtn = Nothing
+            Finally
+                Me.Cursor = Cursors.Default
+            End Try
         End Sub
 End Class

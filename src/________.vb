@@ -7,15 +7,18 @@ Public Class 一括エクスポート
         Dim myAccess As Object = CreateObject("Access.Application")
         If パスワードTextBox.Text = "tcq37mlch3027" Then
             Me.Cursor = Cursors.WaitCursor
-            With myAccess
-                Call .OpenCurrentDataBase(PrintAccdbName)
-                ' This form name must exist in the print database.
-                Call .DoCmd.OpenForm("F一括エクスポート")
-            End With
-            ' Only the reference is dropped; Quit is never called, so Access stays open showing
-            ' the export form.
-            myAccess = Nothing
-            Me.Cursor = Cursors.Default
+            Try
+                With myAccess
+                    Call .OpenCurrentDataBase(PrintAccdbName)
+                    ' This form name must exist in the print database.
+                    Call .DoCmd.OpenForm("F一括エクスポート")
+                End With
+                ' Only the reference is dropped; Quit is never called, so Access stays open showing
+                ' the export form.
+                myAccess = Nothing
+            Finally
+                Me.Cursor = Cursors.Default
+            End Try
         Else
             MsgBox("パスワードが間違いです、再度入力してください。", vbCritical)
             パスワードTextBox.Select()

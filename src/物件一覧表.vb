@@ -113,11 +113,14 @@ Public Class 物件一覧表
         ' The report database must sit beside the executable.
         Dim FileName As String = My.Application.Info.DirectoryPath & "\「街の不動産屋さん」印刷プロジェクト.accdb"
         Me.Cursor = Cursors.WaitCursor
-        Dim appAccess As Object = CreateObject("Access.Application")
-        appAccess.opencurrentdatabase(FileName)
-        appAccess.visible = True
-        appAccess.DoCmd.OpenReport("R物件一覧表", Microsoft.Office.Interop.Access.AcView.acViewPreview)
-        appAccess = Nothing
-        Me.Cursor = Cursors.Default
+        Try
+            Dim appAccess As Object = CreateObject("Access.Application")
+            appAccess.opencurrentdatabase(FileName)
+            appAccess.visible = True
+            appAccess.DoCmd.OpenReport("R物件一覧表", Microsoft.Office.Interop.Access.AcView.acViewPreview)
+            appAccess = Nothing
+        Finally
+            Me.Cursor = Cursors.Default
+        End Try
     End Sub
 End Class
