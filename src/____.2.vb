@@ -154,5 +154,5 @@ Partial Public Class 借主情報
     ''' Windows started in 32 bits, so the count wraps to zero after 2^32 ms, about 49.7 days.
     ''' Compare two readings by their difference, not by their size.
     ''' </summary>
-    Public Declare Function timeGetTime Lib "winmm.dll" () As Long
+    Public Declare Function timeGetTime Lib "winmm.dll" () As UInteger
 End Class
