@@ -19,8 +19,8 @@ Partial Public Class 物件情報
         ' This is an exact string match, so any other text, including an empty type, takes the
         ' dwelling branch. The parking detail fields and 駐車場の金額TextBox set in both branches are
         ' decided again after End If by the 駐車場の有無 check, which runs later and wins, so keep that
-        ' block after this one. That check reads Checked, not Enabled, so a tick left over from a
-        ' dwelling still counts for a parking space. All nineteen remark boxes, their remark
+        ' block after this one. That check also reads the type, so a tick left over from a
+        ' dwelling does not count for a parking space. All nineteen remark boxes, their remark
         ' labels and the 設備その他 labels set in this branch are always set again by the per-facility
         ' blocks at the end, so changing them here alone has no lasting effect.
         If 種類ComboBox.Text = "駐車場" Then '駐車場の場合
@@ -528,7 +528,7 @@ Partial Public Class 物件情報
         '色んなON OFF----------------
         'Enabled判定
 
-        If 駐車場の有無CheckBox.Checked = True Then '駐車場の有無にチェックがあれば
+        If 駐車場の有無CheckBox.Checked = True AndAlso 種類ComboBox.Text <> "駐車場" Then '駐車場の有無にチェックがあれば
             駐車場の金額TextBox.Enabled = True
 
             駐車場床状態ComboBox.Enabled = True
@@ -621,9 +621,9 @@ Partial Public Class 物件情報
         ' selection or any other text disables the sub-controls and greys their labels. These
         ' blocks run after the type branch and always set the remark box and remark label for
         ' their facility, so they decide those controls for both property types. For a parking
-        ' space the facility combos are disabled but keep their text, so a leftover "有" still
-        ' enables its remark box.
-        If 電気３ComboBox.Text = "有" Then
+        ' space the facility combos are disabled but keep their text, so each block also checks
+        ' the type and keeps its controls disabled.
+        If 電気３ComboBox.Text = "有" AndAlso 種類ComboBox.Text <> "駐車場" Then
             アンペアComboBox.Enabled = True
             電気メーターComboBox.Enabled = True
             動力ComboBox.Enabled = True
@@ -644,7 +644,7 @@ Partial Public Class 物件情報
         End If
 
         ' Gas has one sub-control, the meter combo, plus the shared remark rule.
-        If ガス３ComboBox.Text = "有" Then
+        If ガス３ComboBox.Text = "有" AndAlso 種類ComboBox.Text <> "駐車場" Then
             ガスメーターComboBox.Enabled = True
             ガスメーターLabel.ForeColor = Color.Black
             ガス備考Label.ForeColor = Color.Black
@@ -659,7 +659,7 @@ Partial Public Class 物件情報
 
         ' The two stove-type checkboxes keep their ticks while disabled; only Enabled and label
         ' colour change.
-        If コンロ３ComboBox.Text = "有" Then
+        If コンロ３ComboBox.Text = "有" AndAlso 種類ComboBox.Text <> "駐車場" Then
             ガスチェックCheckBox.Enabled = True
             電気チェックCheckBox.Enabled = True
             ガスチェックLabel.ForeColor = Color.Black
@@ -677,7 +677,7 @@ Partial Public Class 物件情報
 
         ' Six kitchen checkboxes, each with its own label, so the box list and the label list must
         ' stay in step in both halves.
-        If 台所３ComboBox.Text = "有" Then
+        If 台所３ComboBox.Text = "有" AndAlso 種類ComboBox.Text <> "駐車場" Then
             流しチェックCheckBox.Enabled = True
             調理台チェックCheckBox.Enabled = True
             オープンチェックCheckBox.Enabled = True
@@ -712,7 +712,7 @@ Partial Public Class 物件情報
         ' トイレ３の４ComboBox is switched here but トイレ３の４Label is not. That label's colour comes only
         ' from the type branch above, which greys it for a parking space and blacks it otherwise,
         ' whatever this combo holds.
-        If トイレ３ComboBox.Text = "有" Then
+        If トイレ３ComboBox.Text = "有" AndAlso 種類ComboBox.Text <> "駐車場" Then
             トイレ３の２ComboBox.Enabled = True
             トイレ３の３ComboBox.Enabled = True
             トイレ３の４ComboBox.Enabled = True
@@ -731,7 +731,7 @@ Partial Public Class 物件情報
         End If
 
         ' The shower combo is the only sub-control.
-        If 浴室３ComboBox.Text = "有" Then
+        If 浴室３ComboBox.Text = "有" AndAlso 種類ComboBox.Text <> "駐車場" Then
             シャワーComboBox.Enabled = True
             シャワーLabel.ForeColor = Color.Black
             浴室備考Label.ForeColor = Color.Black
@@ -744,7 +744,7 @@ Partial Public Class 物件情報
         End If
 
         ' Washbasin and mirror checkboxes follow the sink facility, each with its own label.
-        If 洗面所３ComboBox.Text = "有" Then
+        If 洗面所３ComboBox.Text = "有" AndAlso 種類ComboBox.Text <> "駐車場" Then
             洗面器チェックCheckBox.Enabled = True
             鏡チェックCheckBox.Enabled = True
             洗面器チェックLabel.ForeColor = Color.Black
@@ -762,7 +762,7 @@ Partial Public Class 物件情報
 
         ' その他給湯テキストTextBox and その他給湯チェックCheckBox are switched here with no label colour change.
         ' The other six checkboxes each have a label that moves with them.
-        If 給湯３ComboBox.Text = "有" Then
+        If 給湯３ComboBox.Text = "有" AndAlso 種類ComboBox.Text <> "駐車場" Then
             厨房チェックCheckBox.Enabled = True
             浴室チェックCheckBox.Enabled = True
             洗面チェックCheckBox.Enabled = True
@@ -800,7 +800,7 @@ Partial Public Class 物件情報
 
         ' The piping sleeve, air conditioner and central heating combos switch together with their
         ' three labels.
-        If 冷暖房３ComboBox.Text = "有" Then
+        If 冷暖房３ComboBox.Text = "有" AndAlso 種類ComboBox.Text <> "駐車場" Then
             配管スリーブComboBox.Enabled = True
             エアコンComboBox.Enabled = True
             セントラルヒーティングComboBox.Enabled = True
@@ -821,7 +821,7 @@ Partial Public Class 物件情報
         End If
 
         ' Lighting has no sub-controls, so only the remark box and its label follow the combo.
-        If 照明３ComboBox.Text = "有" Then
+        If 照明３ComboBox.Text = "有" AndAlso 種類ComboBox.Text <> "駐車場" Then
             照明備考Label.ForeColor = Color.Black
             照明備考TextBox.Enabled = True
         Else
@@ -832,7 +832,7 @@ Partial Public Class 物件情報
 
         ' This follows the hot-water pattern: the "other" text and its check are switched without
         ' a label.
-        If 備付家具３ComboBox.Text = "有" Then
+        If 備付家具３ComboBox.Text = "有" AndAlso 種類ComboBox.Text <> "駐車場" Then
             下駄箱チェックCheckBox.Enabled = True
             クローゼットチェックCheckBox.Enabled = True
             冷蔵庫チェックCheckBox.Enabled = True
@@ -857,7 +857,7 @@ Partial Public Class 物件情報
         End If
 
         ' The capacity and count combos for the elevator switch with their labels.
-        If エレベータ３ComboBox.Text = "有" Then
+        If エレベータ３ComboBox.Text = "有" AndAlso 種類ComboBox.Text <> "駐車場" Then
             人乗りComboBox.Enabled = True
             基ComboBox.Enabled = True
             人乗りLabel.ForeColor = Color.Black
@@ -875,7 +875,7 @@ Partial Public Class 物件情報
 
         ' This block compares against "可", not "有", because the telephone combo uses a different
         ' value. Testing for "有" here would leave the remark disabled.
-        If 電話設置３ComboBox.Text = "可" Then
+        If 電話設置３ComboBox.Text = "可" AndAlso 種類ComboBox.Text <> "駐車場" Then
             電話設置備考Label.ForeColor = Color.Black
             電話設置備考TextBox.Enabled = True
         Else
@@ -884,7 +884,7 @@ Partial Public Class 物件情報
         End If
 
         ' Shared aerial equipment has only a remark to follow.
-        If 共聴設備３ComboBox.Text = "有" Then
+        If 共聴設備３ComboBox.Text = "有" AndAlso 種類ComboBox.Text <> "駐車場" Then
             共聴設備備考Label.ForeColor = Color.Black
             共聴設備備考TextBox.Enabled = True
         Else
@@ -895,7 +895,7 @@ Partial Public Class 物件情報
         ' This is the facility-list entry for parking, separate from 駐車場の有無CheckBox and
         ' 駐車場の金額TextBox handled earlier. Neither block reads the other's controls, so the two
         ' parking inputs are set independently.
-        If 駐車場３ComboBox.Text = "有" Then
+        If 駐車場３ComboBox.Text = "有" AndAlso 種類ComboBox.Text <> "駐車場" Then
             駐車場利用ComboBox.Enabled = True
             駐車場月額TextBox.Enabled = True
             駐車場利用Label.ForeColor = Color.Black
@@ -913,7 +913,7 @@ Partial Public Class 物件情報
 
         ' Bicycle parking has the same shape as car parking: a usage combo, a monthly amount and a
         ' remark.
-        If 駐輪場３ComboBox.Text = "有" Then
+        If 駐輪場３ComboBox.Text = "有" AndAlso 種類ComboBox.Text <> "駐車場" Then
             駐輪場利用ComboBox.Enabled = True
             駐輪場月額TextBox.Enabled = True
             駐輪場利用Label.ForeColor = Color.Black
@@ -932,9 +932,9 @@ Partial Public Class 物件情報
         ' The free-text items key on their name box being non-empty instead of on a "有" combo, so
         ' whitespace-only text counts as filled. These are the last writes to 設備その他NLabel and
         ' 有Label, so they override the colours set in the type branch. The name box itself is
-        ' enabled only by the type branch, so for a parking space it is disabled, but any earlier
-        ' text still un-greys its labels and enables its remark.
-        If 設備その他１TextBox.Text <> "" Then
+        ' enabled only by the type branch, so for a parking space it is disabled, and each block
+        ' also checks the type so that earlier text leaves its labels grey and its remark disabled.
+        If 設備その他１TextBox.Text <> "" AndAlso 種類ComboBox.Text <> "駐車場" Then
             設備その他１Label.ForeColor = Color.Black
             設備その他１有Label.ForeColor = Color.Black
             設備その他１備考Label.ForeColor = Color.Black
@@ -947,7 +947,7 @@ Partial Public Class 物件情報
         End If
 
         ' The second free-text item follows the same non-empty rule.
-        If 設備その他２TextBox.Text <> "" Then
+        If 設備その他２TextBox.Text <> "" AndAlso 種類ComboBox.Text <> "駐車場" Then
             設備その他２Label.ForeColor = Color.Black
             設備その他２有Label.ForeColor = Color.Black
             設備その他２備考Label.ForeColor = Color.Black
@@ -960,7 +960,7 @@ Partial Public Class 物件情報
         End If
 
         ' The third free-text item follows the same non-empty rule.
-        If 設備その他３TextBox.Text <> "" Then
+        If 設備その他３TextBox.Text <> "" AndAlso 種類ComboBox.Text <> "駐車場" Then
             設備その他３Label.ForeColor = Color.Black
             設備その他３有Label.ForeColor = Color.Black
             設備その他３備考Label.ForeColor = Color.Black

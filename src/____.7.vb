@@ -222,13 +222,13 @@ Partial Public Class 物件情報
     End Sub
 
     ''' <summary>
-    ''' There are three cases. When checked, every parking field is on. When unchecked but
-    ''' 種類ComboBox is "駐車場", the detail fields stay on and only the parking fee is off. Otherwise
-    ''' all are off. 種類ComboBox is read only when this check box changes, so changing it alone does
+    ''' There are three cases. When checked on a property that is not a parking space, every parking
+    ''' field is on. When 種類ComboBox is "駐車場", the detail fields stay on and only the parking fee
+    ''' is off. Otherwise all are off. 種類ComboBox is read only when this check box changes, so changing it alone does
     ''' not run this again.
     ''' </summary>
     Private Sub 駐車場の有無CheckBox_CheckedChanged(sender As Object, e As EventArgs) Handles 駐車場の有無CheckBox.CheckedChanged
-        If 駐車場の有無CheckBox.Checked = True Then
+        If 駐車場の有無CheckBox.Checked = True AndAlso 種類ComboBox.Text <> "駐車場" Then
             駐車場の金額TextBox.Enabled = True
             駐車場床状態ComboBox.Enabled = True
             駐車場屋根の有無ComboBox.Enabled = True
@@ -530,12 +530,12 @@ Partial Public Class 物件情報
     End Sub
 
     ''' <summary>
-    ''' Equipment rows follow one pattern. An exact "有" enables the detail controls and notes and
-    ''' sets the labels black. Anything else disables and greys them, keeping entered values and
-    ''' check marks.
+    ''' Equipment rows follow one pattern. An exact "有", on a property that is not a parking space,
+    ''' enables the detail controls and notes and sets the labels black. Anything else disables and
+    ''' greys them, keeping entered values and check marks.
     ''' </summary>
     Private Sub 電気３ComboBox_TextChanged(sender As Object, e As EventArgs) Handles 電気３ComboBox.TextChanged
-        If 電気３ComboBox.Text = "有" Then
+        If 電気３ComboBox.Text = "有" AndAlso 種類ComboBox.Text <> "駐車場" Then
             アンペアComboBox.Enabled = True
             電気メーターComboBox.Enabled = True
             動力ComboBox.Enabled = True
@@ -557,7 +557,7 @@ Partial Public Class 物件情報
     End Sub
 
     Private Sub ガス３ComboBox_TextChanged(sender As Object, e As EventArgs) Handles ガス３ComboBox.TextChanged
-        If ガス３ComboBox.Text = "有" Then
+        If ガス３ComboBox.Text = "有" AndAlso 種類ComboBox.Text <> "駐車場" Then
             ガスメーターComboBox.Enabled = True
             ガスメーターLabel.ForeColor = Color.Black
             ガス備考Label.ForeColor = Color.Black
@@ -571,7 +571,7 @@ Partial Public Class 物件情報
     End Sub
 
     Private Sub コンロ３ComboBox_TextChanged(sender As Object, e As EventArgs) Handles コンロ３ComboBox.TextChanged
-        If コンロ３ComboBox.Text = "有" Then
+        If コンロ３ComboBox.Text = "有" AndAlso 種類ComboBox.Text <> "駐車場" Then
             ガスチェックCheckBox.Enabled = True
             電気チェックCheckBox.Enabled = True
             ガスチェックLabel.ForeColor = Color.Black
@@ -593,7 +593,7 @@ Partial Public Class 物件情報
     ''' while disabled.
     ''' </summary>
     Private Sub 台所３ComboBox_TextChanged(sender As Object, e As EventArgs) Handles 台所３ComboBox.TextChanged
-        If 台所３ComboBox.Text = "有" Then
+        If 台所３ComboBox.Text = "有" AndAlso 種類ComboBox.Text <> "駐車場" Then
             流しチェックCheckBox.Enabled = True
             調理台チェックCheckBox.Enabled = True
             オープンチェックCheckBox.Enabled = True
@@ -627,7 +627,7 @@ Partial Public Class 物件情報
     End Sub
 
     Private Sub トイレ３ComboBox_TextChanged(sender As Object, e As EventArgs) Handles トイレ３ComboBox.TextChanged
-        If トイレ３ComboBox.Text = "有" Then
+        If トイレ３ComboBox.Text = "有" AndAlso 種類ComboBox.Text <> "駐車場" Then
             トイレ３の２ComboBox.Enabled = True
             トイレ３の３ComboBox.Enabled = True
             トイレ３の４ComboBox.Enabled = True
@@ -647,7 +647,7 @@ Partial Public Class 物件情報
     End Sub
 
     Private Sub 浴室３ComboBox_TextChanged(sender As Object, e As EventArgs) Handles 浴室３ComboBox.TextChanged
-        If 浴室３ComboBox.Text = "有" Then
+        If 浴室３ComboBox.Text = "有" AndAlso 種類ComboBox.Text <> "駐車場" Then
             シャワーComboBox.Enabled = True
             シャワーLabel.ForeColor = Color.Black
             浴室備考Label.ForeColor = Color.Black
@@ -661,7 +661,7 @@ Partial Public Class 物件情報
     End Sub
 
     Private Sub 洗面所３ComboBox_TextChanged(sender As Object, e As EventArgs) Handles 洗面所３ComboBox.TextChanged
-        If 洗面所３ComboBox.Text = "有" Then
+        If 洗面所３ComboBox.Text = "有" AndAlso 種類ComboBox.Text <> "駐車場" Then
             洗面器チェックCheckBox.Enabled = True
             鏡チェックCheckBox.Enabled = True
             洗面器チェックLabel.ForeColor = Color.Black
@@ -683,7 +683,7 @@ Partial Public Class 物件情報
     ''' edited while that box is unchecked.
     ''' </summary>
     Private Sub 給湯３ComboBox_TextChanged(sender As Object, e As EventArgs) Handles 給湯３ComboBox.TextChanged
-        If 給湯３ComboBox.Text = "有" Then
+        If 給湯３ComboBox.Text = "有" AndAlso 種類ComboBox.Text <> "駐車場" Then
             厨房チェックCheckBox.Enabled = True
             浴室チェックCheckBox.Enabled = True
             洗面チェックCheckBox.Enabled = True
@@ -721,7 +721,7 @@ Partial Public Class 物件情報
     End Sub
 
     Private Sub 冷暖房３ComboBox_TextChanged(sender As Object, e As EventArgs) Handles 冷暖房３ComboBox.TextChanged
-        If 冷暖房３ComboBox.Text = "有" Then
+        If 冷暖房３ComboBox.Text = "有" AndAlso 種類ComboBox.Text <> "駐車場" Then
             配管スリーブComboBox.Enabled = True
             エアコンComboBox.Enabled = True
             セントラルヒーティングComboBox.Enabled = True
@@ -746,7 +746,7 @@ Partial Public Class 物件情報
     ''' Only the notes field depends on this value. There are no other lighting details to toggle.
     ''' </summary>
     Private Sub 照明３ComboBox_TextChanged(sender As Object, e As EventArgs) Handles 照明３ComboBox.TextChanged
-        If 照明３ComboBox.Text = "有" Then
+        If 照明３ComboBox.Text = "有" AndAlso 種類ComboBox.Text <> "駐車場" Then
             照明備考Label.ForeColor = Color.Black
             照明備考TextBox.Enabled = True
         Else
