@@ -400,7 +400,7 @@ Partial Public Class 物件情報
             通常の入金者TextBox.Enabled = True
         ElseIf 持参振込別ComboBox.Text = "" Then
             持参先ComboBox.Enabled = False
-            持参先Label.ForeColor = Color.Black
+            持参先Label.ForeColor = Color.Gray
             支払銀行名ComboBox.Enabled = False
             支払銀行支店名ComboBox.Enabled = False
             支払口座種別ComboBox.Enabled = False
