@@ -64,7 +64,7 @@ Partial Public Class PropertyInfoForm
 							' below 32, such as backspace (8) or enter (13), are skipped.
 							If ImmGetOpenStatus(hIMC) = 0 Then
 								If m.WParam.ToInt32 >= 32 Then
-									RaiseEvent Converted(CStr(Chr(m.WParam.ToInt32)), CStr(Chr(m.WParam.ToInt32)))
+									RaiseEvent Converted(CStr(ChrW(m.WParam.ToInt32)), CStr(ChrW(m.WParam.ToInt32)))
 								End If
 							End If
 							ImmReleaseContext(Me.Handle.ToInt32, hIMC)

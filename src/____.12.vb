@@ -266,7 +266,7 @@ Partial Public Class 貸主情報
 
                             If ImmGetOpenStatus(hIMC) = 0 Then
                                 'IMEがOFFの時のみ、文字が決まる
-                                If m.WParam.ToInt32 >= 32 Then RaiseEvent Converted(CStr(Microsoft.VisualBasic.Chr(m.WParam.ToInt32)), CStr(Microsoft.VisualBasic.Chr(m.WParam.ToInt32)))
+                                If m.WParam.ToInt32 >= 32 Then RaiseEvent Converted(CStr(Microsoft.VisualBasic.ChrW(m.WParam.ToInt32)), CStr(Microsoft.VisualBasic.ChrW(m.WParam.ToInt32)))
                             End If
 
                             ImmReleaseContext(Me.Handle.ToInt32, hIMC)

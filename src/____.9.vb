@@ -167,7 +167,7 @@ Partial Public Class 物件情報
                             If m.WParam.ToInt32 >= &H20 Then
                                 ' Direct input has no separate reading, so the same character is
                                 ' sent as both.
-                                RaiseEvent Converted(Chr(m.WParam.ToInt32), Chr(m.WParam.ToInt32))
+                                RaiseEvent Converted(ChrW(m.WParam.ToInt32), ChrW(m.WParam.ToInt32))
                             End If
                         End If
                         ImmReleaseContext(Me.Handle.ToInt32, himc)

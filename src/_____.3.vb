@@ -81,7 +81,7 @@ Partial Public Class 入居者情報
                             ' Message 258 is WM_CHAR. Control codes below space, such as backspace
                             ' or enter, are not reported.
                             If WParam >= Asc(" ") Then
-                                RaiseEvent Converted(Chr(WParam), Chr(WParam))
+                                RaiseEvent Converted(ChrW(WParam), ChrW(WParam))
                             End If
                         End If
                         ImmReleaseContext(Handle.ToInt32(), hIMC)
