@@ -1082,7 +1082,6 @@ Partial Class 会社情報
         '全面表示CheckBox
         '
         Me.全面表示CheckBox.AutoSize = True
-        Me.全面表示CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T会社情報BindingSource, "全面表示", True))
         Me.全面表示CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.T会社情報BindingSource, "全面表示", True))
         Me.全面表示CheckBox.Location = New System.Drawing.Point(795, 219)
         Me.全面表示CheckBox.Name = "全面表示CheckBox"
