@@ -129,53 +129,56 @@ Public Class 会社情報
         Dim con_str As String = My.MySettings.Default._街の不動産屋さん_SQLConnectionString
 
         Dim db_con As New SqlClient.SqlConnection(con_str)
-        db_con.Open()
+        Try
+            db_con.Open()
 
-        'SQL作成、コマンド作成
-        Dim objCmd As New SqlClient.SqlCommand(SQL, db_con)
-        Dim recSet As SqlClient.SqlDataReader = Nothing
+            'SQL作成、コマンド作成
+            Dim objCmd As New SqlClient.SqlCommand(SQL, db_con)
+            Dim recSet As SqlClient.SqlDataReader = Nothing
 
-        'クエリ実行、結果取得
-        recSet = objCmd.ExecuteReader()
+            'クエリ実行、結果取得
+            recSet = objCmd.ExecuteReader()
 
-        ' An empty result writes nothing, not even the header row, because the header is only
-        ' written inside the row loop.
-        If recSet.HasRows Then
-            Dim runCount As Boolean = True
-            While recSet.Read()
-                '初回のみ
-                If fHeader And runCount Then
-                    runCount = False
-                    Dim fieldName As String = ""
+            ' An empty result writes nothing, not even the header row, because the header is only
+            ' written inside the row loop.
+            If recSet.HasRows Then
+                Dim runCount As Boolean = True
+                While recSet.Read()
+                    '初回のみ
+                    If fHeader And runCount Then
+                        runCount = False
+                        Dim fieldName As String = ""
+                        For i As Integer = 0 To recSet.FieldCount - 1
+                            fieldName = SuroundDblQuotes(recSet.GetName(i))
+                            sw.Write(fieldName)
+                            If i < recSet.FieldCount - 1 Then
+                                sw.Write(","c)
+                            End If
+                        Next
+                        sw.Write(vbNewLine)
+                    End If
+
+                    '2回目以降または ヘッダー不要の場合
+                    Dim CsvRec As String = ""
                     For i As Integer = 0 To recSet.FieldCount - 1
-                        fieldName = SuroundDblQuotes(recSet.GetName(i))
-                        sw.Write(fieldName)
+                        ' A database NULL turns into an empty string here, so it is written as "".
+                        CsvRec = SuroundDblQuotes(recSet.GetValue(i).ToString)
+                        sw.Write(CsvRec)
                         If i < recSet.FieldCount - 1 Then
                             sw.Write(","c)
                         End If
                     Next
                     sw.Write(vbNewLine)
-                End If
 
-                '2回目以降または ヘッダー不要の場合
-                Dim CsvRec As String = ""
-                For i As Integer = 0 To recSet.FieldCount - 1
-                    ' A database NULL turns into an empty string here, so it is written as "".
-                    CsvRec = SuroundDblQuotes(recSet.GetValue(i).ToString)
-                    sw.Write(CsvRec)
-                    If i < recSet.FieldCount - 1 Then
-                        sw.Write(","c)
-                    End If
-                Next
-                sw.Write(vbNewLine)
+                End While
 
-            End While
+            End If
 
-        End If
-
-        '終了処理
-        sw.Close()
-        db_con.Close()
+            '終了処理
+        Finally
+            sw.Close()
+            db_con.Close()
+        End Try
 
     End Sub
     '
@@ -225,7 +228,6 @@ Public Class 会社情報
             'データベースへの接続
             If 接続文字列TextBox.Text = "" Then
                 MsgBox("　　まず最初に「接続文字列」を入力して保存して下さい。")
-                Me.Close()
 
                 接続文字列TextBox.Select()
 
@@ -283,10 +285,12 @@ Public Class 会社情報
             '例外処理（エラーが発生したときの処理）
         Catch excp As Exception
             ' Any exception in the Try reaches here, including a failed Open or a failed procedure
-            ' call, and all show this same message.
-            MsgBox("             C:ドライブにフォルダ「SQL_Backup」を作ってください。      ", vbCritical)
+            ' call, and all show this message followed by the error text.
+            MsgBox("             C:ドライブにフォルダ「SQL_Backup」を作ってください。      " & vbCrLf & excp.Message, vbCritical)
             Me.Cursor = Cursors.Default
 
+        Finally
+            MyConnection.Dispose()
         End Try
     End Sub
 
