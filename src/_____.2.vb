@@ -165,5 +165,5 @@ Partial Public Class 入居者情報
     ''' instance. winmm.dll is resolved only at the first call, so a missing DLL or entry point
     ''' surfaces then as an exception, not when the form loads.
     ''' </summary>
-    Declare Function timeGetTime Lib "winmm.dll" () As Long
+    Declare Function timeGetTime Lib "winmm.dll" () As UInteger
 End Class
