@@ -1306,7 +1306,7 @@ Partial Class 担当者情報
         '
         '入力日TextBox
         '
-        Me.入力日TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T担当者BindingSource, "入力日", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "yyyy/MM/dd_hh:mm:ss"))
+        Me.入力日TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T担当者BindingSource, "入力日", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "yyyy/MM/dd_HH:mm:ss"))
         Me.入力日TextBox.Location = New System.Drawing.Point(889, 659)
         Me.入力日TextBox.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
         Me.入力日TextBox.Name = "入力日TextBox"
