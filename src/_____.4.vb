@@ -186,5 +186,5 @@ Partial Public Class 担当者情報
     ''' An elapsed time measured across that wrap only comes out right when the difference of two
     ''' readings is taken modulo 2^32.
     ''' </summary>
-    Public Declare Function timeGetTime Lib "winmm.dll" () As Long
+    Public Declare Function timeGetTime Lib "winmm.dll" () As UInteger
 End Class
