@@ -929,7 +929,7 @@ Partial Class 保証人情報
         '
         '入力日TextBox
         '
-        Me.入力日TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T保証人BindingSource, "入力日", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "yyyy/MM/dd_hh:mm:ss"))
+        Me.入力日TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T保証人BindingSource, "入力日", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "yyyy/MM/dd_HH:mm:ss"))
         Me.入力日TextBox.Location = New System.Drawing.Point(914, 683)
         Me.入力日TextBox.Name = "入力日TextBox"
         Me.入力日TextBox.Size = New System.Drawing.Size(172, 22)
