@@ -144,5 +144,5 @@ Partial Public Class 保証人情報
     ''' about 49.7 days, so an interval measured across the wrap gives a wrong result unless the
     ''' wrap is handled.
     ''' </summary>
-    Declare Function timeGetTime Lib "winmm.dll" () As Long
+    Declare Function timeGetTime Lib "winmm.dll" () As UInteger
 End Class
