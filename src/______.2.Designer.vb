@@ -278,7 +278,7 @@ Partial Class 損保更新管理
         'Q損害保険管理BindingNavigator
         '
         Me.Q損害保険管理BindingNavigator.AddNewItem = Me.BindingNavigatorAddNewItem
-        Me.Q損害保険管理BindingNavigator.BindingSource = Me.Q損害保険管理２BindingSource
+        Me.Q損害保険管理BindingNavigator.BindingSource = Me.Q損害保険管理３BindingSource
         Me.Q損害保険管理BindingNavigator.CountItem = Me.BindingNavigatorCountItem
         Me.Q損害保険管理BindingNavigator.CountItemFormat = "/ {0}"
         Me.Q損害保険管理BindingNavigator.DeleteItem = Me.BindingNavigatorDeleteItem

@@ -5,9 +5,9 @@ Public Class 損保更新管理
     End Sub
 
     Private Sub 損保更新管理_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        ' The grid and the navigator are bound to this table, and the count box is parsed from the
+        ' navigator's "/ n" text, so this fill must come first. Zero rows shows a blank count.
         Call Q損害保険管理３TableAdapter.Fill(Me.__街の不動産屋さん_SQLDataSet.Q損害保険管理３)
-        ' The navigator is bound to this table, and the count box is parsed from its "/ n" text,
-        ' so this fill must come first. Zero rows shows a blank count.
         Call Q損害保険管理２TableAdapter.Fill(Me.__街の不動産屋さん_SQLDataSet.Q損害保険管理２)
 
 
