@@ -108,8 +108,8 @@ Public Class 担当者一覧表
 
             ' From here any failing step, including Outlook creation, is skipped silently.
             On Error Resume Next
-            担当者名TextBox.Text = row.Cells("担当者名DataGridViewTextBoxColumn").Value
-            担当者メールTextBox.Text = row.Cells("担当者MailDataGridViewTextBoxColumn").Value
+            担当者名TextBox.Text = Convert.ToString(row.Cells("担当者名DataGridViewTextBoxColumn").Value)
+            担当者メールTextBox.Text = Convert.ToString(row.Cells("担当者MailDataGridViewTextBoxColumn").Value)
 
             メール署名TextBox2.Text = メール署名TextBox.Text
 
