@@ -28,7 +28,6 @@ Public Class 全テーブルデータ一括削除
 
         ' データベースに接続
         sqlCnn.ConnectionString = 接続文字列
-        sqlCnn.Open()
 
         'ログインパスワードOK?
         If パスワードTextBox.Text = "tcq37mlch3027" Then   'パスワードである
@@ -60,10 +59,14 @@ Public Class 全テーブルデータ一括削除
                     sqlCmd.CommandText = "Q全テーブルデータ一括削除"
                     sqlCmd.Connection = sqlCnn
                     ' The stored procedure does all the deleting; no rows are read back here.
-                    sqlCmd.ExecuteNonQuery()
-                    sqlCnn.Dispose()
-                    sqlCnn.Close()
-                    Me.Cursor = Cursors.Default      'マウスカーソルを元に戻す
+                    Try
+                        sqlCnn.Open()
+                        sqlCmd.ExecuteNonQuery()
+                    Finally
+                        sqlCnn.Dispose()
+                        sqlCnn.Close()
+                        Me.Cursor = Cursors.Default      'マウスカーソルを元に戻す
+                    End Try
 
                     ' Every profile field is blanked before the save click below, so the saved
                     ' profile is an empty one.
