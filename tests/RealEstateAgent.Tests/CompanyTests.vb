@@ -202,6 +202,7 @@ Public Class CompanyTests
             OnUiThread(Sub()
                            Dim form = OpenCompany()
                            Assert.Equal(fullScreen, Find(Of CheckBox)(form, "全面表示CheckBox").Checked)
+                           Assert.Equal("", Find(Of CheckBox)(form, "全面表示CheckBox").Text)
                            form.Close()
                            Click(OpenForm(Of 臨時メニュー)(), "設備登録Button")
                            Assert.Contains(Application.OpenForms.Cast(Of Form)(), Function(f) f.GetType().Name = "設備登録")
@@ -258,6 +259,8 @@ Public Class CompanyTests
                            Click(form, "バックアップButton")
                            Assert.Contains("接続文字列", answers.Shown.First())
                        End Using
+                       ' The screen stays open, so that the string can be typed.
+                       Assert.False(form.IsDisposed)
                    End Sub)
     End Sub
 

@@ -350,6 +350,52 @@ Public Class PropertyInfoTests
         Assert.Null(Name(expected))
     End Sub
 
+    ''' <summary>
+    ''' A new property whose code another screen has saved meanwhile is not saved: the database's refusal is
+    ''' shown, the cursor comes back and the screen stays on the record.
+    ''' </summary>
+    <Fact>
+    Public Sub A_new_property_under_a_code_saved_meanwhile_shows_the_refusal()
+        AddProperty("90161", "先の物件")
+        OnUiThread(Sub()
+                       Dim form As Object = OpenPropertyForm()
+                       Using New Dialogs(DialogResult.Yes)
+                           P(form, "新規登録Button").PerformClick()
+                       End Using
+                       Dim code = P(form, "物件コードComboBox").Text
+                       AddProperty(code, "別の画面の物件")
+                       P(form, "物件名称TextBox").Text = "後の物件"
+                       P(form, "貸主コードComboBox").Text = "00001"
+                       P(form, "入居有無ComboBox").Text = "無"
+                       Using d As New Dialogs(DialogResult.Yes, DialogResult.OK)
+                           P(form, "変更Button").PerformClick()
+                           Assert.Equal(2, d.Shown.Count)
+                           Assert.DoesNotContain(d.Shown, Function(s) s.Contains("保存しました"))
+                       End Using
+                       Assert.Equal(Cursors.Default, form.Cursor)
+                       Assert.Equal(code, P(form, "物件コードComboBox").Text)
+                       Assert.Equal("別の画面の物件", Name(code))
+                   End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' A parking space keeps disabled what its type disables, also when its row still holds a dwelling's
+    ''' parking tick, a facility of 有 or an other facility's name.
+    ''' </summary>
+    <Fact>
+    Public Sub A_parking_space_leaves_the_parking_fee_facility_details_and_remarks_disabled()
+        AddProperty("90171", "駐車場物件")
+        Sql("UPDATE T物件情報 SET 種類 = N'駐車場', 駐車場の有無 = 1, 電気３ = N'有', 設備その他１テキスト = N'物置' WHERE 物件コード = '90171'")
+        OnUiThread(Sub()
+                       Dim form As Object = OpenPropertyForm()
+                       Search(form, "90171")
+                       Assert.Equal("駐車場", P(form, "種類ComboBox").Text)
+                       For Each box In {"駐車場の金額TextBox", "アンペアComboBox", "電気備考TextBox", "設備その他１備考TextBox"}
+                           Assert.False(P(form, box).Enabled, box)
+                       Next
+                   End Sub)
+    End Sub
+
     <Fact>
     Public Sub Amounts_follow_a_later_change_of_rent_and_an_empty_month_leaves_its_amount()
         AddProperty("90111", "金額物件")

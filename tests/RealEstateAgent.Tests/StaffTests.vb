@@ -430,6 +430,7 @@ Public Class StaffTests
     Public Sub Choosing_a_staff_member_in_the_list_drafts_no_mail()
         EnsureDatabase()
         Staff("0993", "藤田三郎", "fujita@example.jp")
+        Staff("0994", "宛先無し")
         OnUiThread(Sub()
                        Dim list As New 担当者一覧表()
                        list.Show()
@@ -441,6 +442,10 @@ Public Class StaffTests
                        Dim send = grid.Columns.OfType(Of DataGridViewButtonColumn)().Single()
                        mailed = Logged(Sub() Raise(grid, "OnCellContentClick", New DataGridViewCellEventArgs(send.Index, grid.CurrentRow.Index)))
                        Assert.Contains(mailed, Function(l) l.Contains("Outlook" & vbTab & "Display" & vbTab & "fujita@example.jp" & vbTab) AndAlso l.Contains("藤田三郎"))
+                       ' A staff member with no address gets a draft with none, not the one drafted before.
+                       ChooseRow(list, "0994")
+                       mailed = Logged(Sub() Raise(grid, "OnCellContentClick", New DataGridViewCellEventArgs(send.Index, grid.CurrentRow.Index)))
+                       Assert.Contains(mailed, Function(l) l.Contains("Outlook" & vbTab & "Display" & vbTab & vbTab) AndAlso l.Contains("宛先無し"))
                    End Sub)
     End Sub
 
