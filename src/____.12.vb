@@ -19,16 +19,19 @@ Partial Public Class 貸主情報
 
         'マウスカーソルを砂時計にする
         Cursor = Cursors.WaitCursor
+        Try
 
-        'パス指定でデータベースを開く
-        Access.OpenCurrentDataBase(DLookUpDir)
+            'パス指定でデータベースを開く
+            Access.OpenCurrentDataBase(DLookUpDir)
 
-        'F支払フォームを開く
-        Access.DoCmd.OpenForm("F支払")
-        Access = Nothing
+            'F支払フォームを開く
+            Access.DoCmd.OpenForm("F支払")
+            Access = Nothing
 
-        'マウスカーソルをデフォルトに戻す
-        Cursor = Cursors.Default
+        Finally
+            'マウスカーソルをデフォルトに戻す
+            Cursor = Cursors.Default
+        End Try
 
     End Sub
 
@@ -263,7 +266,7 @@ Partial Public Class 貸主情報
 
                             If ImmGetOpenStatus(hIMC) = 0 Then
                                 'IMEがOFFの時のみ、文字が決まる
-                                If m.WParam.ToInt32 >= 32 Then RaiseEvent Converted(CStr(Microsoft.VisualBasic.Chr(m.WParam.ToInt32)), CStr(Microsoft.VisualBasic.Chr(m.WParam.ToInt32)))
+                                If m.WParam.ToInt32 >= 32 Then RaiseEvent Converted(CStr(Microsoft.VisualBasic.ChrW(m.WParam.ToInt32)), CStr(Microsoft.VisualBasic.ChrW(m.WParam.ToInt32)))
                             End If
 
                             ImmReleaseContext(Me.Handle.ToInt32, hIMC)

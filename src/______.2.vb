@@ -5,9 +5,9 @@ Public Class 損保更新管理
     End Sub
 
     Private Sub 損保更新管理_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        ' The grid and the navigator are bound to this table, and the count box is parsed from the
+        ' navigator's "/ n" text, so this fill must come first. Zero rows shows a blank count.
         Call Q損害保険管理３TableAdapter.Fill(Me.__街の不動産屋さん_SQLDataSet.Q損害保険管理３)
-        ' The navigator is bound to this table, and the count box is parsed from its "/ n" text,
-        ' so this fill must come first. Zero rows shows a blank count.
         Call Q損害保険管理２TableAdapter.Fill(Me.__街の不動産屋さん_SQLDataSet.Q損害保険管理２)
 
 
@@ -51,17 +51,20 @@ Public Class 損保更新管理
 
         Me.Cursor = Cursors.WaitCursor
 
-        With objAccessApp
-            .OpenCurrentDataBase(accdbFileName)
-            ' Printing continues inside Access, and this method neither waits for it nor quits it.
-            .DoCmd.OpenForm("F損害保険管理")
+        Try
+            With objAccessApp
+                .OpenCurrentDataBase(accdbFileName)
+                ' Printing continues inside Access, and this method neither waits for it nor quits it.
+                .DoCmd.OpenForm("F損害保険管理")
 
-        End With
-        '処理終了後の手当
+            End With
+            '処理終了後の手当
 
-        objAccessApp = Nothing
+            objAccessApp = Nothing
 
-        Me.Cursor = Cursors.Default
+        Finally
+            Me.Cursor = Cursors.Default
+        End Try
     End Sub
 
     Private Sub 開くButton_Click(sender As Object, e As EventArgs) Handles 開くButton.Click
@@ -71,6 +74,7 @@ Public Class 損保更新管理
         ' Under On Error Resume Next, no selected row or a non-numeric code leaves CNum at 0. The
         ' code is padded to five digits, so 42 becomes "00042".
         CNum = Q損害保険管理DataGridView.CurrentRow.Cells(0).Value.ToString
+        If Err.Number <> 0 Then Exit Sub
 
         物件情報.Show()
         物件情報.タブインデックス.SelectedIndex = 0

@@ -108,8 +108,8 @@ Public Class 担当者一覧表
 
             ' From here any failing step, including Outlook creation, is skipped silently.
             On Error Resume Next
-            担当者名TextBox.Text = row.Cells("担当者名DataGridViewTextBoxColumn").Value
-            担当者メールTextBox.Text = row.Cells("担当者MailDataGridViewTextBoxColumn").Value
+            担当者名TextBox.Text = Convert.ToString(row.Cells("担当者名DataGridViewTextBoxColumn").Value)
+            担当者メールTextBox.Text = Convert.ToString(row.Cells("担当者MailDataGridViewTextBoxColumn").Value)
 
             メール署名TextBox2.Text = メール署名TextBox.Text
 
@@ -138,13 +138,16 @@ Public Class 担当者一覧表
             Dim rtn As Object
             DBパス = My.Application.Info.DirectoryPath & "\「街の不動産屋さん」印刷プロジェクト.accdb"
             Me.Cursor = Cursors.WaitCursor
-            rtn = CreateObject("Access.Application")
-            Call rtn.opencurrentdatabase(DBパス)
-            rtn.visible = True                                             '印刷用Ａｃｃ
+            Try
+                rtn = CreateObject("Access.Application")
+                Call rtn.opencurrentdatabase(DBパス)
+                rtn.visible = True                                             '印刷用Ａｃｃ
 
-            rtn.DoCmd.OpenReport("R担当者一覧表", Microsoft.Office.Interop.Access.AcView.acViewPreview)
+                rtn.DoCmd.OpenReport("R担当者一覧表", Microsoft.Office.Interop.Access.AcView.acViewPreview)
 
-            rtn = Nothing
-            Me.Cursor = Cursors.Default
+                rtn = Nothing
+            Finally
+                Me.Cursor = Cursors.Default
+            End Try
         End Sub
 End Class
