@@ -72,7 +72,7 @@ Public Class 担当者一覧表
         ' The count is the text after "/" in the navigator label ("/ {0}"). For example "/ 1234"
         ' becomes 1234 and then "1,234". With zero rows the "#" format gives an empty box, not
         ' "0".
-        Me.件数TextBox.Text = Mid(CStr(Me.BindingNavigatorCountItem.Text), InStr(CStr(Me.BindingNavigatorCountItem.Text), "/") + 1)
+        Me.件数TextBox.Text = Mid(Me.BindingNavigatorCountItem.Text, InStr(Me.BindingNavigatorCountItem.Text, "/") + 1)
         Me.件数TextBox.Text = String.Format("{0:##,###,###}", CLng(Me.件数TextBox.Text))
 
         会社情報.Show()
