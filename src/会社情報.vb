@@ -59,10 +59,10 @@ Public Class 会社情報
         strAns1 = MsgBox("     会社情報が削除されます。よろしいですか？　", MsgBoxStyle.OkCancel + MsgBoxStyle.Exclamation, "データの削除")
         ' MsgBox returns 1 for OK and 2 for Cancel, so any answer but OK leaves the data
         ' untouched.
-        If strAns1 = 1 Then
+        If strAns1 = MsgBoxResult.Ok Then
             Dim strAns2 As String
             strAns2 = MsgBox("　　削除したデータは元に戻せません。本当によろしいですか？　", MsgBoxStyle.OkCancel + MsgBoxStyle.Exclamation, "データの削除の確認")
-            If strAns2 = 1 Then
+            If strAns2 = MsgBoxResult.Ok Then
                 ' This clears the bound controls and writes them to the row. The row in SQL Server
                 ' keeps its values until a save runs Update.
                 Me.Cursor = Cursors.WaitCursor '砂時計の表示
@@ -255,10 +255,10 @@ Public Class 会社情報
 
                 Dim strAns1 As String
                 strAns1 = MsgBox("　　　データベースのバックアップを行います。よろしいですか？　　　", MsgBoxStyle.OkCancel + MsgBoxStyle.Exclamation, "バックアップ")
-                If CInt(strAns1) = 1 Then
+                If CInt(strAns1) = MsgBoxResult.Ok Then
                     Dim strAns2 As String
                     strAns2 = MsgBox("　　バックアップを始めます。　　", MsgBoxStyle.OkCancel + MsgBoxStyle.Exclamation, "バックアップの確認")
-                    If CInt(strAns2) = 1 Then
+                    If CInt(strAns2) = MsgBoxResult.Ok Then
                         Me.Cursor = Cursors.WaitCursor '砂時計の表示
 
                         ' The backup itself runs in the stored procedure Qバックアップ. This form calls
