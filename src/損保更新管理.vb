@@ -71,8 +71,8 @@ Public Class 損保更新管理
         On Error Resume Next
         Dim CNum As Integer
 
-        ' Under On Error Resume Next, no selected row or a non-numeric code leaves CNum at 0. The
-        ' code is padded to five digits, so 42 becomes "00042".
+        ' Under On Error Resume Next, no selected row or a non-numeric code sets Err, and nothing
+        ' opens. The code is padded to five digits, so 42 becomes "00042".
         CNum = Q損害保険管理DataGridView.CurrentRow.Cells(0).Value.ToString
         If Err.Number <> 0 Then Exit Sub
 
