@@ -224,8 +224,8 @@ Partial Public Class 物件情報
     ''' <summary>
     ''' There are three cases. When checked on a property that is not a parking space, every parking
     ''' field is on. When 種類ComboBox is "駐車場", the detail fields stay on and only the parking fee
-    ''' is off. Otherwise all are off. 種類ComboBox is read only when this check box changes, so changing it alone does
-    ''' not run this again.
+    ''' is off. Otherwise all are off. 種類ComboBox is read only when this check box changes, so
+    ''' changing it alone does not run this again.
     ''' </summary>
     Private Sub 駐車場の有無CheckBox_CheckedChanged(sender As Object, e As EventArgs) Handles 駐車場の有無CheckBox.CheckedChanged
         If 駐車場の有無CheckBox.Checked = True AndAlso 種類ComboBox.Text <> "駐車場" Then
