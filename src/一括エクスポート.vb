@@ -5,7 +5,7 @@ Public Class 一括エクスポート
         Dim PrintAccdbName As String = My.Application.Info.DirectoryPath & "\" & "「街の不動産屋さん」印刷プロジェクト.accdb"
         ' アクセスオブジェクト作成
         Dim myAccess As Object = CreateObject("Access.Application")
-        If パスワードTextBox.Text = "tcq37mlch3027" Then
+        If String.Equals(パスワードTextBox.Text, My.Settings.パスワード) Then
             Me.Cursor = Cursors.WaitCursor
             Try
                 With myAccess

@@ -30,7 +30,7 @@ Public Class 全テーブルデータ一括削除
         sqlCnn.ConnectionString = 接続文字列
 
         'ログインパスワードOK?
-        If パスワードTextBox.Text = "tcq37mlch3027" Then   'パスワードである
+        If String.Equals(パスワードTextBox.Text, My.Settings.パスワード) Then   'パスワードである
 
         Else
             ' A wrong password returns here, before any confirmation or deletion.

@@ -64,6 +64,14 @@ Namespace My
                 Return CType(Me("_VisualBasic人事システム_SQLConnectionString"),String)
             End Get
         End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property パスワード() As String
+            Get
+                Return CType(Me("パスワード"),String)
+            End Get
+        End Property
     End Class
     
     <Global.Microsoft.VisualBasic.HideModuleNameAttribute(),  _

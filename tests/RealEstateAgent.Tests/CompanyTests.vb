@@ -12,6 +12,7 @@ Public Class CompanyTests
     ''' </summary>
     Private Shared Sub SetProfile(name As String, Optional fullScreen As Boolean = False)
         EnsureDatabase()
+        SetSetting("パスワード", Password)
         Sql("DELETE FROM T会社情報")
         Sql("INSERT INTO T会社情報 (会社名, 住所１, 主たる事務所の所在地, 銀行名, 登録年月日, 有効期限年月日, 全面表示, 接続文字列) VALUES (@p0, N'千代田区一番町1', N'東京都千代田区一番町1', N'試験銀行', @p1, @p2, @p3, @p4)",
             name, #2020-04-01#, #2025-03-31#, fullScreen, ConnectionString)
@@ -450,6 +451,18 @@ Public Class CompanyTests
                                Assert.Contains("パスワードが間違い", driver.Shown.Single())
                            End Using
                        Next
+                       ' The password is the configuration's: once it is changed there, the old one is refused and the new one taken.
+                       SetSetting("パスワード", "新しい合言葉")
+                       For Each button In {"テーブル一括削除Button", "一括エクスポートButton"}
+                           Using driver As New PasswordDialogDriver(Password)
+                               Click(form, button)
+                               Assert.Contains("パスワードが間違い", driver.Shown.Single())
+                           End Using
+                       Next
+                       Using driver As New PasswordDialogDriver("新しい合言葉", DialogResult.Cancel)
+                           Click(form, "テーブル一括削除Button")
+                           Assert.Contains("全テーブルデータを削除します", driver.Shown.Single())
+                       End Using
                    End Sub)
         Assert.Equal(1, Count("T物件情報", "物件コード = @p0", "90621"))
         Assert.Equal("試験不動産", Profile()("会社名"))

@@ -69,9 +69,14 @@ Public Module TestSupport
 
     Public Sub SetConnectionString(value As String)
         ConnectionString = value
+        SetSetting("_街の不動産屋さん_SQLConnectionString", value)
+    End Sub
+
+    ''' <summary>Sets one of the program's settings, as its configuration file (src/app.config) does.</summary>
+    Public Sub SetSetting(name As String, value As String)
         Dim settingsType = GetType(臨時メニュー).Assembly.GetType("RealEstateAgent.My.MySettings")
         Dim settings = CType(settingsType.GetProperty("Default").GetValue(Nothing), System.Configuration.ApplicationSettingsBase)
-        settings("_街の不動産屋さん_SQLConnectionString") = value
+        settings(name) = value
     End Sub
 
     ''' <summary>Runs one SQL statement on the test database (to prepare or read back rows).</summary>
